@@ -1,0 +1,55 @@
+Partial Class frmMainExplorer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rtbMainExplorerPreview As System.Windows.Forms.RichTextBox
+    Friend WithEvents SplitContainerListView As System.Windows.Forms.SplitContainer
+    Friend WithEvents ColumnHeaderType As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeaderModDate As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tssStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripDownload As System.Windows.Forms.ToolStrip
+    Friend WithEvents DownloadToolStripButtonSettings As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents DownloadToolStripButtonAnalyzer As System.Windows.Forms.ToolStripButton
+    Private WithEvents DownloadToolStripButtonDownload As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents ToolStripButtonViewFont As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents ToolStripViewButtonRefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SmallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IconAndTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripViewButtonGoUp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripViewButtonBack As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripViewHomeButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ListViewContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents AnalyzerToolStripMenuItemAnalyzer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tssListView As System.Windows.Forms.StatusStrip
+    Friend WithEvents GraphToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMenuItemViewSplit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HorizontalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsLorbeTroXMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RenameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripViewOpenButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TreeViewContextMenuStrip As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ExpandToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CollapseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetAsHomeFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpProviderMainExplorer As System.Windows.Forms.HelpProvider
+    Friend WithEvents ToolStripButtonViewHelp As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,64 @@
+Partial Class frmMainUpdate
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents btnLoadHigh As System.Windows.Forms.Button
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Public WithEvents pgbLoadHighProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents lblLoadHighPart2Status As System.Windows.Forms.Label
+    Friend WithEvents lblLoadHighPart1Status As System.Windows.Forms.Label
+    Friend WithEvents btnLoadHighCancel As System.Windows.Forms.Button
+    Friend WithEvents btnLoadHighBack As System.Windows.Forms.Button
+    Friend WithEvents btnLoadLowUploadFailed As System.Windows.Forms.Button
+    Friend WithEvents btnLoadLowNext As System.Windows.Forms.Button
+    Friend WithEvents btnLoadHighNext As System.Windows.Forms.Button
+    Friend WithEvents btnLoadHighUploadFailed As System.Windows.Forms.Button
+    Friend WithEvents btnLoadLowBack As System.Windows.Forms.Button
+    Friend WithEvents btnFinishHelp As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents wbrHelp As System.Windows.Forms.WebBrowser
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPageProPlus As System.Windows.Forms.TabPage
+    Friend WithEvents lblProPlusInstructions As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Public WithEvents pgbProPlusProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents lblProPlusStatus As System.Windows.Forms.Label
+    Friend WithEvents gbxProPlusFirmwareVersion As System.Windows.Forms.GroupBox
+    Public WithEvents optProPlusCurrentVersion As System.Windows.Forms.RadioButton
+    Public WithEvents optProPlusPreviousVersion As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPageDebug As System.Windows.Forms.TabPage
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents btnEmulatorStop As System.Windows.Forms.Button
+    Friend WithEvents tbxCommLog As System.Windows.Forms.TextBox
+    Friend WithEvents btnProPlusRequestVersionReport As System.Windows.Forms.Button
+    Friend WithEvents btnProPlusWaitForSendUpdate As System.Windows.Forms.Button
+    Friend WithEvents btnEmulatorSendStartUpdate As System.Windows.Forms.Button
+    Friend WithEvents btnEmulatorSendVR As System.Windows.Forms.Button
+    Friend WithEvents btnEmulatorWaitForSVR As System.Windows.Forms.Button
+    Friend WithEvents btnEmulatorReceiveUpdate As System.Windows.Forms.Button
+    Friend WithEvents SendAllBackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnProPlusWaitForUpdateSuccess As System.Windows.Forms.Button
+    Friend WithEvents btnWaitForVersionReport As System.Windows.Forms.Button
+    Friend WithEvents btnProPlusSendUpdate As System.Windows.Forms.Button
+    Friend WithEvents gbxSearchForPro As System.Windows.Forms.GroupBox
+    Friend WithEvents btnProPlusCancel As System.Windows.Forms.Button
+    Friend WithEvents SendbyLineBackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lblProPlusSendbyLineWriteDelay As System.Windows.Forms.Label
+    Friend WithEvents nudProPlusSendbyLineWriteDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudEmulatorDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbxEmulatorXOn As System.Windows.Forms.CheckBox
+    Friend WithEvents cbxEmulatorXOff As System.Windows.Forms.CheckBox
+    Friend WithEvents btnProPlusExit As System.Windows.Forms.Button
+    Friend WithEvents nudProPlusXOffTimeout As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudProPlusXonTimeout As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblProPlusXOnTimeout As System.Windows.Forms.Label
+    Friend WithEvents lblProPlusXOffTimeout As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbxUpdaterTools As System.Windows.Forms.GroupBox
+    Friend WithEvents gbxEmulatorControls As System.Windows.Forms.GroupBox
+    Friend WithEvents gbxProPlusInstructions As System.Windows.Forms.GroupBox
+    Friend WithEvents grpCOMSettingProgress As System.Windows.Forms.GroupBox
+
+End Class
