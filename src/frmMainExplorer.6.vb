@@ -373,7 +373,7 @@ Partial Public Class frmMainExplorer
 
             sVer = CStr(key.GetValue(sName))
 
-            If Text.RegularExpressions.Regex.IsMatch(sVer, strPattern) Then
+            If System.Text.RegularExpressions.Regex.IsMatch(sVer, strPattern) Then
 
                 iVerCheck = 1
                 Return iVerCheck
