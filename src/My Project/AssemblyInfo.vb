@@ -12,3 +12,5 @@ Imports System.Runtime.InteropServices
 
 <Assembly: AssemblyVersion("3.0.0.0")>
 <Assembly: AssemblyFileVersion("3.0.0.0")>
+
+<Assembly: Runtime.CompilerServices.InternalsVisibleTo("NordaDex.Tests")>

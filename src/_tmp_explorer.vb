@@ -1,3 +1,4 @@
+' Temporary placeholders until the Section Explorer's forms and methods are written.
 Public Class frmDataLinkSettings
     Inherits Form
     Friend WithEvents cbxSearchForProPlusOnStartup As New CheckBox
@@ -18,10 +19,4 @@ Partial Public Class frmMainExplorer
     Function ParseLorbeTroOutputToXMLFile(a As String, b As String, c As Boolean) As String
         Return ""
     End Function
-End Class
-Partial Class frmMainUpdate
-    Sub GetSerialPortNames()
-    End Sub
-    Sub SetUpdateFiles(n As Integer)
-    End Sub
 End Class

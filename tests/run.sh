@@ -1,0 +1,18 @@
+#!/usr/bin/env bash
+# Builds NordaDex and its tests, then runs the tests under Mono (in an Xvfb display when none is set).
+set -eu
+here=$(cd "$(dirname "$0")" && pwd)
+dotnet build "$here/NordaDex.Tests.vbproj" -nologo -v q
+export MONO_IOMAP=all
+runner=$(ls -d ~/.nuget/packages/nunit.consolerunner/3.22.0/tools)/nunit3-console.exe
+cd "$here/bin/Debug"
+run() { mono "$runner" NordaDex.Tests.dll --inprocess --noheader --result=TestResult.xml "$@"; }
+rc=0
+if [ -z "${DISPLAY:-}" ]; then
+  export -f run; export runner
+  xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'run "$@"' run "$@" || rc=$?
+else
+  run "$@" || rc=$?
+fi
+sed -n 's/.*<test-run [^>]* passed="\([0-9]*\)" failed="\([0-9]*\)".*/\1 passed, \2 failed/p' TestResult.xml
+exit $rc
