@@ -65,6 +65,7 @@ Partial Friend Class frmMainUpdate
 
                 intReturn = MsgBox(strFrmMessage, MsgBoxStyle.Critical, "Incorrect Settings file")
                 Me.Close()
+                Exit Sub
             End If
             optProCurrentVersion.Text = paSettingsLines(2)
             optProPreviousVersion.Text = paSettingsLines(8)
@@ -99,6 +100,7 @@ Partial Friend Class frmMainUpdate
                 "The Updater will exit. Your LorbeTro has not been Updated."
             intReturn = MsgBox(strFrmMessage, MsgBoxStyle.Critical, "Critical Startup File Not Found!")
             Me.Close()
+            Exit Sub
         End If
         SetUpdateFiles(3)
 

@@ -164,7 +164,7 @@ Partial Class frmMainUpdate
                     WriteToCommLog(Msg, True, True)
 
                     bLoadHighSuccess = True
-                    pgbProPlusProgressBar.Value = 2
+                    pgbProPlusProgressBar.Value = pgbProPlusProgressBar.Maximum
                     pgbProPlusProgressBar.Enabled = False
                     btnProPlusNext.Enabled = True
                     ' This is set only on the confirmed-success path.

@@ -338,7 +338,7 @@ Partial Friend Class frmMainUpdate
                                         If pbUpdateSuccess Then
                                             'Update success received, no more XONs expected. Skip out of all data loops
                                             Exit Function
-                                        ElseIf XoffCount >= 10 Then
+                                        ElseIf XoffCount >= 10 And Not DidReceiveXON Then
                                             'failure to send an XON 10 times. exiting
                                             Msg = "SendbyLine 11: XOn Nothing Received after " & Str(XoffCount) & " attempts. Update Cancelled.Line " & LineCount.ToString
                                             WriteToCommLog(Msg, False, True)
@@ -443,6 +443,8 @@ Partial Friend Class frmMainUpdate
             Msg = "FAILURE: Cannot write to COM Port: " & pstrPortName & " / " & vbNewLine & ex.Message
             pstrMessage = vbNewLine & pstrMessage & vbNewLine & Date.Now.ToString & " " & Mid(Str(DateAndTime.Timer), 6, 6) & ": " & vbNewLine & Msg
             WriteToCommLog(Msg, False, True)
+            pstrSendByLineStatus = Msg
+            Exit Function
         Finally
 
         End Try
