@@ -17,6 +17,12 @@ Partial Friend Class frmMainUpdate
         End If
     End Sub
 
+    Private Sub frmMainUpdate_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The next wizard starts with its log boxes unchecked, so logging is off again; left on,
+        ' WriteToCommLog would reach the default instance while InitializeComponent makes it.
+        pbEventLoggingOn = False
+    End Sub
+
     Private Sub btnGoToDebugPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoToDebugPage.Click
         TabControl1.SelectedTab = TabPageDebug
     End Sub
@@ -52,17 +58,17 @@ Partial Friend Class frmMainUpdate
         WriteToCommLog(WriteToComPort(cmdSendVersionReport, pstrPortName, bWriteOK))
         If bWriteOK Then pstrOldVersionReport = WaitForLine(pstrPortName, cmdVersionReport, 5) Else pstrOldVersionReport = ""
         If pstrOldVersionReport = "" Then
-            MsgBox("No Version Report received on " & pstrPortName, MsgBoxStyle.Exclamation)
+            MsgBox("No Version Report received on " & pstrPortName, MsgBoxStyle.Exclamation, "FAILURE")
         Else
-            MsgBox("Version Report: " & pstrOldVersionReport)
+            MsgBox("Version Report: " & pstrOldVersionReport, , "SUCCESS")
         End If
     End Sub
 
     Private Sub btnProPlusWaitForSendUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProPlusWaitForSendUpdate.Click
         If WaitForLine(pstrPortName, cmdSendUpdate, 10) = "" Then
-            MsgBox("FAILURE: No '" & cmdSendUpdate & "' received in 10 seconds.", MsgBoxStyle.Exclamation)
+            MsgBox("No '" & cmdSendUpdate & "' received in 10 seconds.", MsgBoxStyle.Exclamation, "FAILURE")
         Else
-            MsgBox("SUCCESS: '" & cmdSendUpdate & "' received.")
+            MsgBox("'" & cmdSendUpdate & "' received.", , "SUCCESS")
         End If
     End Sub
 
@@ -70,9 +76,9 @@ Partial Friend Class frmMainUpdate
         pintWaitUSSeconds = nudWaitUSSeconds.Value
         pbUpdateSuccess = WaitForLine(pstrPortName, cmdUpdateSuccess, pintWaitUSSeconds) <> ""
         If pbUpdateSuccess Then
-            MsgBox("SUCCESS: '" & cmdUpdateSuccess & "' received.")
+            MsgBox("'" & cmdUpdateSuccess & "' received.", , "SUCCESS")
         Else
-            MsgBox("FAILURE: No '" & cmdUpdateSuccess & "' received in " & pintWaitUSSeconds & " seconds.", MsgBoxStyle.Exclamation)
+            MsgBox("No '" & cmdUpdateSuccess & "' received in " & pintWaitUSSeconds & " seconds.", MsgBoxStyle.Exclamation, "FAILURE")
         End If
     End Sub
 
