@@ -182,13 +182,14 @@ Partial Friend Class frmMainUpdate
 
     ''' <summary>
     ''' Reads lines from strCOMPort on SerialPortUpdate, which stays open, until one contains
-    ''' strWanted or intSeconds have passed. Returns that line, or "" when none came.
+    ''' strWanted or about intSeconds have passed. Returns that line, or "" when none came.
     ''' </summary>
     Public Function WaitForLine(ByVal strCOMPort As String, ByVal strWanted As String, ByVal intSeconds As Integer) As String
         Dim dtmUntil As Date = Now.AddSeconds(intSeconds)
         Dim strLine As String
 
         OpenSerialPortUpdate(strCOMPort, My.Settings.BaudRate)
+        SerialPortUpdate.ReadTimeout = 1000
         Do While SerialPortUpdate.IsOpen And Now < dtmUntil
             Try
                 strLine = SerialPortUpdate.ReadLine

@@ -40,26 +40,33 @@ Public Class UpdaterTests
     End Function
 
     ''' <summary>Starts the stand-in instrument on /dev/ttyUSB3; its standard input presses its keys.</summary>
-    Private Function Instrument(ByVal folder As String) As Process
-        Dim p As Process = Process.Start(New ProcessStartInfo("bash", Path.Combine(Root, "stubs", "start-instrument.sh") & " /dev/ttyUSB3 " & folder) With {
+    Private Function Instrument(ByVal folder As String, Optional ByVal link As String = "/dev/ttyUSB3") As Process
+        Dim ready As New Threading.ManualResetEvent(False)
+        Directory.CreateDirectory(folder)
+        Dim p As Process = Process.Start(New ProcessStartInfo("bash", Path.Combine(Root, "stubs", "start-instrument.sh") & " " & link & " " & folder) With {
             .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
         mProcesses.Add(p)
-        Assert.IsTrue(WaitFor(Function() p.StandardOutput.ReadLine() IsNot Nothing, 60), "stand-in did not start")
+        AddHandler p.OutputDataReceived, Sub(o, e) If e.Data IsNot Nothing AndAlso e.Data.StartsWith("LorbeTro") Then ready.Set()
+        p.BeginOutputReadLine()
+        Assert.IsTrue(ready.WaitOne(90000), "the instrument stand-in did not start")
         Return p
     End Function
 
-    ''' <summary>Presses a stand-in key after a delay, while the wizard waits on its port.</summary>
-    Private Shared Sub PressLater(ByVal p As Process, ByVal key As String)
-        Threading.Tasks.Task.Delay(1500).ContinueWith(Sub(t)
-                                                          p.StandardInput.WriteLine(key)
-                                                          p.StandardInput.Flush()
-                                                      End Sub)
+    ''' <summary>Presses a stand-in key: at once, or after a delay while the wizard waits on its port.</summary>
+    Private Shared Sub Press(ByVal p As Process, ByVal key As String, Optional ByVal later As Boolean = False)
+        If later Then
+            Threading.Tasks.Task.Delay(1500).ContinueWith(Sub(t) Press(p, key))
+        Else
+            p.StandardInput.WriteLine(key)
+            p.StandardInput.Flush()
+            Threading.Thread.Sleep(300)
+        End If
     End Sub
 
-    ''' <summary>A socat pair /dev/ttyUSB4 (wizard) - /dev/ttyUSB5, whose end is returned open.</summary>
-    Private Function PortPair() As SerialPort
-        mProcesses.Add(Process.Start("socat", "pty,raw,echo=0,link=/dev/ttyUSB4 pty,raw,echo=0,link=/dev/ttyUSB5"))
-        Assert.IsTrue(WaitFor(Function() File.Exists("/dev/ttyUSB4") And File.Exists("/dev/ttyUSB5"), 5))
+    ''' <summary>A socat pair from link (the wizard's end) to /dev/ttyUSB5, whose end is returned open.</summary>
+    Private Function PortPair(Optional ByVal link As String = "/dev/ttyUSB4") As SerialPort
+        mProcesses.Add(Process.Start("socat", "pty,raw,echo=0,link=" & link & " pty,raw,echo=0,link=/dev/ttyUSB5"))
+        Assert.IsTrue(WaitFor(Function() File.Exists(link) And File.Exists("/dev/ttyUSB5"), 5))
         Dim sp As New SerialPort("/dev/ttyUSB5", 19200) With {.ReadTimeout = 20000}
         sp.Open()
         Return sp
@@ -117,6 +124,93 @@ Public Class UpdaterTests
             Assert.IsFalse(f.pbxDiagnosticLorbeTroProPlusScreen.Visible)
             f.btnDiagnosticScreenCancel.PerformClick()
             Assert.IsTrue(f.IsDisposed)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub SearchFindsProPlusAndReportTriesEachPort()
+        Instrument(Path.Combine(Path.GetTempPath(), "updater-search"), "/dev/ttyUSB4")
+        Using sp As SerialPort = PortPair("/dev/ttyUSB3"), d As New Dialogs()
+            Dim f = Wizard()
+            f.rbtConnectModelIDontKnow.PerformClick()
+            f.btnSetupNext.PerformClick()
+            f.btnDiagnosticScreenNext.PerformClick()
+            f.lbxCOMPorts.Items.Clear()
+            f.lbxCOMPorts.Items.AddRange({"/dev/ttyUSB3", "/dev/ttyUSB4", "/dev/ttyUSB9"})
+            f.btnCOMSettingsSearchForProPlus.PerformClick()
+            Assert.AreEqual("/dev/ttyUSB4", pstrPortName)
+            Assert.AreEqual("/dev/ttyUSB4", f.lbxCOMPorts.SelectedItem)
+            Assert.AreEqual("<svr>", Reply(sp))
+            f.btnCOMPortSettingsNext.PerformClick()
+            Assert.AreSame(f.TabPageProPlus, f.TabControl1.SelectedTab)
+            f.btnProPlusBack.PerformClick()
+            f.cbxHelpLogEvents.Checked = True
+            f.btnCOMPortReport.PerformClick()
+            StringAssert.Contains("/dev/ttyUSB3: available" & vbCrLf & "/dev/ttyUSB4: available" & vbCrLf & "/dev/ttyUSB9: in use or not available", f.tbxCommLog.Text)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub UpdateProPlusThroughTheInstrument()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "updater-proplus")
+        Dim p As Process = Instrument(folder)
+        Using d As New Dialogs()
+            Dim f = Wizard()
+            f.lbxCOMPorts.SelectedItem = "/dev/ttyUSB3"
+            f.btnSetupNext.PerformClick()
+            f.btnDiagnosticScreenNext.PerformClick()
+            f.btnCOMPortSettingsNext.PerformClick()
+            f.optProPlusPreviousVersion.PerformClick()
+            Press(p, "su", True)
+            f.btnProPlusSendUpdate.PerformClick()
+            Assert.IsTrue(f.btnProPlusCancel.Enabled)
+            f.btnProPlusCancel.PerformClick()
+            Assert.IsTrue(WaitFor(Function() f.btnProPlusSendUpdate.Enabled))
+            StringAssert.StartsWith("Update cancelled", f.lblProPlusInstructions.Text)
+
+            f.optProPlusCurrentVersion.PerformClick()
+            Press(p, "su", True)
+            f.btnProPlusSendUpdate.PerformClick()
+            Assert.IsTrue(WaitFor(Function() f.TabControl1.SelectedTab Is f.TabPageConfirmUpdate))
+            StringAssert.StartsWith("Please confirm", f.lblConfirmUpdateInstructions.Text)
+            StringAssert.Contains("F/W: 2.0.1", f.lblConfirmUpdateMessageDate.Text)
+            CollectionAssert.AreEqual(Lines(LoPath), Lines(Path.Combine(folder, "update.hex")))
+            f.btnConfirmUpdateNext.PerformClick()
+            f.btnFinishFinish.PerformClick()
+            Assert.IsTrue(f.IsDisposed)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub UpdateProLowThenHighThroughTheInstrument()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "updater-pro")
+        Dim p As Process = Instrument(folder)
+        Using d As New Dialogs()
+            Dim f = Wizard()
+            f.lbxCOMPorts.SelectedItem = "/dev/ttyUSB3"
+            f.rbtConnectModelLorbeTroPro.PerformClick()
+            f.btnSetupNext.PerformClick()
+            f.btnDiagnosticScreenNext.PerformClick()
+            f.btnCOMPortSettingsNext.PerformClick()
+            f.optProCurrentVersion.PerformClick()
+            For Each attempt As Integer In {1, 2}
+                Press(p, "FW/L")
+                f.btnLoadLow.PerformClick()
+                Assert.IsTrue(WaitFor(Function() f.btnLoadLowNext.Enabled))
+                If attempt = 1 Then f.btnLoadLowUploadFailed.PerformClick()
+                Assert.AreEqual(attempt = 1, f.btnLoadLow.Enabled)
+            Next
+            f.btnLoadLowNext.PerformClick()
+            Assert.IsTrue(f.btnLoadHigh.Visible)
+            Press(p, "FW/H")
+            f.btnLoadHigh.PerformClick()
+            Assert.IsTrue(WaitFor(Function() f.btnLoadHighUploadFailed.Visible))
+            Assert.AreEqual(100, f.pgbLoadHighProgressBar.Value)
+            Assert.IsTrue(WaitFor(Function() Lines(Path.Combine(folder, "FW_H.hex")).Length = Lines(HiPath).Length))
+            CollectionAssert.AreEqual(Lines(LoPath), Lines(Path.Combine(folder, "FW_L.hex")))
+            CollectionAssert.AreEqual(Lines(HiPath), Lines(Path.Combine(folder, "FW_H.hex")))
+            f.btnLoadHighNext.PerformClick()
+            StringAssert.Contains("F/W: 1.37", f.lblConfirmUpdateMessageDate.Text)
         End Using
     End Sub
 
