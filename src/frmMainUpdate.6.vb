@@ -117,6 +117,7 @@ Partial Friend Class frmMainUpdate
         For Each sp As String In My.Computer.Ports.SerialPortNames
             lbxCOMPorts.Items.Add(sp)
         Next sp
+        lblCOMPortSettingsInstructions.Text = "Click on the COM Port of the LorbeTro in the list, or click 'Search for Pro+' to find a LorbeTro Pro Plus."
         If lbxCOMPorts.Items.Count < 1 Then
             Msg = "The Updater cannot find any COM ports. The LorbeTro cannot be updated without a COM port. Please check your connections."
             MsgBox(Msg, , "No COM Ports Found")
