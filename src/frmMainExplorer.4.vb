@@ -209,6 +209,47 @@ Partial Public Class frmMainExplorer
 
     End Sub
 
+    Private Sub ExportToExcelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportToExcelToolStripMenuItem.Click, ExportExcelFileToolStripMenuItem.Click
+        Dim strStatus As String
+        Dim pstrFullFilePathName As String
+        Dim ExcelApp As Excel.Application
+        Dim wbkExport As Excel._Workbook
+
+        If iCheck_Excel_Version_Installed() = 0 Then
+            strStatus = "Microsoft Excel was not found on this computer. Exporting to an Excel file requires Microsoft Excel."
+            MsgBox(strStatus, MsgBoxStyle.OkOnly, "Excel Not Found. Cannot Export")
+            WriteToLog(strStatus, False)
+            Exit Sub
+        End If
+
+        Try
+            'the currently selected section file from the ListViewSections
+            pstrFullFilePathName = Path.Combine(TreeView.SelectedNode.FullPath, ListViewSections.FocusedItem.Text)
+
+            Me.SaveFileDialog1.Title = "Export to Excel File"
+            Me.SaveFileDialog1.FileName = Path.ChangeExtension(ListViewSections.FocusedItem.Text, "xls")
+            Me.SaveFileDialog1.InitialDirectory = TreeView.SelectedNode.FullPath
+            Me.SaveFileDialog1.Filter = "Excel Files (*.xls)|*.xls|All Files (*.*)|*.*"
+            If Me.SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                Exit Sub
+            End If
+
+            ExcelApp = CreateObject("Excel.Application")
+            wbkExport = ExcelApp.Workbooks.Open(pstrFullFilePathName)
+            wbkExport.SaveAs(SaveFileDialog1.FileName)
+            wbkExport.Close(False)
+            ExcelApp.Quit()
+
+            tssStatus.Text = SaveFileDialog1.FileName
+            WriteToLog("Exported to Excel file: " & SaveFileDialog1.FileName, False)
+        Catch ex As Exception
+            strStatus = "There is a problem exporting to an Excel file." & vbCrLf & ex.Message
+            MsgBox(strStatus, MsgBoxStyle.Exclamation, "Export to Excel File")
+            WriteToLog(strStatus, False)
+        End Try
+
+    End Sub
+
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub

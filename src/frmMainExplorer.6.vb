@@ -363,7 +363,7 @@ Partial Public Class frmMainExplorer
         Dim iVerCheck As Integer = 0
 
         Try
-            key = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("\Excel.Application\CurVer", False)
+            key = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("Excel.Application\CurVer", False)
 
             If key Is Nothing Then
                 iVerCheck = 0
