@@ -29,7 +29,7 @@ Public Class frmCheckforUpdate
         If ApplicationDeployment.IsNetworkDeployed Then
             ' The ClickOnce publish version and the assembly version can differ, so both are
             ' shown.
-            vDeployedCurrentVersion = My.Application.Deployment.CurrentVersion.ToString
+            vDeployedCurrentVersion = ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString
             ' publishversion.
             Me.lblPublishVersion.Text = "Current DataLink Version: Network Deployed (Click Once): " _
                 & vDeployedCurrentVersion & vbCrLf _

@@ -19,7 +19,7 @@ Public NotInheritable Class frmDataLinkAboutBox
         ' must come before reading it.
         If System.Deployment.Application.ApplicationDeployment.IsNetworkDeployed Then
             ' Display version number for ClickOnce deployment.
-            ReleaseNotesLocation = My.Application.Deployment.CurrentVersion.ToString
+            ReleaseNotesLocation = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString
             Me.LabelVersion.Text = "DataLink Network Deployed Version: " + ReleaseNotesLocation _
                          + vbNewLine + "DataLink Application Version: " + My.Application.Info.Version.ToString
         Else

@@ -188,9 +188,11 @@ Namespace Microsoft.Office.Interop.Excel
         End Sub
 
         Private Shared Function Column(ByVal letters As String) As Integer
+            Dim n As Integer = 0
             For Each ch As Char In letters
-                Column = Column * 26 + AscW(ch) - 64
+                n = n * 26 + AscW(ch) - 64
             Next
+            Return n
         End Function
 
         Private Function Inside() As List(Of (Integer, Integer))
