@@ -1,21 +1,16 @@
-' Stand-in for the ClickOnce deployment library (System.Deployment), which Mono ships empty. The
-' program is never network deployed, so it takes its manual-update paths; only the members it names
-' are here.
+' Stand-in for System.Deployment (ClickOnce), which Mono ships empty. The program is never
+' network deployed here, so CurrentDeployment refuses, as the real one does outside ClickOnce.
 Imports System.ComponentModel
 
 Namespace System.Deployment.Application
 
-    Public NotInheritable Class ApplicationDeployment
-        Private Sub New()
-        End Sub
-
+    Public Class ApplicationDeployment
         Public Shared ReadOnly Property IsNetworkDeployed As Boolean
             Get
                 Return False
             End Get
         End Property
 
-        ''' <summary>As in the framework, asking for it when not network deployed throws.</summary>
         Public Shared ReadOnly Property CurrentDeployment As ApplicationDeployment
             Get
                 Throw New InvalidDeploymentException("Application identity is not set.")
@@ -23,22 +18,24 @@ Namespace System.Deployment.Application
         End Property
 
         Public ReadOnly Property CurrentVersion As Version
+
         Public Event UpdateProgressChanged As DeploymentProgressChangedEventHandler
         Public Event UpdateCompleted As AsyncCompletedEventHandler
 
-        Public Function CheckForUpdate() As Boolean
-            Return False
+        Public Function CheckForDetailedUpdate() As UpdateCheckInfo
+            Throw New InvalidOperationException("The application is not network deployed.")
         End Function
 
-        Public Function CheckForDetailedUpdate() As UpdateCheckInfo
-            Return New UpdateCheckInfo
+        Public Function CheckForUpdate() As Boolean
+            Throw New InvalidOperationException("The application is not network deployed.")
         End Function
 
         Public Function Update() As Boolean
-            Return False
+            Throw New InvalidOperationException("The application is not network deployed.")
         End Function
 
         Public Sub UpdateAsync()
+            Throw New InvalidOperationException("The application is not network deployed.")
         End Sub
     End Class
 
@@ -48,22 +45,32 @@ Namespace System.Deployment.Application
         Public ReadOnly Property MinimumRequiredVersion As Version
     End Class
 
+    Public Delegate Sub DeploymentProgressChangedEventHandler(sender As Object, e As DeploymentProgressChangedEventArgs)
+
     Public Class DeploymentProgressChangedEventArgs
         Inherits ProgressChangedEventArgs
-        Friend Sub New()
-            MyBase.New(0, Nothing)
+        Public Sub New(progressPercentage As Integer)
+            MyBase.New(progressPercentage, Nothing)
         End Sub
     End Class
 
-    Public Delegate Sub DeploymentProgressChangedEventHandler(ByVal sender As Object, ByVal e As DeploymentProgressChangedEventArgs)
+    Public Class DeploymentException
+        Inherits SystemException
+        Public Sub New(message As String)
+            MyBase.New(message)
+        End Sub
+    End Class
 
     Public Class DeploymentDownloadException
-        Inherits SystemException
+        Inherits DeploymentException
+        Public Sub New(message As String)
+            MyBase.New(message)
+        End Sub
     End Class
 
     Public Class InvalidDeploymentException
-        Inherits SystemException
-        Public Sub New(ByVal message As String)
+        Inherits DeploymentException
+        Public Sub New(message As String)
             MyBase.New(message)
         End Sub
     End Class
