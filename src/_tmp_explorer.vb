@@ -1,8 +1,4 @@
 ' Temporary placeholders until the Section Explorer's forms and methods are written.
-Public Class frmDataLinkSettings
-    Inherits Form
-    Friend WithEvents cbxSearchForProPlusOnStartup As New CheckBox
-End Class
 Public Class frmLorbeTroOutput
     Inherits Form
     Public Property propFilePath As String
