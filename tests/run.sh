@@ -1,6 +1,9 @@
 #!/usr/bin/env bash
 # Builds NordaDex and its tests, then runs the tests under Mono (in an Xvfb display when none is set).
 set -eu
+if [ -z "${DISPLAY:-}" ]; then
+  exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$0" "$@"
+fi
 here=$(cd "$(dirname "$0")" && pwd)
 dotnet build "$here/NordaDex.Tests.vbproj" -nologo -v q
 export MONO_IOMAP=all
@@ -8,11 +11,6 @@ runner=$(ls -d ~/.nuget/packages/nunit.consolerunner/3.22.0/tools)/nunit3-consol
 cd "$here/bin/Debug"
 run() { mono "$runner" NordaDex.Tests.dll --inprocess --noheader --result=TestResult.xml "$@"; }
 rc=0
-if [ -z "${DISPLAY:-}" ]; then
-  export -f run; export runner
-  xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'run "$@"' run "$@" || rc=$?
-else
-  run "$@" || rc=$?
-fi
+run "$@" || rc=$?
 sed -n 's/.*<test-run [^>]* passed="\([0-9]*\)" failed="\([0-9]*\)".*/\1 passed, \2 failed/p' TestResult.xml
 exit $rc
