@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft Excel and its interop types (a host program that cannot be had here).
 ' It holds the cells of its open workbooks: a .csv file opens as one sheet, any other file is read
-' and saved as an XML Spreadsheet 2003 workbook. Only the members NordaDex calls are here.
+' and saved as an XML Spreadsheet 2003 workbook. Only the members NordaDex (and its tests) call are here.
 Imports System.Globalization
 Imports System.Xml.Linq
 Imports System.Text.RegularExpressions
