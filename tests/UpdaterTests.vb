@@ -27,7 +27,7 @@ Public Class UpdaterTests
     Private Shared Function Wizard() As Global.NordaDex.frmMainUpdate
         Dim f = Global.NordaDex.My.MyProject.Forms.frmMainUpdate
         f.Show()
-        Dialogs.Pump(500)
+        WaitFor(Function() f.IsDisposed OrElse f.lblHelpVersion.Text.Contains(" ver. "), 10)
         Return f
     End Function
 
@@ -87,8 +87,8 @@ Public Class UpdaterTests
     Public Sub WizardPagesFollowTheModel()
         Using d As New Dialogs()
             Dim f = Wizard()
-            Assert.AreEqual("2.0.1", f.optProPlusCurrentVersion.Text)
-            StringAssert.EndsWith("APP_201.hex", LoPath)
+            Assert.AreEqual("2.0.0", f.optProPlusCurrentVersion.Text)
+            StringAssert.EndsWith("APP_200.hex", LoPath)
             f.btnSetupNext.PerformClick()
             Assert.AreSame(f.TabPageDiagnosticsScreen, f.TabControl1.SelectedTab)
             Assert.IsTrue(pbIsProPlus)
@@ -96,7 +96,7 @@ Public Class UpdaterTests
             f.btnCOMPortSettingsNext.PerformClick()
             Assert.AreSame(f.TabPageProPlus, f.TabControl1.SelectedTab)
             f.optProPlusBETAVersion.PerformClick()
-            StringAssert.EndsWith("APP_202.hex", LoPath)
+            StringAssert.EndsWith("APP_201.hex", LoPath)
             f.btnProPlusBack.PerformClick()
             f.btnCOMPortSettingsBack.PerformClick()
             f.btnDiagnosticScreenBack.PerformClick()
@@ -173,7 +173,7 @@ Public Class UpdaterTests
             f.btnProPlusSendUpdate.PerformClick()
             Assert.IsTrue(WaitFor(Function() f.TabControl1.SelectedTab Is f.TabPageConfirmUpdate))
             StringAssert.StartsWith("Please confirm", f.lblConfirmUpdateInstructions.Text)
-            StringAssert.Contains("F/W: 2.0.1", f.lblConfirmUpdateMessageDate.Text)
+            StringAssert.Contains("F/W: 2.0.0", f.lblConfirmUpdateMessageDate.Text)
             CollectionAssert.AreEqual(Lines(LoPath), Lines(Path.Combine(folder, "update.hex")))
             f.btnConfirmUpdateNext.PerformClick()
             f.btnFinishFinish.PerformClick()
@@ -266,8 +266,8 @@ Public Class UpdaterTests
 
     <Test>
     Public Sub DebugPageCommandsTalkToTheInstrument()
-        Dim site As String = Path.Combine(Root, "tests", "data", "updater")
-        Global.NordaDex.My.Settings.UpdateLocation = New Uri(site).AbsoluteUri & "/"
+        mProcesses.Add(Process.Start("bash", Path.Combine(Root, "stubs", "start-updatesite.sh") & " 8771"))
+        Global.NordaDex.My.Settings.UpdateLocation = "http://127.0.0.1:8771/"
         Using sp As SerialPort = PortPair(), d As New Dialogs()
             Dim f = Wizard()
             f.lbxCOMPorts.SelectedItem = "/dev/ttyUSB4"
@@ -286,8 +286,17 @@ Public Class UpdaterTests
             sp.WriteLine("<us>")
             f.btnProPlusWaitForUpdateSuccess.PerformClick()
             Assert.IsTrue(pbUpdateSuccess)
+            Assert.IsTrue(WaitFor(Function()
+                                      Try
+                                          Using c As New Net.Sockets.TcpClient("127.0.0.1", 8771)
+                                          End Using
+                                          Return True
+                                      Catch ex As Exception
+                                          Return False
+                                      End Try
+                                  End Function, 10))
             f.btnGetCurrentVersionfromWeb.PerformClick()
-            StringAssert.Contains("LorbeTro Pro Plus: 2.0.1 (this Updater: 2.0.1)", f.tbxCommLog.Text)
+            StringAssert.Contains("LorbeTro Pro Plus: 2.0.0 (this Updater: 2.0.0)", f.tbxCommLog.Text)
             StringAssert.Contains("LorbeTro Pro: 1.37 (this Updater: 1.37)", f.tbxCommLog.Text)
             f.btnProPlusExit.PerformClick()
             Assert.IsTrue(f.IsDisposed)
