@@ -7,7 +7,7 @@ Partial Public Class frmMainExplorer
     ''' Forcing the Normal state first means the stored size and location are the restored bounds,
     ''' not the values of a maximized or minimized window.
     ''' </summary>
-    Private Sub frmMainExplorer_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMainExplorer_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'Reset window state
         WindowState = FormWindowState.Normal
 
@@ -343,7 +343,7 @@ NoMore:
         Resume Next
     End Sub
 
-    Private Sub TreeView_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs)
+    Private Sub TreeView_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs) Handles TreeView.AfterLabelEdit
         ' The e.Label is NULL if the user did not edit the label
         ' or pressed ESC.
 
@@ -400,7 +400,7 @@ NoMore:
 
     End Sub
 
-    Private Sub TreeView_BeforeExpand(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs)
+    Private Sub TreeView_BeforeExpand(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles TreeView.BeforeExpand
         ' Populate this node with its child folders.  
 
         ' If this node's placeholder child is there, remove
@@ -425,7 +425,7 @@ NoMore:
 
     End Sub
 
-    Private Sub TreeView_AfterExpand(sender As Object, e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub TreeView_AfterExpand(sender As Object, e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView.AfterExpand
         Dim oNode As TreeNode = e.Node
         ' Selecting the expanded node makes it the one later actions work on.
         TreeView.SelectedNode = e.Node
@@ -454,7 +454,7 @@ NoMore:
         Dim oChild As System.IO.DirectoryInfo
         ' For a drive root such as "C:\", FullPath already ends in a separator, and appending
         ' would give "C:\\ ". The check below switches to the plain path in that case.
-        Dim oDirectoryInfo As New System.IO.DirectoryInfo(String.Concat(oParent.FullPath, Microsoft.VisualBasic.ChrW(92), " "))
+        Dim oDirectoryInfo As New System.IO.DirectoryInfo(String.Concat(oParent.FullPath, Microsoft.VisualBasic.ChrW(92), " ").TrimEnd())
 
         Dim oCurrentInfo As New System.IO.DirectoryInfo(oParent.FullPath)
 
@@ -479,7 +479,7 @@ NoMore:
             oParent.Nodes.Add(oNewNode)
 
             'If this child has child nodes add the place holder
-            Dim oChildDir As New System.IO.DirectoryInfo(String.Concat(oNewNode.FullPath, Microsoft.VisualBasic.ChrW(92), " "))
+            Dim oChildDir As New System.IO.DirectoryInfo(String.Concat(oNewNode.FullPath, Microsoft.VisualBasic.ChrW(92), " ").TrimEnd())
             Dim oTestNode As New TreeNode
             Dim intDirCount As Integer
 
@@ -506,7 +506,7 @@ NoMore:
         Resume Next
     End Sub
 
-    Private Sub TreeView_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs)
+    Private Sub TreeView_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView.NodeMouseClick
 
         'Once a treenode is selected check for children nodes and populate listview with folders.
 

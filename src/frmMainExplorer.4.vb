@@ -214,7 +214,7 @@ Partial Public Class frmMainExplorer
     End Sub
 
 
-    Private Sub DownloadToolStripButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DownloadToolStripButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripViewOpenButton.Click, OpenToolStripMenuItem.Click
         Dim folderImportToPath As String = My.Settings.ImportToFolderPath
 
         Dim objStreamToSaveFile As System.IO.Stream = Nothing
@@ -222,6 +222,7 @@ Partial Public Class frmMainExplorer
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' On Cancel, the folder and the tree are left unchanged.
             folderImportToPath = FolderBrowserDialog1.SelectedPath
+            pstrPreviousPath = pstrCurrentRootPath
             pstrCurrentRootPath = folderImportToPath 'do this to pick up scope for PopulateTreeView
             PopulateTreeView()
         End If
@@ -271,7 +272,7 @@ Partial Public Class frmMainExplorer
         e.HasMorePages = pstringToPrint.Length > 0
     End Sub
 
-    Private Sub SettingsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem1.Click
+    Private Sub SettingsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem1.Click, DownloadToolStripButtonSettings.Click
         frmDataLinkSettings.Show()
     End Sub
 
@@ -369,6 +370,7 @@ Partial Public Class frmMainExplorer
             ' At a drive root Parent is Nothing, so this line throws. The Catch below then sets
             ' blnGood, which switches the tree to the drive list instead of showing an error.
             If directoryPath.Parent.Exists Then
+                Me.pstrPreviousPath = Me.pstrCurrentRootPath
                 Me.pstrCurrentRootPath = directoryPath.Parent.FullName
                 Me.PopulateTreeView()
             Else
@@ -495,7 +497,7 @@ Partial Public Class frmMainExplorer
         Me.rtbMainExplorerPreview.SelectAll()
     End Sub
 
-    Private Sub OpenAsTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenAsTextToolStripMenuItem.Click, ViewTextInWindowToolStripMenuItem.Click
+    Private Sub OpenAsTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenAsTextToolStripMenuItem.Click, ViewTextInWindowToolStripMenuItem.Click, rtbMainExplorerPreview.DoubleClick
         If Not IsNothing(Me.ListViewSections.FocusedItem) Then
             ' The file path is the selected tree folder plus the focused list item's text.
             ' FocusedItem is used, not SelectedItems.
@@ -506,7 +508,7 @@ Partial Public Class frmMainExplorer
 
     End Sub
 
-    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         ' The help file is checked before calling ShowHelp, so a missing file produces a message
         ' instead of a help viewer error.
         If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace.ToString) Then
@@ -520,7 +522,7 @@ Partial Public Class frmMainExplorer
 
     End Sub
 
-    Private Sub IndexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IndexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndexToolStripMenuItem.Click
         If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace.ToString) Then
 
             Help.ShowHelp(Me, Me.HelpProviderMainExplorer.HelpNamespace, HelpNavigator.Index)
@@ -533,7 +535,7 @@ Partial Public Class frmMainExplorer
 
     End Sub
 
-    Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
         If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace.ToString) Then
 
             Help.ShowHelp(Me, Me.HelpProviderMainExplorer.HelpNamespace, HelpNavigator.Find)

@@ -88,7 +88,7 @@ Partial Public Class frmMainExplorer
         My.Settings.frmMainExplorerSplitContaier1Orientation = SplitContainerListView.Orientation
     End Sub
 
-    Private Sub SaveAsLorbeTroXMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsLorbeTroXMLToolStripMenuItem.Click
+    Private Sub SaveAsLorbeTroXMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsLorbeTroXMLToolStripMenuItem.Click, SaveAsToolStripMenuItem.Click
         Dim pstrMsg As String
         Dim pstrFullFilePathName As String = Nothing
         Dim pstrNewFilePathName As String = Nothing
