@@ -120,11 +120,12 @@ Public Class ExplorerTests
                         f.FolderBrowserDialog1.SelectedPath = other
                         Using New Dialogs()
                             f.MoveToolStripMenuItem.PerformClick()
-                        End Using
-                        Assert.IsTrue(File.Exists(Path.Combine(other, "SECT02.CSV")))
+                            Assert.IsTrue(File.Exists(Path.Combine(other, "SECT02.CSV")))
 
-                        SelectFile(f, "SECT01.CSV")
-                        f.DeleteToolStripMenuItem.PerformClick()
+                            ' Mono's runtime deletes at once, with no dialog and no recycle bin.
+                            SelectFile(f, "SECT01.CSV")
+                            f.DeleteToolStripMenuItem.PerformClick()
+                        End Using
                         Assert.IsFalse(File.Exists(Path.Combine(mRiver, "SECT01.CSV")))
                         Assert.AreEqual(0, f.ListViewSections.Items.Count)
                         Assert.AreEqual("", f.rtbMainExplorerPreview.Text)
@@ -187,6 +188,7 @@ Public Class ExplorerTests
                         End Using
                         f.Size = New Size(640, 480)
                         size = f.Size
+                        Global.NordaDex.My.Settings.frmMainExplorerWidth = 0
                         f.ExitToolStripMenuItem.PerformClick()
                         Assert.IsTrue(f.IsDisposed)
                     End Sub)
@@ -298,8 +300,9 @@ Public Class ExplorerTests
     End Sub
 
     ''' <summary>
-    ''' Answers the next Open or Save file dialog: types newName over the file name box showing
-    ''' oldName (when given) and clicks the dialog's Open or Save button.
+    ''' Answers Open or Save file dialogs (Mono's return Cancel unless their button is clicked):
+    ''' types newName over the file name box showing oldName, when given, and clicks Open or Save.
+    ''' Any other modal window is answered OK.
     ''' </summary>
     Private Shared Function AnswerFileDialog(ByVal oldName As String, ByVal newName As String) As Timer
         Dim t As New Timer With {.Interval = 200}
@@ -307,8 +310,9 @@ Public Class ExplorerTests
                                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToList()
                                    Dim controls As Control() = AllControls(dialog).ToArray()
                                    Dim box As Control = controls.FirstOrDefault(Function(c) TypeOf c Is ComboBox AndAlso c.Text = oldName)
+                                   Dim button As Control = controls.FirstOrDefault(Function(c) TypeOf c Is Button AndAlso (c.Text = "Open" Or c.Text = "Save"))
                                    If box IsNot Nothing Then box.Text = newName
-                                   CType(controls.First(Function(c) TypeOf c Is Button AndAlso (c.Text = "Open" Or c.Text = "Save")), Button).PerformClick()
+                                   If button Is Nothing Then dialog.DialogResult = DialogResult.OK Else CType(button, Button).PerformClick()
                                Next
                            End Sub
         t.Start()
