@@ -34,9 +34,11 @@ Public Class ExplorerTests
         End With
     End Sub
 
+    ''' <summary>The program saved these settings on closing; other fixtures start from the defaults.</summary>
     <TearDown>
     Public Sub TearDown()
         Directory.Delete(mRoot, True)
+        Global.NordaDex.My.Settings.Reset()
     End Sub
 
     ' ---- Jobs ----
