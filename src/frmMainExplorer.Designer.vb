@@ -942,13 +942,13 @@ Partial Class frmMainExplorer
           Me.ListViewSections.ContextMenuStrip = Me.ListViewContextMenu
           Me.ListViewSections.DataBindings.Add(New System.Windows.Forms.Binding("View", My.MySettings.Default, "frmMainExplorerListViewView", true, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
           Me.ListViewSections.Font = New System.Drawing.Font("Microsoft Sans Serif", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-          ListViewGroup1.Header = "LorbeTro Files"
+          ListViewGroup1.Header = "ListViewGroup"
           ListViewGroup1.Name = "LorbeTro Files"
-          ListViewGroup2.Header = "Text Files"
+          ListViewGroup2.Header = "ListViewGroup"
           ListViewGroup2.Name = "Text Files"
-          ListViewGroup3.Header = "XML Files"
+          ListViewGroup3.Header = "ListViewGroup"
           ListViewGroup3.Name = "XML Files"
-          ListViewGroup4.Header = "Other Files"
+          ListViewGroup4.Header = "ListViewGroup"
           ListViewGroup4.Name = "Other Files"
           Me.ListViewSections.Groups.AddRange(New System.Windows.Forms.ListViewGroup() {ListViewGroup1, ListViewGroup2, ListViewGroup3, ListViewGroup4})
           Me.HelpProviderMainExplorer.SetHelpString(Me.ListViewSections, "Click on a file to preview below, double-click to graph and review.")
