@@ -72,7 +72,8 @@ Partial Public Class frmDownloadDialog
             Me.lblDownLoadDialogStatus.Text = "Download Complete. " & pintLineCount.ToString & " lines received."
             Me.tssDownloadDialogStatus.Text = "Finished."
             Me.pgbToolStripDownload.Value = pintMaxLines
-            Me.rtbDownloadDialogDataView.Text = strDownloadText
+            ' Each received line still ends in its CR; Mono's RichTextBox breaks lines only at LF.
+            Me.rtbDownloadDialogDataView.Text = Replace(strDownloadText, vbCr, vbCrLf)
 
             ' The text must name LorbeTro somewhere to count as a valid download. Otherwise it is
             ' left unsaved and the Save button is offered instead.
@@ -180,9 +181,10 @@ Partial Public Class frmDownloadDialog
         If Me.rtbDownloadDialogDataView.TextLength > 0 And pbIsDownloadSaved = False Then
             Msg = "Do you wish to save the downloaded output in the Data View area?"
             If MessageBox.Show(Msg, "Save File?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                ' No flag is set here because the form closes right after.
                 SaveDownloadedFile(False, Nothing, Nothing, Nothing)
             End If
+            ' The flag keeps FormClosing from asking a second time.
+            pbIsDownloadSaved = True
         End If
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
@@ -234,7 +236,7 @@ Partial Public Class frmDownloadDialog
     ''' is marked with its result, problems are reported, and the sections can then be deleted if
     ''' Delete After Download is checked.
     ''' </summary>
-    Private Sub btnDownloadSelectedSections_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnDownloadSelectedSections_Click(sender As System.Object, e As System.EventArgs) Handles btnDownloadSelectedSections.Click
         Dim strDownloadSelectStatus, strCOM As String
         strCOM = Nothing
         Dim bSuccess, bSaveSuccessful As Boolean
@@ -344,7 +346,7 @@ Partial Public Class frmDownloadDialog
                         tssDownloadDialogStatus.Text = Msg
                         MainModule.WriteToLog(Msg, False)
                         rtbDownloadDialogDataView.Clear()
-                        rtbDownloadDialogDataView.Text = strDownloadText
+                        rtbDownloadDialogDataView.Text = Replace(strDownloadText, vbCr, vbCrLf)
                         Msg = "Saving Section: " & intSectionNumber.ToString
                         tssDownloadDialogStatus.Text = Msg
                         pbIsDownloadSaved = True
@@ -659,10 +661,10 @@ Partial Public Class frmDownloadDialog
     Private Sub cbxUseSIDAsSubFolder_CheckedChanged(sender As Object, e As EventArgs) Handles cbxUseSIDAsSubFolder.CheckedChanged
         CreateSampleFilename()
     End Sub
-    Private Sub chkAID_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkAID_CheckedChanged(sender As Object, e As EventArgs) Handles ckbxLorbeTroID.CheckedChanged
         CreateSampleFilename()
     End Sub
-    Private Sub cbxDateTime_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbxDateTime_CheckedChanged(sender As Object, e As EventArgs) Handles cbxDateTime.CheckedChanged
         CreateSampleFilename()
     End Sub
 
@@ -708,7 +710,7 @@ Partial Public Class frmDownloadDialog
         Me.pbxDownloadDialogWaitAnime.Visible = False
         Me.btnClose.Enabled = True
         If bSuccess = True Then
-            Me.rtbDownloadDialogDataView.Text = strReturn
+            Me.rtbDownloadDialogDataView.Text = Replace(strReturn, vbCr, vbCrLf)
             Me.lblDownLoadDialogStatus.Text = "Download Complete. " & pintLineCount.ToString & " lines received."
             Me.pgbToolStripDownload.Value = Me.pgbToolStripDownload.Maximum
         Else

@@ -89,11 +89,11 @@ Partial Public Class frmDownloadDialog
         End If
 
     End Sub
-    Private Sub cbxBaudRate_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxBaudRate_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxBaudRate.SelectedIndexChanged
 
-        ' Int16 holds at most 32767, so a rate such as 38400 throws OverflowException. Text that
-        ' is not a number throws FormatException. Neither is caught here.
-        My.Settings.BaudRate = Convert.ToInt16(cbxBaudRate.Text)
+        ' Int32, as the other baud rate readers use: every listed rate up to 115200 fits. Text
+        ' that is not a number throws FormatException, which is not caught here.
+        My.Settings.BaudRate = Convert.ToInt32(cbxBaudRate.Text)
 
         Msg = "Download Dialog Debug Tab: Baud Rate changed to: " & My.Settings.BaudRate.ToString
         ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName
@@ -102,7 +102,7 @@ Partial Public Class frmDownloadDialog
         WriteToLog(Msg, False)
 
     End Sub
-    Private Sub btnSend_Click(sender As Object, e As EventArgs)
+    Private Sub btnSend_Click(sender As Object, e As EventArgs) Handles btnSend.Click
 
         Dim strReturn As String = Nothing
         Dim strString As String
@@ -119,14 +119,14 @@ Partial Public Class frmDownloadDialog
         tssDownloadDialogStatus.Text = Msg
 
     End Sub
-    Private Sub cbxDebugStringToSend_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxDebugStringToSend_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxDebugStringToSend.SelectedIndexChanged
 
         Dim strString As String = cbxDebugStringToSend.Text & vbCrLf
         ' The count includes the two-character CR LF, so "VR" shows 4.
         lblBytes.Text = strString.Length.ToString
 
     End Sub
-    Private Sub btnSendRecv_Click(sender As Object, e As EventArgs)
+    Private Sub btnSendRecv_Click(sender As Object, e As EventArgs) Handles btnSendRecv.Click
 
         Dim strReturn As String = Nothing
         Dim strString As String
@@ -154,7 +154,7 @@ Partial Public Class frmDownloadDialog
         rtbDownloadDialogMessage.Text = vbCrLf & DateTime.Now.ToString & " " & Mid(Str(DateAndTime.Timer), 6, 6) & ">" & strPort & "/" & SerialPortDownload.BaudRate.ToString & " Send:" & Msg & rtbDownloadDialogMessage.Text
 
     End Sub
-    Private Sub btnSettings_Click(sender As Object, e As EventArgs)
+    Private Sub btnSettings_Click(sender As Object, e As EventArgs) Handles btnSettings.Click
 
         frmDataLinkSettings.ShowDialog()
 
@@ -205,7 +205,9 @@ Partial Public Class frmDownloadDialog
                 ' exception that nothing here catches. Strings.Left returns the whole ID if it is
                 ' shorter than 15 characters.
                 lblSerialNumber.Text = SectionArray(4).ToString
-                cbxLorbeTroID.Text = Trim(Strings.Left(SectionArray(5).ToString, 15))
+                ' The list is a DropDownList, so the ID is shown by making it the one item.
+                cbxLorbeTroID.Items.Clear()
+                cbxLorbeTroID.SelectedIndex = cbxLorbeTroID.Items.Add(Trim(Strings.Left(SectionArray(5).ToString, 15)))
 
             Else
 

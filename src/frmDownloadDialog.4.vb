@@ -460,7 +460,7 @@ Partial Public Class frmDownloadDialog
                         If Me.pbSaveAll = True Or Me.pbSkipAll = True Then
                             If Me.pbSaveAll = True Then
                                 ' This writes the view's plain text over the existing file.
-                                Me.rtbDownloadDialogDataView.SaveFile(strSaveFilePath, RichTextBoxStreamType.PlainText)
+                                File.WriteAllText(strSaveFilePath, String.Join(vbCrLf, Me.rtbDownloadDialogDataView.Lines))
                                 strMsg = "Section saved with filename: " & strSaveFilePath
                                 Me.pbIsDownloadSaved = True
                                 MainModule.WriteToLog(strMsg, False)
@@ -497,7 +497,7 @@ Partial Public Class frmDownloadDialog
                             Select Case dlgFileAlreadyExists.DialogResult
                                 Case Windows.Forms.DialogResult.OK
                                     ' Replace the File
-                                    Me.rtbDownloadDialogDataView.SaveFile(strSaveFilePath, RichTextBoxStreamType.PlainText)
+                                    File.WriteAllText(strSaveFilePath, String.Join(vbCrLf, Me.rtbDownloadDialogDataView.Lines))
                                     strMsg = "Section saved with filename: " & strSaveFilePath
                                     Me.pbIsDownloadSaved = True
                                     Dim strXML As String = "<filepath>" & strSaveFilePath & "</filepath>"
@@ -525,7 +525,8 @@ Partial Public Class frmDownloadDialog
                         End If
 
                     Else
-                        Me.rtbDownloadDialogDataView.SaveFile(strSaveFilePath, RichTextBoxStreamType.PlainText)
+                        ' The lines are written with CR LF, as Windows' RichTextBox.SaveFile does; Mono's writes LF.
+                        File.WriteAllText(strSaveFilePath, String.Join(vbCrLf, Me.rtbDownloadDialogDataView.Lines))
                         Dim strXML As String = "<filepath>" & strSaveFilePath & "</filepath>"
                         WriteToTXTDownloadLog(strXML, False)
                         WriteToXMLDownloadLog2("filepath", "StartElement", True)
@@ -582,7 +583,7 @@ Partial Public Class frmDownloadDialog
                         ' On this path the caller's strSaveFolderPath receives the full chosen
                         ' file path, not a folder. strSaveFilePath keeps the proposed path.
                         strSaveFolderPath = SaveFileDialog1.FileName
-                        Me.rtbDownloadDialogDataView.SaveFile(strSaveFolderPath, RichTextBoxStreamType.PlainText)
+                        File.WriteAllText(strSaveFolderPath, String.Join(vbCrLf, Me.rtbDownloadDialogDataView.Lines))
                         strMsg = "Section saved with filename: " & strSaveFolderPath
                         strSaveStatusMessage = strMsg
                         Dim strXML As String = "<filepath>" & strSaveFolderPath & "</filepath>"

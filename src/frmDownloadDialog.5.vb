@@ -278,10 +278,11 @@ Partial Public Class frmDownloadDialog
         ' The port settings are saved here. Only the failure path below puts them back. The
         ' SUCCESS return leaves the wait timeout and DiscardNull True in place.
         intReadTimeoutOriginal = SerialPortDownload.ReadTimeout
-        bDiscardNull = SerialPortDownload.DiscardNull
+        ' Mono's SerialPort does not implement DiscardNull; there the nulls are left in.
+        Try : bDiscardNull = SerialPortDownload.DiscardNull : Catch ex As NotImplementedException : End Try
         SerialPortDownload.ReadTimeout = intTimeout
         ' Null bytes from the device are dropped before ReadLine sees them.
-        SerialPortDownload.DiscardNull = True
+        Try : SerialPortDownload.DiscardNull = True : Catch ex As NotImplementedException : End Try
         ' Each ReadLine may block for the full intWaitSeconds. A read that starts just before the
         ' deadline can stretch the total wait to nearly twice that.
         While bWaitForString = True And DateAndTime.Timer < dblWaitTime
@@ -321,7 +322,7 @@ Partial Public Class frmDownloadDialog
         WriteToLog(strError, False)
 
         SerialPortDownload.ReadTimeout = intReadTimeoutOriginal
-        SerialPortDownload.DiscardNull = bDiscardNull
+        Try : SerialPortDownload.DiscardNull = bDiscardNull : Catch ex As NotImplementedException : End Try
         Return "FAILURE"
     End Function
 
@@ -567,9 +568,8 @@ Partial Public Class frmDownloadDialog
                     cbxAQPCOMPort.Text = My.Settings.AQPPortName
                     ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.AQPPortName
                 Else
-                    ' Picks the second entry. With fewer than two items in the list, setting index
-                    ' 1 throws.
-                    cbxAQPCOMPort.SelectedIndex = 1
+                    ' Picks the second entry, or the only one when just one port exists.
+                    cbxAQPCOMPort.SelectedIndex = Math.Min(1, cbxAQPCOMPort.Items.Count - 1)
                 End If
                 cbxAQPCOMPort.Visible = True
                 TabPageSectionList.Enabled = False
@@ -596,7 +596,7 @@ Partial Public Class frmDownloadDialog
                     cbxAQPCOMPort.Text = My.Settings.AQPPortName
                     ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.AQPPortName
                 Else
-                    cbxAQPCOMPort.SelectedIndex = 1
+                    cbxAQPCOMPort.SelectedIndex = Math.Min(1, cbxAQPCOMPort.Items.Count - 1)
                 End If
                 TabPageSectionList.Enabled = False
                 dgvSectionList.Rows.Clear()

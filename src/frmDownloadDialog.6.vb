@@ -465,7 +465,7 @@ Partial Public Class frmDownloadDialog
     Private Sub backgroundWorker1_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
     End Sub
 
-    Private Sub cbxCOMPorts_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxCOMPorts_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxCOMPorts.SelectedIndexChanged
         ' The chosen port goes into settings so later opens use it. The baud label just shows the
         ' saved rate, which stays unchanged.
         My.Settings.PortName = cbxCOMPorts.SelectedItem.ToString
@@ -488,7 +488,7 @@ Partial Public Class frmDownloadDialog
     End Sub
 
 
-    Private Sub btnCloseCOMPort_Click(sender As Object, e As EventArgs)
+    Private Sub btnCloseCOMPort_Click(sender As Object, e As EventArgs) Handles btnCloseCOMPort.Click
         While SerialPortDownload.IsOpen
             Msg = "Serial Port " & SerialPortDownload.PortName & " was Open. Closing Port..."
             MainModule.WriteToLog(Msg, False)
@@ -523,7 +523,7 @@ Partial Public Class frmDownloadDialog
     End Sub
 
 
-    Private Sub cbxLorbeTroID_SelectionChangeCommitted(sender As Object, e As EventArgs)
+    Private Sub cbxLorbeTroID_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cbxLorbeTroID.SelectionChangeCommitted
         ChooseAPPID()
         GetSectionList(True)
         CreateSampleFilename()
@@ -546,7 +546,7 @@ Partial Public Class frmDownloadDialog
         cbxLorbeTroID.Text = Trim(Strings.Left(pastrVersionReportArray(5).ToString, 15))
     End Sub
 
-    Private Sub cbxAQPCOMPort_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxAQPCOMPort_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxAQPCOMPort.SelectedIndexChanged
         ' The same port is written to all three places so the AQP setting, the general setting and
         ' the current port agree.
         My.Settings.AQPPortName = CType(cbxAQPCOMPort.SelectedItem.ToString(), String)
@@ -623,7 +623,7 @@ Partial Public Class frmDownloadDialog
         Return Nothing
     End Function
 
-    Private Sub btnHelp_Click(sender As Object, e As EventArgs)
+    Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelpIcon.Click
         ' Checking that the file exists first means a missing help file gives a clear message
         ' instead of a failed help window.
         If System.IO.File.Exists(DownloadHelpProvider1.HelpNamespace.ToString()) Then
@@ -663,7 +663,7 @@ Partial Public Class frmDownloadDialog
 
     End Sub
 
-    Private Sub btnRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
         GetSectionList(True)
 
     End Sub
