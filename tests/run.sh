@@ -4,6 +4,7 @@ set -eu
 here=$(cd "$(dirname "$0")" && pwd)
 dotnet build "$here/NordaDex.Tests.vbproj" -nologo -v q
 export MONO_IOMAP=all
+export MONO_CONFIG="$here/../stubs/mono-serial.config"  # serial ports on socat pseudo-terminals (DownloadTests)
 runner=$(ls -d ~/.nuget/packages/nunit.consolerunner/3.22.0/tools)/nunit3-console.exe
 cd "$here/bin/Debug"
 run() { mono "$runner" NordaDex.Tests.dll --inprocess --noheader --result=TestResult.xml "$@"; }
