@@ -153,8 +153,8 @@ Partial Public Class frmDownloadDialog
             If Me.pbIsProPlus = True Then
                 For Each APPVersionReport As String In Me.pcolAPPVersionReportString
                     strSplitSVR = ParseVersionReport(APPVersionReport)
-                    ' Element 5 of the parsed report is what lblSerialNumber shows. The combo box
-                    ' lists at most its first 15 characters, trimmed.
+                    ' Element 5 of the parsed report is the ID. The combo box lists at most its
+                    ' first 15 characters, trimmed.
                     Me.cbxLorbeTroID.Items.Add(Trim(Strings.Left(strSplitSVR(5).ToString, 15)))
                 Next
                 ' Setup Labels and enable/desable selection
@@ -185,7 +185,7 @@ Partial Public Class frmDownloadDialog
                 strMsg = "My.Settings.PortName and pstrPortname set to " & strAPPFoundCOMPort & " / Version Report: " & InfoTemperatureValue
                 MainModule.WriteToLog(strMsg, False)
                 bAPPFound = True
-                Me.lblSerialNumber.Text = strSplitSVR(5).ToString
+                Me.lblSerialNumber.Text = strSplitSVR(4).ToString
                 cbxLorbeTroID.Text = Trim(Strings.Left(strSplitSVR(5).ToString, 15))
                 ' The combo box index starts at 0, so index 0 matches collection item 1 selected
                 ' above.

@@ -11,7 +11,9 @@ here=$(cd "$(dirname "$0")" && pwd)
 port=${1:-/dev/ttyUSB0}
 folder=${2:-$(mktemp -d)}
 mkdir -p "$folder"
-ls "$folder"/*.csv >/dev/null 2>&1 || cp "$here/../tests/data/sections/"*.csv "$folder/"
+shopt -s nocaseglob nullglob
+sections=("$folder"/*.csv)
+[ ${#sections[@]} -gt 0 ] || cp "$here/../tests/data/sections/"*.csv "$folder/"
 dotnet build "$here/Instrument/Instrument.vbproj" -nologo -v q >/dev/null
 link=$(mktemp -u /tmp/instrument.XXXXXX)
 socat pty,raw,echo=0,link="$port" pty,raw,echo=0,link="$link" &

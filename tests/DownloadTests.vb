@@ -66,7 +66,7 @@ Public Class DownloadTests
     End Function
 
     Private Function Section(ByVal n As Integer) As String
-        Return File.ReadAllText(Path.Combine(mSections, "Section0" & n & ".csv"))
+        Return File.ReadAllText(Path.Combine(mSections, "SECT0" & n & ".CSV"))
     End Function
 
     Private Function Waited(ByVal condition As Func(Of Boolean)) As Boolean
@@ -87,8 +87,8 @@ Public Class DownloadTests
             Assert.AreEqual("19200", f.ToolStripBaudRateStatusLabel2.Text)
             Assert.AreEqual("P3000001", f.lblSerialNumber.Text)
             Assert.AreEqual("LORBETRO-1", f.cbxLorbeTroID.Text)
-            Assert.AreEqual(3, f.dgvSectionList.RowCount)
-            Assert.AreEqual({"2", "RIVER-A", "ASMITH", "12/2/2025 14:05", "3", "7.42", "True"},
+            Assert.AreEqual(2, f.dgvSectionList.RowCount)
+            Assert.AreEqual({"2", "BEARCRK02", "KL", "1/18/2012 13:05", "6", "10.43", "True"},
                             f.dgvSectionList.Rows(1).Cells.Cast(Of DataGridViewCell).Take(7).Select(Function(c) CStr(c.Value)).ToArray())
         End Using
     End Sub
@@ -112,12 +112,12 @@ Public Class DownloadTests
             Dim f As frmDownloadDialog = Open()
             Global.NordaDex.My.Settings.SearchForProPlus = True
             f.btnGetSectionList.PerformClick()
-            Assert.AreEqual(3, f.dgvSectionList.RowCount)
+            Assert.AreEqual(2, f.dgvSectionList.RowCount)
             Assert.AreEqual(Link, f.ToolStripStatusDownloadCOMPortLabel2.Text)
 
             f.dgvSectionList.Rows.Clear()
             f.btnRefresh.PerformClick()
-            Assert.AreEqual(3, f.dgvSectionList.RowCount)
+            Assert.AreEqual(2, f.dgvSectionList.RowCount)
         End Using
     End Sub
 
@@ -133,16 +133,16 @@ Public Class DownloadTests
             f.ckbxLorbeTroID.Checked = True
             f.cbxDateTime.Checked = False
             f.cbxUseSIDAsSubFolder.Checked = False
-            Assert.AreEqual("Mill_Creek_JDOE_LORBETRO_1.csv", f.lblExample.Text)
+            Assert.AreEqual("MILLCRK01_JS_LORBETRO_1.csv", f.lblExample.Text)
 
             f.btnDownloadSelectedSections.PerformClick()
 
-            Dim saved As String = Path.Combine(mSaved, "Mill_Creek_JDOE_LORBETRO_1.csv")
+            Dim saved As String = Path.Combine(mSaved, "MILLCRK01_JS_LORBETRO_1.csv")
             Assert.AreEqual(Section(1), File.ReadAllText(saved))
-            Assert.AreEqual(Section(3), File.ReadAllText(Path.Combine(mSaved, "Bear_Run_JDOE_LORBETRO_1.csv")))
             Assert.AreEqual(saved, f.dgvSectionList.Rows(0).Cells(7).Value)
+            Assert.AreEqual(Color.LightGreen, f.dgvSectionList.Rows(0).Cells(0).Style.BackColor)
             Assert.IsNull(f.dgvSectionList.Rows(1).Cells(7).Value)
-            Assert.AreEqual(Color.LightGreen, f.dgvSectionList.Rows(2).Cells(0).Style.BackColor)
+            Assert.AreEqual(1, Directory.GetFiles(mSaved, "*.csv").Length)
         End Using
     End Sub
 
@@ -159,25 +159,25 @@ Public Class DownloadTests
 
             Assert.AreEqual("Not Downloaded", f.dgvSectionList.Rows(1).Cells(7).Value)
             Assert.AreEqual(Color.DarkGray, f.dgvSectionList.Rows(1).Cells(0).Style.BackColor)
-            Assert.AreEqual(2, Directory.GetFiles(mSaved, "*.csv").Length)
+            Assert.AreEqual(1, Directory.GetFiles(mSaved, "*.csv").Length)
         End Using
     End Sub
 
     <Test>
     Public Sub DeleteSectionsAndManualDeleteRemoveThemFromTheInstrument()
-        Dim f As frmDownloadDialog = Open()
-        f.btnGetSectionList.PerformClick()
-        f.dgvSectionList.Rows(0).Cells(6).Value = False
         Using d As New Dialogs(DialogResult.Yes)
+            Dim f As frmDownloadDialog = Open()
+            f.btnGetSectionList.PerformClick()
+            f.dgvSectionList.Rows(0).Cells(6).Value = False
             f.btnDeleteSelected.PerformClick()
-            Assert.IsTrue(Waited(Function() Not File.Exists(Path.Combine(mSections, "Section03.csv"))))
-            Assert.IsFalse(File.Exists(Path.Combine(mSections, "Section02.csv")))
-            Assert.AreEqual("X", f.dgvSectionList.Rows(2).Cells(0).Value)
+            Assert.IsTrue(Waited(Function() Not File.Exists(Path.Combine(mSections, "SECT02.CSV"))))
+            Assert.AreEqual("X", f.dgvSectionList.Rows(1).Cells(0).Value)
+            Assert.IsTrue(File.Exists(Path.Combine(mSections, "SECT01.CSV")))
 
             f.tbcDownloadDialog.SelectedTab = f.TabPageControls
             f.nudSectionNumber.Value = 1
             f.btnDelSect.PerformClick()
-            Assert.IsTrue(Waited(Function() Not File.Exists(Path.Combine(mSections, "Section01.csv"))))
+            Assert.IsTrue(Waited(Function() Not File.Exists(Path.Combine(mSections, "SECT01.CSV"))))
         End Using
     End Sub
 
@@ -194,7 +194,7 @@ Public Class DownloadTests
 
             f.btnManualDownload.PerformClick()
 
-            Dim saved As String = Path.Combine(mSaved, "RIVER_A_1222025_1405.csv")
+            Dim saved As String = Path.Combine(mSaved, "BEARCRK02_1182012_1305.csv")
             Assert.AreEqual(Section(2), File.ReadAllText(saved))
             Assert.AreEqual(saved, f.LinkLabelFileLink.Text)
             StringAssert.Contains("<LorbeTroProPlus>" & vbCrLf & "<filepath>" & saved & "</filepath>", File.ReadAllText(Path.Combine(mSaved, "DataLinkDownloadLog.xml")))
@@ -207,17 +207,17 @@ Public Class DownloadTests
 
     <Test>
     Public Sub ControlsTabButtonsTalkToTheInstrument()
-        Dim f As frmDownloadDialog = Open()
-        f.tbcDownloadDialog.SelectedTab = f.TabPageControls
         Using d As New Dialogs()
+            Dim f As frmDownloadDialog = Open()
+            f.tbcDownloadDialog.SelectedTab = f.TabPageControls
             f.btnSearchForAPP.PerformClick()
             Assert.AreEqual("Search Finished. LorbeTro Pro Plus found.", f.tssDownloadDialogStatus.Text)
             f.btnSendVR.PerformClick()
             Assert.AreEqual("Search Finished. Pro Plus found on " & Link, f.lblDownLoadDialogStatus.Text)
 
-            f.nudSectionNumber.Value = 3
+            f.nudSectionNumber.Value = 2
             f.btnSendReceiveCSV.PerformClick()
-            Assert.AreEqual("Section ID:, Bear Run", f.rtbDownloadDialogDataView.Lines(7))
+            Assert.AreEqual("Section ID:, BEARCRK02", f.rtbDownloadDialogDataView.Lines(7))
 
             f.btnCloseCOMPort.PerformClick()
             Assert.IsFalse(f.SerialPortDownload.IsOpen)
@@ -238,11 +238,11 @@ Public Class DownloadTests
             f.cbxDebugStringToSend.SelectedIndex = 1
             Assert.AreEqual("11", f.lblBytes.Text)
             f.btnSendRecv.PerformClick()
-            StringAssert.Contains("<section>1,Mill Creek,JDOE", f.rtbDownloadDialogMessage.Text)
+            StringAssert.Contains("<section>1,MILLCRK01,JS,", f.rtbDownloadDialogMessage.Text)
 
-            f.cbxDebugStringToSend.Text = "<delsect>03</delsect>"
+            f.cbxDebugStringToSend.Text = "<delsect>02</delsect>"
             f.btnSend.PerformClick()
-            Assert.IsTrue(Waited(Function() Not File.Exists(Path.Combine(mSections, "Section03.csv"))))
+            Assert.IsTrue(Waited(Function() Not File.Exists(Path.Combine(mSections, "SECT02.CSV"))))
         End Using
     End Sub
 

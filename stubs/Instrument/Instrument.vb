@@ -23,7 +23,7 @@ Partial Module Instrument
         Folder = args(1)
         If args.Length > 2 Then Serial = args(2)
         If args.Length > 3 Then ID = args(3)
-        For Each f As String In Directory.GetFiles(Folder, "*.csv").OrderBy(Function(s) s)
+        For Each f As String In Directory.GetFiles(Folder).Where(Function(s) s.EndsWith(".csv", StringComparison.OrdinalIgnoreCase)).OrderBy(Function(s) s)
             Sections.Add(Sections.Count + 1, f)
         Next
         Port = New SerialPort(args(0), 19200) With {.NewLine = vbLf}
