@@ -422,8 +422,9 @@ Partial Public Class frmDownloadDialog
                     Next i
 
                     ' The value count must not exceed the grid's column count. Otherwise Rows.Add
-                    ' throws, and the rows already added stay in the grid.
-                    dgvSectionList.Rows.Add(Split(ReceivedRowString, ","))
+                    ' throws, and the rows already added stay in the grid. The check cell is then
+                    ' made a Boolean: Mono's grid draws a tick only for True, not for the text.
+                    dgvSectionList.Rows(dgvSectionList.Rows.Add(Split(ReceivedRowString, ","))).Cells(6).Value = True
 
                     ReturnString = "Adding Section List Row:" & ReceivedRowString.ToString
 

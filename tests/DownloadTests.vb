@@ -88,8 +88,9 @@ Public Class DownloadTests
             Assert.AreEqual("P3000001", f.lblSerialNumber.Text)
             Assert.AreEqual("LORBETRO-1", f.cbxLorbeTroID.Text)
             Assert.AreEqual(2, f.dgvSectionList.RowCount)
-            Assert.AreEqual({"2", "BEARCRK02", "KL", "1/18/2012 13:05", "6", "10.43", "True"},
-                            f.dgvSectionList.Rows(1).Cells.Cast(Of DataGridViewCell).Take(7).Select(Function(c) CStr(c.Value)).ToArray())
+            Assert.AreEqual({"2", "BEARCRK02", "KL", "1/18/2012 13:05", "6", "10.43"},
+                            f.dgvSectionList.Rows(1).Cells.Cast(Of DataGridViewCell).Take(6).Select(Function(c) c.Value).ToArray())
+            Assert.AreEqual(True, f.dgvSectionList.Rows(1).Cells(6).Value)
         End Using
     End Sub
 
