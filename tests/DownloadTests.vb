@@ -49,6 +49,8 @@ Public Class DownloadTests
         For Each f As Form In Application.OpenForms.OfType(Of frmSectionView).ToList()
             f.Close()
         Next
+        ' The downloads refresh the Explorer through its default instance; the next test starts without it.
+        Global.NordaDex.My.MyProject.Forms.frmMainExplorer = Nothing
         Process.Start("kill", mInstrument.Id.ToString).WaitForExit()
         mInstrument.WaitForExit(10000)
         Directory.Delete(mSections, True)
