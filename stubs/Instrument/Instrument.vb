@@ -3,7 +3,7 @@
 ' dialog's serial commands on the far end of a serial link; stubs/start-instrument.sh starts it.
 ' Usage: mono Instrument.exe PORT FOLDER [SERIAL] [ID]
 ' Each line typed on standard input presses the Download key: the section with that number (the
-' first one when the line is empty) is sent unsolicited.
+' first one when the line is empty) is sent unsolicited. Update.vb adds the firmware update keys.
 Imports System.IO
 Imports System.IO.Ports
 Imports System.Security
@@ -43,7 +43,7 @@ Partial Module Instrument
     Sub Dispatch(ByVal line As String)
         Console.WriteLine("< " & line)
         Select Case Strings.Left(line, InStr(line & ">", ">"))
-            Case "<sendver>"
+            Case "<sendver>", "<svr>"
                 Send("<vr>LorbeTroPro2," & Boot & "," & Firmware & "," & Now.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "," & Serial & "," & ID.PadRight(16) & "</vr>")
             Case "<listsec>"
                 Send("<sectionlist>" & String.Concat(Sections.Select(Function(s) "<section>" & SecurityElement.Escape(Summary(s.Key, s.Value)) & "</section>")) & "</sectionlist>")
@@ -54,6 +54,8 @@ Partial Module Instrument
                     File.Delete(Sections(Number(line)))
                     Sections.Remove(Number(line))
                 End If
+            Case Else
+                UpdateRecord(line)
         End Select
     End Sub
 
@@ -95,7 +97,7 @@ Partial Module Instrument
     Sub DownloadKey()
         Dim line As String = Console.ReadLine()
         Do Until line Is Nothing
-            SendSection(If(Val(line) > 0, CInt(Val(line)), Sections.Keys.FirstOrDefault()))
+            If Not UpdateKey(line) Then SendSection(If(Val(line) > 0, CInt(Val(line)), Sections.Keys.FirstOrDefault()))
             line = Console.ReadLine()
         Loop
     End Sub
