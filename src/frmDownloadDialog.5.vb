@@ -279,10 +279,16 @@ Partial Public Class frmDownloadDialog
         ' SUCCESS return leaves the wait timeout and DiscardNull True in place.
         intReadTimeoutOriginal = SerialPortDownload.ReadTimeout
         ' Mono's SerialPort does not implement DiscardNull; there the nulls are left in.
-        Try : bDiscardNull = SerialPortDownload.DiscardNull : Catch ex As NotImplementedException : End Try
+        Try
+            bDiscardNull = SerialPortDownload.DiscardNull
+        Catch ex As NotImplementedException
+        End Try
         SerialPortDownload.ReadTimeout = intTimeout
         ' Null bytes from the device are dropped before ReadLine sees them.
-        Try : SerialPortDownload.DiscardNull = True : Catch ex As NotImplementedException : End Try
+        Try
+            SerialPortDownload.DiscardNull = True
+        Catch ex As NotImplementedException
+        End Try
         ' Each ReadLine may block for the full intWaitSeconds. A read that starts just before the
         ' deadline can stretch the total wait to nearly twice that.
         While bWaitForString = True And DateAndTime.Timer < dblWaitTime
@@ -322,7 +328,10 @@ Partial Public Class frmDownloadDialog
         WriteToLog(strError, False)
 
         SerialPortDownload.ReadTimeout = intReadTimeoutOriginal
-        Try : SerialPortDownload.DiscardNull = bDiscardNull : Catch ex As NotImplementedException : End Try
+        Try
+            SerialPortDownload.DiscardNull = bDiscardNull
+        Catch ex As NotImplementedException
+        End Try
         Return "FAILURE"
     End Function
 
