@@ -168,7 +168,7 @@ Partial Class frmCheckforUpdate
         Me.cbxUpdateInterval.Name = "cbxUpdateInterval"
         Me.cbxUpdateInterval.Size = New System.Drawing.Size(104, 21)
         Me.cbxUpdateInterval.TabIndex = 4
-        Me.cbxUpdateInterval.Text = "Every 6 Months"
+        Me.cbxUpdateInterval.Text = My.MySettings.Default.UpdateInterval
         '
         'Label1
         '

@@ -85,7 +85,7 @@ Partial Public Class frmDownloadDialog
                     WriteToXMLDownloadLog2("LorbeTro5000", "StartElement", True)
                     ' The first argument to SaveDownloadedFile is True for the Pro and Pro Plus
                     ' branches and False for the 5000 and generic branches.
-                    SaveDownloadedFile(False, tbxSaveToFolder.Text, Nothing, user)
+                    SaveDownloadedFile(False, Nothing, Nothing, user)
                     WriteToTXTDownloadLog("</LorbeTro5000>", False)
                     WriteToXMLDownloadLog2("LorbeTro5000", "EndElement", True)
 
@@ -106,7 +106,7 @@ Partial Public Class frmDownloadDialog
                 Else
                     WriteToTXTDownloadLog("<LorbeTro>", False)
                     WriteToXMLDownloadLog2("LorbeTro", "StartElement", True)
-                    SaveDownloadedFile(False, tbxSaveToFolder.Text, Nothing, Nothing)
+                    SaveDownloadedFile(False, Nothing, Nothing, Nothing)
                     WriteToTXTDownloadLog("</LorbeTro>", False)
                     WriteToXMLDownloadLog2("LorbeTro", "EndElement", True)
                 End If
@@ -291,7 +291,7 @@ Partial Public Class frmDownloadDialog
             Msg = "btnDownloadSelectedSections/pstrPortName Mid COM: " & pstrPortName
             MainModule.WriteToLog(Msg, False)
 
-            pgbToolStripDownload.Maximum = intDownloadedCount
+            pgbToolStripDownload.Maximum = intRowCount
             pgbToolStripDownload.Value = 0
 
             ' The closing unit tag after the loop is also written when the loop is cancelled,

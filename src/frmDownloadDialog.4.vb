@@ -580,8 +580,9 @@ Partial Public Class frmDownloadDialog
                     SaveFileDialog1.FileName = Me.pstrTempFileName
                     SaveFileDialog1.Filter = "Comma Separated Values File (*.csv)|*.csv|All Files (*.*)|*.*"
                     If (SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK And SaveFileDialog1.FileName.Length > 0) Then
-                        ' On this path the caller's strSaveFolderPath receives the full chosen
-                        ' file path, not a folder. strSaveFilePath keeps the proposed path.
+                        ' On this path strSaveFolderPath takes the full chosen file path, so the
+                        ' callers pass Nothing, not the folder box. strSaveFilePath keeps the
+                        ' proposed path.
                         strSaveFolderPath = SaveFileDialog1.FileName
                         File.WriteAllText(strSaveFolderPath, String.Join(vbCrLf, Me.rtbDownloadDialogDataView.Lines))
                         strMsg = "Section saved with filename: " & strSaveFolderPath

@@ -129,8 +129,9 @@ Partial Public Class frmDownloadDialog
                                 strReport = strReport & strMsg & vbNewLine
                                 Me.dgvSectionList.Rows(intRowCounter).Cells(0).Style.BackColor = Color.Red
                                 ' The "X" replaces the section number so the row visibly reads as
-                                ' gone.
+                                ' gone, and the row is unticked so the next download skips it.
                                 Me.dgvSectionList.Rows(intRowCounter).Cells(0).Value = "X"
+                                Me.dgvSectionList.Rows(intRowCounter).Cells(6).Value = False
                                 intDeletedCounter = intDeletedCounter + 1
                             Else
                                 strReport = strReport & "Unable to Delete Section Number " & intSectionNumber.ToString & vbNewLine

@@ -55,7 +55,7 @@ Partial Public Class frmMainExplorer
                 ", please wait..."
             'set font
 
-            rtbMainExplorerPreview.Font = My.Settings.Font
+            rtbMainExplorerPreview.Font = My.Settings.frmMainExplorerRichTextBox1Font
 
             If My.Settings.OpenDefaultFolderOnStartup = True Then
                 PopulateTreeViewRoot()

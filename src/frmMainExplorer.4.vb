@@ -395,7 +395,23 @@ Partial Public Class frmMainExplorer
 
     End Sub
 
-    Private Sub IconAndTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconAndTextToolStripMenuItem.Click
+    ''' <summary>
+    ''' Shows the items of both tool strips as the clicked item's text says: Icon Only, Icon and
+    ''' Text, or Text Only.
+    ''' </summary>
+    Private Sub IconAndTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconAndTextToolStripMenuItem.Click, TextOnToolStripMenuItem.Click, TextOnlyToolStripMenuItem.Click
+        Dim pDisplayStyle As ToolStripItemDisplayStyle
+        Select Case CType(sender, ToolStripMenuItem).Text
+            Case "Icon Only"
+                pDisplayStyle = ToolStripItemDisplayStyle.Image
+            Case "Icon and Text"
+                pDisplayStyle = ToolStripItemDisplayStyle.ImageAndText
+            Case "Text Only"
+                pDisplayStyle = ToolStripItemDisplayStyle.Text
+        End Select
+        For Each pItem As ToolStripItem In Me.ToolStripDownload.Items.Cast(Of ToolStripItem)().Concat(Me.ToolStripView.Items.Cast(Of ToolStripItem)())
+            pItem.DisplayStyle = pDisplayStyle
+        Next
 
     End Sub
 

@@ -137,9 +137,9 @@ Partial Public Class frmMainExplorer
             ' A name without an extension gets an empty string and falls to Case Else.
             Select Case pstrExtension.ToUpper
                 Case = ".CSV"
-                    Me.rtbMainExplorerPreview.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
+                    File.WriteAllText(SaveFileDialog1.FileName, String.Join(vbCrLf, Me.rtbMainExplorerPreview.Lines))
                 Case = ".TXT"
-                    Me.rtbMainExplorerPreview.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
+                    File.WriteAllText(SaveFileDialog1.FileName, String.Join(vbCrLf, Me.rtbMainExplorerPreview.Lines))
                 Case = ".XML" ' Convert to XML and Save as a XML file
                     ' The XML branch converts the source file on disk rather than the preview
                     ' text. The CSV, TXT and other branches write the preview as plain text.
@@ -147,7 +147,7 @@ Partial Public Class frmMainExplorer
                 ' A ".xls" choice writes no file.
                 Case = ".XLS" ' Excel files are not saved here.
                 Case Else
-                    Me.rtbMainExplorerPreview.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
+                    File.WriteAllText(SaveFileDialog1.FileName, String.Join(vbCrLf, Me.rtbMainExplorerPreview.Lines))
 
             End Select
 
@@ -332,10 +332,11 @@ Partial Public Class frmMainExplorer
                 pstrSelectedFolderName = TreeView.SelectedNode.Text
                 pstrMsg = "Are you sure that you want to move the folder: " & pstrSelectedFolderName & " and all of it's contents to the Recycle Bin?"
 
-                ' AllDialogs shows the shell confirmation. With ThrowException, answering No
-                ' raises OperationCanceledException, which reaches the general catch and is logged
-                ' as "not deleted". Deleted folders go to the Recycle Bin, so they can be
-                ' restored.
+                ' The question is asked here, since Mono's runtime shows no shell confirmation for
+                ' AllDialogs. As with ThrowException, answering No raises OperationCanceledException,
+                ' which reaches the general catch and is logged as "not deleted". Deleted folders go
+                ' to the Recycle Bin, so they can be restored.
+                If MsgBox(pstrMsg, MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Throw New OperationCanceledException()
                 My.Computer.FileSystem.DeleteDirectory(pstrSelectedFolderPath, FileIO.UIOption.AllDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
                 pstrMsg = "Folder: " & pstrSelectedFolderName & " has been deleted."
 
@@ -423,7 +424,7 @@ Partial Public Class frmMainExplorer
         My.Settings.BaudRate = pintBaudRate
         My.Settings.PortName = "COM1"
 
-        My.Settings.Font = New Font("Courier New", 8)
+        My.Settings.frmMainExplorerRichTextBox1Font = New Font("Courier New", 8)
 
         intHeight = 540
         intWidth = 700
@@ -443,7 +444,7 @@ Partial Public Class frmMainExplorer
 
         ' The font is applied to the preview at once. The other defaults take effect when their
         ' settings are next read.
-        rtbMainExplorerPreview.Font = My.Settings.Font
+        rtbMainExplorerPreview.Font = My.Settings.frmMainExplorerRichTextBox1Font
         ' This is cleared last, so the first-start branch above is taken only until a reset has
         ' completed once.
         My.Settings.FirstTimeStartup = False

@@ -350,7 +350,9 @@ Partial Public Class frmMainExplorer
 
         Try
             pstrFileName = ListViewSections.FocusedItem.Text
-            ' AllDialogs shows the shell confirmation; answering No throws, and the file stays.
+            ' Mono's runtime shows no shell confirmation for AllDialogs, so the question is asked
+            ' here; answering No throws, as ThrowException does, and the file stays.
+            If MsgBox("Are you sure that you want to move the file: " & pstrFileName & " to the Recycle Bin?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Throw New OperationCanceledException()
             My.Computer.FileSystem.DeleteFile(propFilePath, FileIO.UIOption.AllDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
             pstrMsg = "File: " & pstrFileName & " has been deleted."
             rtbMainExplorerPreview.Clear()

@@ -257,6 +257,7 @@ Partial Friend Class frmMainUpdate
         pintFirstLineDelay = nudFirstLineDelay.Value
         pintWaitUSSeconds = nudWaitUSSeconds.Value
         pbUpdateSuccess = False
+        btnProPlusNext.Enabled = False
         pgbProPlusProgressBar.Value = 0
         pgbProPlusProgressBar.Enabled = True
         pgbProPlusProgressBar.Visible = True

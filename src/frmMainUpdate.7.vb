@@ -55,6 +55,8 @@ Partial Friend Class frmMainUpdate
     Private Sub btnWaitForVersionReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWaitForVersionReport.Click
         Dim bWriteOK As Boolean
 
+        ' A reply to an earlier request may still wait unread in the open port.
+        If SerialPortUpdate.IsOpen Then SerialPortUpdate.DiscardInBuffer()
         WriteToCommLog(WriteToComPort(cmdSendVersionReport, pstrPortName, bWriteOK))
         If bWriteOK Then pstrOldVersionReport = WaitForLine(pstrPortName, cmdVersionReport, 5) Else pstrOldVersionReport = ""
         If pstrOldVersionReport = "" Then

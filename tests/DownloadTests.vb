@@ -171,11 +171,14 @@ Public Class DownloadTests
         Using d As New Dialogs(DialogResult.Yes)
             Dim f As frmDownloadDialog = Open()
             f.btnGetSectionList.PerformClick()
+            Assert.IsTrue(Waited(Function() f.dgvSectionList.RowCount = 2))
             f.dgvSectionList.Rows(0).Cells(6).Value = False
             f.btnDeleteSelected.PerformClick()
             Assert.IsTrue(Waited(Function() Not File.Exists(Path.Combine(mSections, "SECT02.CSV"))))
             Assert.AreEqual("X", f.dgvSectionList.Rows(1).Cells(0).Value)
             Assert.IsTrue(File.Exists(Path.Combine(mSections, "SECT01.CSV")))
+            f.btnDownloadSelectedSections.PerformClick()
+            Assert.AreEqual("Downloaded Complete: 0 sections downloaded.", f.lblDownLoadDialogStatus.Text)
 
             f.tbcDownloadDialog.SelectedTab = f.TabPageControls
             f.nudSectionNumber.Value = 1
@@ -186,9 +189,24 @@ Public Class DownloadTests
 
     <Test>
     Public Sub ManualDownloadSavesThePushedSectionAndLogsIt()
+        ' First a Download Sections of no row, then a LorbeTro 5000 section saved through the Save dialog.
+        File.WriteAllText(Path.Combine(mSections, "SECT01.CSV"), Section(1).Replace("LorbeTro Pro Plus", "LorbeTro 5000"))
+        Dim f As frmDownloadDialog
+        Using ExplorerTests.AnswerFileDialog(Nothing, Nothing)
+            f = Open()
+            f.btnGetSectionList.PerformClick()
+            Assert.IsTrue(Waited(Function() f.dgvSectionList.RowCount = 2))
+            For Each row As DataGridViewRow In f.dgvSectionList.Rows
+                row.Cells(6).Value = False
+            Next
+            f.btnDownloadSelectedSections.PerformClick()
+            f.cbxLorbeTroModel.SelectedItem = "LorbeTro Pro"
+            mInstrument.StandardInput.WriteLine("1")
+            f.btnManualDownload.PerformClick()
+        End Using
+        Assert.AreEqual(mSaved, f.tbxSaveToFolder.Text)
+
         Using d As New Dialogs()
-            Global.NordaDex.My.Settings.LorbeTroModel = "LorbeTro Pro"
-            Dim f As frmDownloadDialog = Open()
             f.cbxSectionID.Checked = True
             f.cbxUserID.Checked = False
             f.ckbxLorbeTroID.Checked = False

@@ -154,6 +154,7 @@ Public Class ExcelTests
             WaitFor(Function() Global.NordaDex.My.Settings.UpdateLastDate = Today)
             StringAssert.StartsWith("Check for Update?", d.Seen.Single)
             Assert.IsTrue(Global.NordaDex.My.MyProject.Forms.frmCheckforUpdate.Visible)
+            Assert.AreEqual("Every Week", Global.NordaDex.My.Settings.UpdateInterval)
         End Using
     End Sub
 
@@ -177,15 +178,10 @@ Public Class ExcelTests
         Return f
     End Function
 
-    ''' <summary>The explorer with the file in the home folder selected and previewed.</summary>
+    ''' <summary>The explorer with the home folder opened and the file in it selected, so it is previewed.</summary>
     Private Function Previewed(ByVal name As String) As Global.NordaDex.frmMainExplorer
         Dim f = Explorer()
-        f.TreeView.SelectedNode = f.TreeView.TopNode
-        Dim item As ListViewItem = f.ListViewSections.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.Text = name)
-        If item Is Nothing Then item = f.ListViewSections.Items.Add(name)
-        item.Selected = True
-        item.Focused = True
-        f.rtbMainExplorerPreview.LoadFile(Path.Combine(mDir, name), RichTextBoxStreamType.PlainText)
+        ExplorerTests.SelectFile(f, name, f.TreeView.TopNode)
         Return f
     End Function
 
@@ -200,7 +196,7 @@ Public Class ExcelTests
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
-    Private Shared Function FreePort() As Integer
+    Friend Shared Function FreePort() As Integer
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         l.Start()
         FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port

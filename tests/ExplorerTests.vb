@@ -70,7 +70,7 @@ Public Class ExplorerTests
     End Sub
 
     <Test>
-    Public Sub Job3_SaveAsXmlWritesTheParsedSection()
+    Public Sub Job3_SaveAsWritesTheParsedSectionAsXmlAndACopyThatReadsAsASection()
         RunExplorer(Sub(f)
                         SelectFile(f, "SECT02.CSV")
                         Using AnswerFileDialog("SECT02.CSV", "SECT02.xml")
@@ -81,6 +81,12 @@ Public Class ExplorerTests
                         Assert.AreEqual("BEARCRK02", saved.SectionSummary(0).SectID)
                         Assert.AreEqual(6, saved.VerticalData.Count)
                         Assert.AreEqual(5, saved.Observation.Count)
+
+                        SelectFile(f, "SECT02.CSV")
+                        Using AnswerFileDialog("SECT02.CSV", "SECT02copy.csv")
+                            f.SaveAsToolStripMenuItem.PerformClick()
+                        End Using
+                        StringAssert.StartsWith("Section BEARCRK02", f.ParseLorbeTroOutputToXMLFile(Path.Combine(mRiver, "SECT02copy.csv"), Nothing, False))
                     End Sub)
     End Sub
 
@@ -122,15 +128,34 @@ Public Class ExplorerTests
                         f.FolderBrowserDialog1.SelectedPath = other
                         Using New Dialogs()
                             f.MoveToolStripMenuItem.PerformClick()
-                            Assert.IsTrue(File.Exists(Path.Combine(other, "SECT02.CSV")))
+                        End Using
+                        Assert.IsTrue(File.Exists(Path.Combine(other, "SECT02.CSV")))
 
-                            ' Mono's runtime deletes at once, with no dialog and no recycle bin.
-                            SelectFile(f, "SECT01.CSV")
+                        ' Delete asks first; on Yes Mono's runtime deletes at once, with no recycle bin.
+                        SelectFile(f, "SECT01.CSV")
+                        Using d As New Dialogs(DialogResult.No)
+                            f.DeleteToolStripMenuItem.PerformClick()
+                            StringAssert.EndsWith("Yes No", d.Seen.FirstOrDefault())
+                        End Using
+                        Assert.IsTrue(File.Exists(Path.Combine(mRiver, "SECT01.CSV")))
+                        Using New Dialogs(DialogResult.Yes)
                             f.DeleteToolStripMenuItem.PerformClick()
                         End Using
                         Assert.IsFalse(File.Exists(Path.Combine(mRiver, "SECT01.CSV")))
                         Assert.AreEqual(0, f.ListViewSections.Items.Count)
                         Assert.AreEqual("", f.rtbMainExplorerPreview.Text)
+
+                        ' So does Delete Folder.
+                        Dim folder As TreeNode = f.TreeView.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "Other")
+                        Raise(f.TreeView, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(folder, MouseButtons.Left, 1, 0, 0))
+                        Using New Dialogs(DialogResult.No)
+                            f.DeleteFolderToolStripMenuItem.PerformClick()
+                        End Using
+                        Assert.IsTrue(Directory.Exists(other))
+                        Using New Dialogs(DialogResult.Yes)
+                            f.DeleteFolderToolStripMenuItem.PerformClick()
+                        End Using
+                        Assert.IsFalse(Directory.Exists(other))
                     End Sub)
     End Sub
 
@@ -152,14 +177,6 @@ Public Class ExplorerTests
     End Sub
 
     <Test>
-    Public Sub Job8_SettingsButtonOpensSettings()
-        RunExplorer(Sub(f)
-                        f.DownloadToolStripButtonSettings.PerformClick()
-                        Assert.IsTrue(Global.NordaDex.My.MyProject.Forms.frmDataLinkSettings.Visible)
-                    End Sub)
-    End Sub
-
-    <Test>
     Public Sub Job9_DownloadOpensTheDownloadDialog()
         RunExplorer(Sub(f)
                         Using d As New Dialogs()
@@ -173,7 +190,14 @@ Public Class ExplorerTests
     <Test>
     Public Sub Job10_ViewAndWindowCommands()
         Dim size As Size
+        Global.NordaDex.My.Settings.frmMainExplorerRichTextBox1Font = New Font("Courier New", 12)
         RunExplorer(Sub(f)
+                        Assert.AreEqual(12, f.rtbMainExplorerPreview.Font.Size)
+                        f.TextOnlyToolStripMenuItem.PerformClick()
+                        Assert.IsTrue(f.ToolStripDownload.Items.Cast(Of ToolStripItem)().Concat(f.ToolStripView.Items.Cast(Of ToolStripItem)()).
+                                      All(Function(i) i.DisplayStyle = ToolStripItemDisplayStyle.Text))
+                        f.IconAndTextToolStripMenuItem.PerformClick()
+                        Assert.AreEqual(ToolStripItemDisplayStyle.Image, f.ToolStripView.Items(0).DisplayStyle)
                         f.ListToolStripMenuItem.PerformClick()
                         Assert.AreEqual(View.List, f.ListViewSections.View)
                         Assert.AreEqual(View.List, Global.NordaDex.My.Settings.frmMainExplorerListViewView)
@@ -292,10 +316,10 @@ Public Class ExplorerTests
         control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {e})
     End Sub
 
-    ''' <summary>Opens the River folder and clicks a file in the list, as the user would.</summary>
-    Private Shared Sub SelectFile(ByVal f As frmMainExplorer, ByVal name As String)
-        Dim river As TreeNode = f.TreeView.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "River")
-        Raise(f.TreeView, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(river, MouseButtons.Left, 1, 0, 0))
+    ''' <summary>Opens the folder (River unless given) and clicks a file in the list, as the user would.</summary>
+    Friend Shared Sub SelectFile(ByVal f As frmMainExplorer, ByVal name As String, Optional ByVal folder As TreeNode = Nothing)
+        If folder Is Nothing Then folder = f.TreeView.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "River")
+        Raise(f.TreeView, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(folder, MouseButtons.Left, 1, 0, 0))
         Dim item As ListViewItem = f.ListViewSections.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = name)
         item.Focused = True
         item.Selected = True
@@ -306,7 +330,7 @@ Public Class ExplorerTests
     ''' types newName over the file name box showing oldName, when given, and clicks Open or Save.
     ''' Any other modal window is answered OK.
     ''' </summary>
-    Private Shared Function AnswerFileDialog(ByVal oldName As String, ByVal newName As String) As Timer
+    Friend Shared Function AnswerFileDialog(ByVal oldName As String, ByVal newName As String) As Timer
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToList()

@@ -160,14 +160,6 @@ Public Class UpdaterTests
             f.btnSetupNext.PerformClick()
             f.btnDiagnosticScreenNext.PerformClick()
             f.btnCOMPortSettingsNext.PerformClick()
-            f.optProPlusPreviousVersion.PerformClick()
-            Press(p, "su", True)
-            f.btnProPlusSendUpdate.PerformClick()
-            Assert.IsTrue(f.btnProPlusCancel.Enabled)
-            f.btnProPlusCancel.PerformClick()
-            Assert.IsTrue(WaitFor(Function() f.btnProPlusSendUpdate.Enabled))
-            StringAssert.StartsWith("Update cancelled", f.lblProPlusInstructions.Text)
-
             f.optProPlusCurrentVersion.PerformClick()
             Press(p, "su", True)
             f.btnProPlusSendUpdate.PerformClick()
@@ -176,8 +168,18 @@ Public Class UpdaterTests
             StringAssert.Contains("F/W: 2.0.0", f.lblConfirmUpdateMessageDate.Text)
             CollectionAssert.AreEqual(Lines(LoPath), Lines(Path.Combine(folder, "update.hex")))
             f.btnConfirmUpdateNext.PerformClick()
-            f.btnFinishFinish.PerformClick()
-            Assert.IsTrue(f.IsDisposed)
+            Assert.AreSame(f.TabPageFinish, f.TabControl1.SelectedTab)
+
+            ' Next stays off after a second update is cancelled, so it cannot lead to the first one's success.
+            f.TabControl1.SelectedTab = f.TabPageProPlus
+            f.optProPlusPreviousVersion.PerformClick()
+            Press(p, "su", True)
+            f.btnProPlusSendUpdate.PerformClick()
+            Assert.IsTrue(f.btnProPlusCancel.Enabled)
+            f.btnProPlusCancel.PerformClick()
+            Assert.IsTrue(WaitFor(Function() f.btnProPlusSendUpdate.Enabled))
+            StringAssert.StartsWith("Update cancelled", f.lblProPlusInstructions.Text)
+            Assert.IsFalse(f.btnProPlusNext.Enabled)
         End Using
     End Sub
 
@@ -266,8 +268,9 @@ Public Class UpdaterTests
 
     <Test>
     Public Sub DebugPageCommandsTalkToTheInstrument()
-        mProcesses.Add(Process.Start("bash", Path.Combine(Root, "stubs", "start-updatesite.sh") & " 8771"))
-        Global.NordaDex.My.Settings.UpdateLocation = "http://127.0.0.1:8771/"
+        Dim port As Integer = ExcelTests.FreePort()
+        mProcesses.Add(Process.Start("bash", Path.Combine(Root, "stubs", "start-updatesite.sh") & " " & port))
+        Global.NordaDex.My.Settings.UpdateLocation = "http://127.0.0.1:" & port & "/"
         Using sp As SerialPort = PortPair(), d As New Dialogs()
             Dim f = Wizard()
             f.lbxCOMPorts.SelectedItem = "/dev/ttyUSB4"
@@ -275,6 +278,9 @@ Public Class UpdaterTests
             f.cbxDebugLogEvents.Checked = True
             f.btnProPlusRequestVersionReport.PerformClick()
             Assert.AreEqual("<svr>", Reply(sp))
+            ' The reply to that request is left unread; Wait for <vr> asks anew.
+            sp.WriteLine("<vr>LorbeTroPro2 1.9.9 1.9.9 then</vr>")
+            Dialogs.Pump(500)
             Threading.Tasks.Task.Run(Sub()
                                          sp.ReadLine()
                                          sp.WriteLine("<vr>LorbeTroPro2 2.0.1 2.0.0 now</vr>")
@@ -288,7 +294,7 @@ Public Class UpdaterTests
             Assert.IsTrue(pbUpdateSuccess)
             Assert.IsTrue(WaitFor(Function()
                                       Try
-                                          Using c As New Net.Sockets.TcpClient("127.0.0.1", 8771)
+                                          Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
                                           End Using
                                           Return True
                                       Catch ex As Exception
