@@ -291,7 +291,7 @@ Partial Public Class frmDownloadDialog
             Msg = "btnDownloadSelectedSections/pstrPortName Mid COM: " & pstrPortName
             MainModule.WriteToLog(Msg, False)
 
-            pgbToolStripDownload.Maximum = intRowCount
+            pgbToolStripDownload.Maximum = Math.Max(intRowCount, 1)
             pgbToolStripDownload.Value = 0
 
             ' The closing unit tag after the loop is also written when the loop is cancelled,

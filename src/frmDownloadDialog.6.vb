@@ -64,7 +64,7 @@ Partial Public Class frmDownloadDialog
                     dgvRowCount = Me.dgvSectionList.Rows.GetRowCount(DataGridViewElementStates.Visible)
                     Dim i As Int32 = 0
 
-                    pgbToolStripDownload.Maximum = dgvRowCount
+                    pgbToolStripDownload.Maximum = Math.Max(dgvRowCount, 1)
 
                     strPortName = pstrPortName
 

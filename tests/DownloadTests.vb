@@ -189,17 +189,19 @@ Public Class DownloadTests
 
     <Test>
     Public Sub ManualDownloadSavesThePushedSectionAndLogsIt()
-        ' First a Download Sections of no row, then a LorbeTro 5000 section saved through the Save dialog.
+        ' First a Download Sections on the grid that a model change cleared, then a LorbeTro 5000
+        ' section saved through the Save dialog.
         File.WriteAllText(Path.Combine(mSections, "SECT01.CSV"), Section(1).Replace("LorbeTro Pro Plus", "LorbeTro 5000"))
         Dim f As frmDownloadDialog
         Using ExplorerTests.AnswerFileDialog(Nothing, Nothing)
             f = Open()
             f.btnGetSectionList.PerformClick()
             Assert.IsTrue(Waited(Function() f.dgvSectionList.RowCount = 2))
-            For Each row As DataGridViewRow In f.dgvSectionList.Rows
-                row.Cells(6).Value = False
-            Next
+            f.cbxLorbeTroModel.SelectedItem = "LorbeTro Pro"
+            f.cbxLorbeTroModel.SelectedItem = "LorbeTro Pro Plus"
+            Assert.AreEqual(0, f.dgvSectionList.RowCount)
             f.btnDownloadSelectedSections.PerformClick()
+            Assert.AreEqual("Downloaded Complete: 0 sections downloaded.", f.lblDownLoadDialogStatus.Text)
             f.cbxLorbeTroModel.SelectedItem = "LorbeTro Pro"
             mInstrument.StandardInput.WriteLine("1")
             f.btnManualDownload.PerformClick()
