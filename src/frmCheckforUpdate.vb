@@ -69,8 +69,6 @@ Public Class frmCheckforUpdate
         Me.Cursor = Cursors.WaitCursor 'cancel happens before the check of the update is done.
         pbDoUpdate = True
         BeginUpdate()
-        ' Exit is offered as soon as the download starts, not when UpdateCompleted fires.
-        Me.btnRestart.Visible = True
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -80,7 +78,7 @@ Public Class frmCheckforUpdate
 
         Msg = "Preparing to check for Update. Please wait ... "
         Me.tbxDownloadStatus.Text = Msg
-        Me.Cursor.Equals(Cursors.WaitCursor) 'can't cancel.
+        Me.Cursor = Cursors.WaitCursor 'can't cancel.
         Me.ProgressBarUpdate.PerformStep() 'Progress 3 of 10
 
         Try
@@ -100,12 +98,14 @@ Public Class frmCheckforUpdate
                         & vbLf & "Please check your network connection, or try again later. Error: " & dde.Message
                     Me.tbxDownloadStatus.Text = Msg
                     MessageBox.Show(Msg)
+                    Me.Cursor = Cursors.Default
                     Return
                 Catch ioe As InvalidOperationException
                     Msg = "This application cannot be updated. It is likely not a ClickOnce application. Error: " _
                         & ioe.Message
                     Me.tbxDownloadStatus.Text = Msg
                     MessageBox.Show(Msg)
+                    Me.Cursor = Cursors.Default
                     Return
                 End Try
 
@@ -160,10 +160,11 @@ Public Class frmCheckforUpdate
             Msg = "There is a problem updating: " & ex.Message
             MessageBox.Show(Msg)
             WriteToLog(Msg, False)
+            Me.Cursor = Cursors.Default
             Return
         End Try
 
-        Me.Cursor.Equals(Cursors.Default)
+        Me.Cursor = Cursors.Default
         ' The bar is filled only on paths that reach the end. An early Return leaves it part-way.
         Me.ProgressBarUpdate.Value = Me.ProgressBarUpdate.Maximum
 
@@ -309,6 +310,8 @@ Public Class frmCheckforUpdate
                 "Please report this error to the system administrator.")
             Return
         Else 'Successful update.
+            ' Exit is offered only now: exiting while UpdateAsync still downloads would abort the update.
+            Me.btnRestart.Visible = True
             Dim Ans1 As DialogResult
             Ans1 = MessageBox.Show("DataLink has been updated. Would you like to restart DataLink? " & _
                                    "(If you do not restart now, the new version will not take effect until after you quit and launch DataLink again.)", "Restart DataLink", MessageBoxButtons.OKCancel)
