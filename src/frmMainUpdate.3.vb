@@ -36,7 +36,7 @@ Partial Friend Class frmMainUpdate
 
 
         'Send UpDate Signal to Instrumento.
-        WriteToComPort(cmdSendUpdate & vbCrLf, pstrPortName, True)
+        WriteToCommLog(WriteToComPort(cmdSendUpdate & vbCrLf, pstrPortName, True))
         Msg = "Emulator: Send Update command sent."
         WriteToCommLog(Msg)
 
@@ -118,12 +118,13 @@ Partial Friend Class frmMainUpdate
                     ' Busy-waits on the seconds-since-midnight timer; the control holds
                     ' milliseconds, so 250 gives a 0.25 s pause after each line.
                     Wait = Microsoft.VisualBasic.DateAndTime.Timer + (nudEmulatorDelay.Value / 1000)
-                    While Microsoft.VisualBasic.DateAndTime.Timer <= Wait
-                        If Not dblDelay = nudEmulatorDelay.Value Then
-                            dblDelay = nudEmulatorDelay.Value
+                    While Microsoft.VisualBasic.DateAndTime.Timer <= Wait And Microsoft.VisualBasic.DateAndTime.Timer >= Wait - nudEmulatorDelay.Value / 1000
+                        If Not dblDelay = nudEmulatorDelay.Value / 1000 Then
+                            dblDelay = nudEmulatorDelay.Value / 1000
                             WriteToCommLog("Delay changed to " & dblDelay.ToString)
                         End If
                     End While
+                    Application.DoEvents()
 
                     'Send XOff if selected
                     If cbxEmulatorXOff.Checked = True Then
@@ -185,9 +186,9 @@ Partial Friend Class frmMainUpdate
 
             'Pause to let the devices regroup
             Wait = Microsoft.VisualBasic.DateAndTime.Timer + (nudEmulatorDelay.Value / 1000)
-            While Microsoft.VisualBasic.DateAndTime.Timer <= Wait
-                If Not dblDelay = nudEmulatorDelay.Value Then
-                    dblDelay = nudEmulatorDelay.Value
+            While Microsoft.VisualBasic.DateAndTime.Timer <= Wait And Microsoft.VisualBasic.DateAndTime.Timer >= Wait - nudEmulatorDelay.Value / 1000
+                If Not dblDelay = nudEmulatorDelay.Value / 1000 Then
+                    dblDelay = nudEmulatorDelay.Value / 1000
                     WriteToCommLog("Delay changed to " & dblDelay.ToString)
                 End If
             End While
@@ -195,9 +196,9 @@ Partial Friend Class frmMainUpdate
 
             'Pause to let the devices regroup
             Wait = Microsoft.VisualBasic.DateAndTime.Timer + (nudEmulatorDelay.Value / 1000)
-            While Microsoft.VisualBasic.DateAndTime.Timer <= Wait
-                If Not dblDelay = nudEmulatorDelay.Value Then
-                    dblDelay = nudEmulatorDelay.Value
+            While Microsoft.VisualBasic.DateAndTime.Timer <= Wait And Microsoft.VisualBasic.DateAndTime.Timer >= Wait - nudEmulatorDelay.Value / 1000
+                If Not dblDelay = nudEmulatorDelay.Value / 1000 Then
+                    dblDelay = nudEmulatorDelay.Value / 1000
                     WriteToCommLog("Delay changed to " & dblDelay.ToString)
                 End If
             End While
@@ -442,9 +443,9 @@ Partial Friend Class frmMainUpdate
 
         bSuccess = False
 
-        ' Every failure path ends here and returns the bare word FAILURE with bSuccess False; the
-        ' message built in the Catch blocks is not returned.
-        Return "FAILURE"
+        ' Every failure path ends here and returns the message built in its Catch block with
+        ' bSuccess False.
+        Return strWriteMsg
     End Function
 
 
@@ -475,9 +476,9 @@ Partial Friend Class frmMainUpdate
                 SerialPortInstrumento.WriteTimeout = 500
                 SerialPortInstrumento.Write(bytDataWrite, intOffset, 1)
             End Using
-            strWriteMsg = "SUCCESS: Write to " & pstrPortName & ":'" & byteData.ToString & "'"
+            strWriteMsg = "SUCCESS: Write to " & pstrPortName & ":'" & byteData(0).ToString & "'"
         Catch ex As Exception
-            strWriteMsg = "FAILURE: Cannot write '" & byteData.ToString & "' to COM Port: " & vbCrLf & ex.Message
+            strWriteMsg = "FAILURE: Cannot write '" & String.Join(" ", byteData) & "' to COM Port: " & vbCrLf & ex.Message
         Finally
         End Try
         WriteToCommLog(strWriteMsg)

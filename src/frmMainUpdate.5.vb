@@ -48,7 +48,7 @@ Partial Friend Class frmMainUpdate
         Dim ProgressTimerAnchor As Double = 0
         pintProPlusSendbyLineWriteDelay = Convert.ToInt32(nudProPlusSendbyLineWriteDelay.Value)
         ' Status values written by this function are WORKING here, CANCEL on cancel, a FAILURE
-        ' text when the <go> wait gives up, and SUCCESS at the end.
+        ' text when the <go> wait gives up or the port fails, and SUCCESS at the end.
         pstrSendByLineStatus = "WORKING"
 
 
@@ -117,7 +117,7 @@ Partial Friend Class frmMainUpdate
 
 
             ' If the port cannot be opened or set up, the exception goes to the outer catch, which
-            ' logs it.
+            ' logs it and sets a FAILURE status.
             Using MyCOMPort As IO.Ports.SerialPort = My.Computer.Ports.OpenSerialPort(pstrPortName)
                 MyCOMPort.BaudRate = pintBaudRate
                 MyCOMPort.Handshake = Handshake.None
@@ -179,7 +179,7 @@ Partial Friend Class frmMainUpdate
                                 ' Busy wait on DateAndTime.Timer, which counts seconds since
                                 ' midnight. It ends once WriteDelayMod has passed since the
                                 ' previous write.
-                                Do Until DateAndTime.Timer > Wait
+                                Do Until DateAndTime.Timer > Wait Or DateAndTime.Timer < Wait - WriteDelayMod
                                     'Wait for the length of time set by the WriteDelayMod variable
                                 Loop
                                 ' Input is thrown away before each write so that leftover replies
@@ -200,7 +200,7 @@ Partial Friend Class frmMainUpdate
                                 Wait = DateAndTime.Timer + WriteDelayMod
                                 RowWriteDuration = DateAndTime.Timer
                                 If pbEventLoggingOn And pbDetailedLog Then
-                                    tbxRealTime.Text = SrcLine
+                                    tbxRealTime.Invoke(New MethodInvoker(Sub() tbxRealTime.Text = SrcLine))
                                     Msg = "SendbyLine 1.2: Line " & LineCount.ToString & " written. Waiting for Post WriteLine XOFF/" & cmdXOff
                                     pstrMessage = vbNewLine & pstrMessage & vbNewLine & Date.Now.ToString & " " & Mid(Str(DateAndTime.Timer), 6, 6) & ": " & vbNewLine & Msg
                                     WriteToCommLog(Msg, False, True)
@@ -211,7 +211,7 @@ Partial Friend Class frmMainUpdate
                                     strParseString = MyCOMPort.ReadLine
 
                                     If pbEventLoggingOn And pbDetailedLog Then
-                                        tbxRealTime.Text = strParseString
+                                        tbxRealTime.Invoke(New MethodInvoker(Sub() tbxRealTime.Text = strParseString))
                                         Msg = "SendbyLine 2: Wait for XOff ReadLine attempt. ReadLine results =" & strParseString
                                         pstrMessage = vbNewLine & pstrMessage & vbNewLine & Date.Now.ToString & " " & Mid(Str(DateAndTime.Timer), 6, 6) & ": " & vbNewLine & Msg
                                         WriteToCommLog(Msg, False, True)
@@ -264,7 +264,7 @@ Partial Friend Class frmMainUpdate
 
 
                                                     If pbEventLoggingOn And pbDetailedLog Then
-                                                        tbxRealTime.Text = txtDataFromCOMPort
+                                                        tbxRealTime.Invoke(New MethodInvoker(Sub() tbxRealTime.Text = txtDataFromCOMPort))
                                                         Msg = "SendbyLine 5.1: XOn ReadLine attempt " & XoffCount.ToString & ". Bytes in Read buffer=" & MyCOMPort.BytesToRead.ToString & ". String = '" & txtDataFromCOMPort.TrimStart & "'"
                                                         pstrMessage = vbNewLine & pstrMessage & vbNewLine & Date.Now.ToString & " " & Mid(Str(DateAndTime.Timer), 6, 6) & ": " & vbNewLine & Msg
                                                         WriteToCommLog(Msg, False, True)
@@ -283,7 +283,7 @@ Partial Friend Class frmMainUpdate
                                                     ElseIf InStr(txtDataFromCOMPort, cmdUpdateSuccess) > 0 Then
                                                         Msg = "SendbyLine 5.3: Update Success Received: '" & txtDataFromCOMPort & "'"
                                                         If pbEventLoggingOn And pbDetailedLog Then
-                                                            WriteToCommLog(Msg, True, True)
+                                                            Invoke(New MethodInvoker(Sub() WriteToCommLog(Msg, True, True)))
                                                             pstrMessage = vbNewLine & pstrMessage & vbNewLine & Date.Now.ToString & " " & Mid(Str(DateAndTime.Timer), 6, 6) & ": " & vbNewLine & Msg
                                                             WriteToCommLog(Msg, False, True)
                                                         End If
@@ -424,7 +424,7 @@ Partial Friend Class frmMainUpdate
                             End If
                         End If
 
-                        RowElapsedTime = (LineStartTime - DateAndTime.Timer)
+                        RowElapsedTime = (DateAndTime.Timer - LineStartTime)
                         If pbEventLoggingOn And pbDetailedLog Then
                             Msg = "Line " & LineCount.ToString & " Row Elapsed:" & Mid(RowElapsedTime.ToString, 5, 10) & " Write Pre:" & Mid((RowStartTime).ToString, 5, 10) & " Write Post:" & Mid((RowWriteDuration).ToString, 5, 10) &
                                 " Write Dur:" & Str(RowWriteDuration - RowStartTime) & "/" & SrcLine

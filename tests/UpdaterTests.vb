@@ -21,6 +21,7 @@ Public Class UpdaterTests
             p.WaitForExit(5000)
         Next
         mProcesses.Clear()
+        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
     ''' <summary>Shows the wizard as the program does (its default instance) and lets Shown run.</summary>
@@ -157,6 +158,11 @@ Public Class UpdaterTests
         Using d As New Dialogs()
             Dim f = Wizard()
             f.lbxCOMPorts.SelectedItem = "/dev/ttyUSB3"
+            ' Detailed logging shows each reply in the Debug page's real-time box while the worker sends.
+            f.TabControl1.SelectedTab = f.TabPageDebug
+            f.cbxDebugDetailedLogging.Checked = True
+            Control.CheckForIllegalCrossThreadCalls = True
+            f.TabControl1.SelectedTab = f.TabPageConnect
             f.btnSetupNext.PerformClick()
             f.btnDiagnosticScreenNext.PerformClick()
             f.btnCOMPortSettingsNext.PerformClick()
@@ -164,6 +170,7 @@ Public Class UpdaterTests
             Press(p, "su", True)
             f.btnProPlusSendUpdate.PerformClick()
             Assert.IsTrue(WaitFor(Function() f.TabControl1.SelectedTab Is f.TabPageConfirmUpdate))
+            StringAssert.Contains(cmdUpdateSuccess, f.tbxRealTime.Text)
             StringAssert.StartsWith("Please confirm", f.lblConfirmUpdateInstructions.Text)
             StringAssert.Contains("F/W: 2.0.0", f.lblConfirmUpdateMessageDate.Text)
             CollectionAssert.AreEqual(Lines(LoPath), Lines(Path.Combine(folder, "update.hex")))
@@ -180,6 +187,37 @@ Public Class UpdaterTests
             Assert.IsTrue(WaitFor(Function() f.btnProPlusSendUpdate.Enabled))
             StringAssert.StartsWith("Update cancelled", f.lblProPlusInstructions.Text)
             Assert.IsFalse(f.btnProPlusNext.Enabled)
+
+            ' On /dev/ttyUSB4 the test is the LorbeTro: its <go> on the tenth read after a record still sends the next one.
+            Using sp As SerialPort = PortPair()
+                f.lbxCOMPorts.Items.Add("/dev/ttyUSB4")
+                f.lbxCOMPorts.SelectedItem = "/dev/ttyUSB4"
+                Dim records As Integer = Lines(LoPath).Length
+                Threading.Tasks.Task.Delay(1500).ContinueWith(Sub(t)
+                                                                  sp.WriteLine("<su>")
+                                                                  For i As Integer = 1 To records
+                                                                      Reply(sp)
+                                                                      sp.WriteLine("<no>")
+                                                                      If i = 1 Then sp.Write(String.Concat(Enumerable.Repeat("<wait>" & vbLf, 9)))
+                                                                      sp.WriteLine(If(i < records, "<go>", "<us>"))
+                                                                  Next
+                                                              End Sub)
+                f.btnProPlusSendUpdate.PerformClick()
+                Assert.IsTrue(WaitFor(Function() f.TabControl1.SelectedTab Is f.TabPageConfirmUpdate))
+                StringAssert.StartsWith("Please confirm", f.lblConfirmUpdateInstructions.Text)
+
+                ' Unplugged after it asks for the update, the LorbeTro is not updated, and the wizard says so.
+                f.TabControl1.SelectedTab = f.TabPageProPlus
+                f.nudFirstLineDelay.Value = 2
+                Threading.Tasks.Task.Delay(1500).ContinueWith(Sub(t)
+                                                                  sp.WriteLine("<su>")
+                                                                  Threading.Thread.Sleep(300)
+                                                                  Process.Start("kill", mProcesses.Last().Id.ToString).WaitForExit()
+                                                              End Sub)
+                f.btnProPlusSendUpdate.PerformClick()
+                Assert.IsTrue(WaitFor(Function() f.btnProPlusSendUpdate.Enabled))
+                Assert.AreEqual("Update Not Complete!", f.lblProPlusStatus.Text)
+            End Using
         End Using
     End Sub
 
@@ -326,6 +364,18 @@ Public Class UpdaterTests
             StringAssert.StartsWith("<vr>LorbeTroPro2", Reply(sp))
             f.btnEmulatorSendUpdateSuccessCommand.PerformClick()
             Assert.AreEqual("<us>", Reply(sp))
+            ' Stop, clicked while the receive runs, ends it after its first line.
+            Threading.Tasks.Task.Run(Sub()
+                                         Reply(sp)
+                                         Reply(sp)
+                                         sp.WriteLine("S0")
+                                     End Sub)
+            Using t As New Timer With {.Interval = 1}
+                AddHandler t.Tick, Sub() f.btnEmulatorStop.PerformClick()
+                t.Start()
+                f.btnEmulatorReceiveUpdate.PerformClick()
+            End Using
+            Assert.AreEqual({"<no>", "<go>", "<us>", "<vr>"}, {Reply(sp), Reply(sp), Reply(sp), Reply(sp)})
         End Using
     End Sub
 
