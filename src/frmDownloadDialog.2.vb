@@ -309,21 +309,19 @@ Partial Public Class frmDownloadDialog
 
                 Msg = "Row: "
                 For cCol = 1 To 6
-                    ' An empty cell in columns 1 to 6 makes ToString throw, which ends the whole
-                    ' batch in the Catch below.
-                    Msg = Msg & iRow.ToString & " / " & Me.dgvSectionList.Rows(iRow).Cells(cCol).Value.ToString
+                    Msg = Msg & iRow.ToString & " / " & Me.dgvSectionList.Rows(iRow).Cells(cCol).Value
                 Next cCol
 
 
-                ' Column use: 0 holds the section number, 1 the name shown in the status, 6 the
-                ' download check box, and 7 the result text.
-                If Me.dgvSectionList.Rows(iRow).Cells(6).Value = True Then
+                ' Column use: 0 holds the section number ("X" once deleted, passed over here), 1
+                ' the name shown in the status, 6 the download check box, and 7 the result text.
+                If Me.dgvSectionList.Rows(iRow).Cells(6).Value = True And Me.dgvSectionList.Rows(iRow).Cells(0).Value <> "X" Then
 
 
                     ' A section number above 32767 overflows Int16 and ends the batch through the
                     ' Catch.
                     intSectionNumber = Convert.ToInt16(dgvSectionList.Rows(iRow).Cells(0).Value)
-                    Msg = "Auto-Download in Progress for Section: " & Me.dgvSectionList.Rows(iRow).Cells(1).Value.ToString
+                    Msg = "Auto-Download in Progress for Section: " & Me.dgvSectionList.Rows(iRow).Cells(1).Value
                     pgbToolStripDownload.Increment(1)
                     lblDownLoadDialogStatus.Text = Msg
                     MainModule.WriteToLog(Msg, False)
@@ -438,7 +436,9 @@ Partial Public Class frmDownloadDialog
         Catch ex As Exception
             Msg = "Problem in btnDownloadSelected_Click: " & ex.Message
             MainModule.WriteToLog(Msg, False)
-
+            WriteToTXTDownloadLog("</LorbeTro Pro Plus>", False)
+            btnCancel.Enabled = False
+            MsgBox(Msg, MsgBoxStyle.OkOnly, "Download Problems")
         End Try
 
         Msg = "btnDownloadSelectedSections/pstrPortName End COM: " & pstrPortName
@@ -486,7 +486,6 @@ Partial Public Class frmDownloadDialog
                     strLastPath = Me.FolderBrowserDialog1.SelectedPath
                     Msg = "btnDownloadFolder_Click/pstrPortName FolderDialog COM: " & pstrPortName
                     MainModule.WriteToLog(Msg, False)
-                    My.Settings.Save()
 
                     If My.Settings.SameAsLastTime = True Then
                         My.Settings.ImportToFolderPath = strLastPath
@@ -497,13 +496,14 @@ Partial Public Class frmDownloadDialog
                     MainModule.WriteToLog(Msg, False)
                     My.Settings.LastPath = strLastPath
                     My.Settings.PortName = pstrPortName
+                    My.Settings.Save()
                     Msg = "btnDownloadFolder_Click/pstrPortName After My.Settings.LastPath = strLastPath COM: " & pstrPortName
                     MainModule.WriteToLog(Msg, False)
                     pstrLastPath = strLastPath
                     Me.tbxSaveToFolder.Text = strLastPath
                     Msg = "Folder changed from: ' " & strOldPath & vbCrLf & " To : " & strLastPath
                 Else
-                    Msg = "The folder " & pstrLastPath & "does not exist, or there is some problem accessing it. The new location was not saved."
+                    Msg = "The folder " & Me.FolderBrowserDialog1.SelectedPath & "does not exist, or there is some problem accessing it. The new location was not saved."
                     Title = "Directory not Found!"
                     MsgBox(Msg, MsgBoxStyle.OkOnly, Title)
                 End If

@@ -234,8 +234,6 @@ Partial Public Class frmDownloadDialog
             ' the read fails.
             strVersionReport = GetSectionList(bGotList)
 
-            bGotList = True
-
             If bGotList Then
 
                 dgvSectionList.Refresh()
@@ -305,7 +303,7 @@ Partial Public Class frmDownloadDialog
         btnClose.Enabled = False
 
         lblDownLoadDialogStatus.Text = "Waiting for Section List ..."
-        ReturnString = "LorbeTro Pro Plus found. Requesting Section List from SN: " & cbxLorbeTroID.SelectedText
+        ReturnString = "LorbeTro Pro Plus found. Requesting Section List from SN: " & cbxLorbeTroID.Text
         tssDownloadDialogStatus.Text = ReturnString
         pbxDownloadDialogWaitAnime.Visible = True
         pgbToolStripDownload.Value = 0
@@ -343,6 +341,7 @@ Partial Public Class frmDownloadDialog
                 bSuccess = False
                 btnClose.Enabled = True
                 btnGetSectionList.Enabled = True
+                pbxDownloadDialogWaitAnime.Visible = False
                 ' Both failure paths return before the Try with a "FAILURE:" prefix, so callers
                 ' can tell a failed request from received data by that prefix.
                 Return "FAILURE:" & ReturnString
@@ -360,7 +359,9 @@ Partial Public Class frmDownloadDialog
             WriteToLog(ReturnString, False)
             bDidRead = False
             bSuccess = False
+            btnClose.Enabled = True
             btnGetSectionList.Enabled = True
+            pbxDownloadDialogWaitAnime.Visible = False
             Return "FAILURE:" & ReturnString
 
         End If
@@ -742,6 +743,7 @@ Partial Public Class frmDownloadDialog
 
         End If
 
+        fLO.Dispose()
         ' Returns True on every path, whether or not a mismatch was found or the dialog was shown.
         Return True
 

@@ -379,7 +379,7 @@ Partial Public Class frmDownloadDialog
                 Me.pintDocumentNumber += 1
                 strArray = rtbDownloadDialogDataView.Lines
 
-                If strArray(7) = Nothing Or strArray(22) = Nothing Then
+                If strArray.Length < 23 OrElse strArray(7) = Nothing OrElse strArray(22) = Nothing Then
                     pstrTempFileName = "Section" & Me.pintDocumentNumber.ToString
 
                 Else
@@ -467,10 +467,11 @@ Partial Public Class frmDownloadDialog
                                 strSaveStatusMessage = strMsg
                                 Dim strXML As String = "<filepath>" & strSaveFilePath & "</filepath>"
                                 WriteToTXTDownloadLog(strXML, False)
-                                WriteToXMLDownloadLog2("filepath", "StartAttribute", True)
+                                WriteToXMLDownloadLog2("filepath", "StartElement", True)
                                 WriteToXMLDownloadLog2(strSaveFilePath, "Value", True)
-                                WriteToXMLDownloadLog2("filepath", "EndAttribute", True)
+                                WriteToXMLDownloadLog2("filepath", "EndElement", True)
                                 SaveDownloadedFile = True
+                                dlgFileAlreadyExists.Dispose()
                                 Exit Function
                             Else
                                 strMsg = "Section not saved. File already exists, not overwritten: " & strSaveFilePath
@@ -502,9 +503,9 @@ Partial Public Class frmDownloadDialog
                                     Me.pbIsDownloadSaved = True
                                     Dim strXML As String = "<filepath>" & strSaveFilePath & "</filepath>"
                                     WriteToTXTDownloadLog(strXML, False)
-                                    WriteToXMLDownloadLog2("filepath", "StartAttribute", True)
+                                    WriteToXMLDownloadLog2("filepath", "StartElement", True)
                                     WriteToXMLDownloadLog2(strSaveFilePath, "Value", True)
-                                    WriteToXMLDownloadLog2("filepath", "EndAttribute", True)
+                                    WriteToXMLDownloadLog2("filepath", "EndElement", True)
                                     MainModule.WriteToLog(strMsg, False)
                                     strSaveStatusMessage = strMsg
                                     If bMsgChecked = True Then
@@ -512,6 +513,7 @@ Partial Public Class frmDownloadDialog
                                         Me.pbSaveAll = True
                                     End If
                                     SaveDownloadedFile = True
+                                    dlgFileAlreadyExists.Dispose()
                                     Exit Function
                                 Case Windows.Forms.DialogResult.Cancel
                                     strMsg = "Section not saved. File already exists, not overwritten: " & strSaveFilePath
@@ -523,6 +525,7 @@ Partial Public Class frmDownloadDialog
                                     End If
                             End Select
                         End If
+                        dlgFileAlreadyExists.Dispose()
 
                     Else
                         ' The lines are written with CR LF, as Windows' RichTextBox.SaveFile does; Mono's writes LF.

@@ -46,7 +46,7 @@ Partial Public Class frmDownloadDialog
                 WriteToLog("ReceiveCSVData: " & SerialPortDownload.PortName & " / " & SerialPortDownload.BaudRate.ToString & " opened", False)
                 '******************************************************************************************
                 'Do a WaveX command and trap a readline 
-                Do Until strData = "</csv>" And strReturn = strPreviousData
+                Do Until Strings.Left(strData, 6) = "</csv>" Or strReturn = strPreviousData
                     ' Cancel is only checked between reads. A blocking ReadLine still runs until
                     ' it gets a line or times out.
                     If pbCancel = True Then
@@ -201,12 +201,14 @@ Partial Public Class frmDownloadDialog
         Catch IOEx As InvalidOperationException
             strError = "ReceiveSerialData:" & IOEx.Message
             pbDownloadOK = False
+            bSuccess = False
         Catch ex As UnauthorizedAccessException
             strError = "ReceiveSerialData:" & ex.Message
             pbDownloadOK = False
             bSuccess = False
         Catch e As Exception
             strError = "ReceiveSerialData:" & e.Message
+            bSuccess = False
         Finally
             WriteToLog(strError, False)
         End Try
@@ -577,8 +579,8 @@ Partial Public Class frmDownloadDialog
                     cbxAQPCOMPort.Text = My.Settings.AQPPortName
                     ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.AQPPortName
                 Else
-                    ' Picks the second entry, or the only one when just one port exists.
-                    cbxAQPCOMPort.SelectedIndex = Math.Min(1, cbxAQPCOMPort.Items.Count - 1)
+                    ' Picks the first entry; with no ports, none.
+                    cbxAQPCOMPort.SelectedIndex = Math.Min(0, cbxAQPCOMPort.Items.Count - 1)
                 End If
                 cbxAQPCOMPort.Visible = True
                 TabPageSectionList.Enabled = False
@@ -605,7 +607,7 @@ Partial Public Class frmDownloadDialog
                     cbxAQPCOMPort.Text = My.Settings.AQPPortName
                     ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.AQPPortName
                 Else
-                    cbxAQPCOMPort.SelectedIndex = Math.Min(1, cbxAQPCOMPort.Items.Count - 1)
+                    cbxAQPCOMPort.SelectedIndex = Math.Min(0, cbxAQPCOMPort.Items.Count - 1)
                 End If
                 TabPageSectionList.Enabled = False
                 dgvSectionList.Rows.Clear()

@@ -80,8 +80,9 @@ Partial Public Class frmDownloadDialog
                             Exit For
                         End If
                         ' Column 6 holds the tick state, compared as the text "True". Unticked
-                        ' rows are skipped, but the status line is still refreshed for them.
-                        If Me.dgvSectionList.Rows(intRowCounter).Cells(6).Value = "True" Then
+                        ' rows and rows already deleted ("X") are skipped, but the status line is
+                        ' still refreshed for them.
+                        If Me.dgvSectionList.Rows(intRowCounter).Cells(6).Value = "True" And Me.dgvSectionList.Rows(intRowCounter).Cells(0).Value <> "X" Then
                             pgbToolStripDownload.Increment(1)
                             ' Column 0 holds the section number.
                             intSectionNumber = Me.dgvSectionList.Rows(intRowCounter).Cells(0).Value
@@ -264,21 +265,21 @@ Partial Public Class frmDownloadDialog
     End Sub
 
     Public Function RemoveInvalidXMLCharacters(ByRef text As String) As String
-        Dim sPattern As String = "[^\x09\x0A\x0D\x20-\xD7FF\xE000-\xFFFD\x10000-x10FFFF]"
+        Dim sPattern As String = "[^\x09\x0A\x0D\x20-\uD7FF\uE000-\uFFFD\uD800-\uDFFF]"
         Dim strReturnString As String
-        ' Tab, New line, Cr, Space up to D7FF, E000 to FFFD and x10000-x10FFFF
+        ' Tab, New line, Cr, Space up to D7FF, E000 to FFFD and x10000-x10FFFF (as surrogate pairs)
 
-        Dim test As String = Replace(text, sPattern, "")
+        Dim test As String = Regex.Replace(text, sPattern, "")
         MsgBox("Text:" & text & " Return:" & test)
         strReturnString = test
         Return strReturnString
     End Function
 
     Public Function StripExtendedASCII(ByVal source As String) As String
-        Dim swTextFile As StreamWriter = Nothing
+        Dim swTextFile As New StringWriter
         Dim strStripped As String
-        ' convert the string to a byte array 
-        Dim sourceByteArray As Byte() = System.Text.Encoding.ASCII.GetBytes(source)
+        ' convert the string to a byte array, two bytes per character, low byte first
+        Dim sourceByteArray As Byte() = System.Text.Encoding.Unicode.GetBytes(source)
 
         ' check each byte position 
         For lowbyte As Integer = 0 To UBound(sourceByteArray) Step 2
@@ -299,7 +300,7 @@ Partial Public Class frmDownloadDialog
         For Each asciiCode As Byte In sourceByteArray
             swTextFile.WriteLine("{0} = {1}", asciiCode, ChrW(asciiCode))
         Next
-        strStripped = swTextFile.ToString
+        strStripped = System.Text.Encoding.Unicode.GetString(sourceByteArray)
         strStripped = Replace(strStripped, Chr(255), "")
         MsgBox("Original:" & source & " Return:" & strStripped)
         StripExtendedASCII = strStripped
@@ -512,7 +513,7 @@ Partial Public Class frmDownloadDialog
 
     Private Sub ToolStripDropDownButtonBaudRate_Click(sender As Object, e As EventArgs)
         Dim btn As ToolStripDropDownButton = DirectCast(sender, ToolStripDropDownButton)
-        Dim menu As ToolStripMenuItem = DirectCast(sender, ToolStripMenuItem)
+        Dim menu As ToolStripItem = btn
         Dim strCOMPort As String = My.Settings.BaudRate.ToString
         Dim bintBaud As Int32 = My.Settings.BaudRate
         strCOMPort = menu.Text

@@ -137,6 +137,7 @@ Public Class DownloadTests
             f.cbxDateTime.Checked = False
             f.cbxUseSIDAsSubFolder.Checked = False
             Assert.AreEqual("MILLCRK01_JS_LORBETRO_1.csv", f.lblExample.Text)
+            f.dgvSectionList.Rows(0).Cells(5).Value = Nothing
 
             f.btnDownloadSelectedSections.PerformClick()
 
@@ -179,11 +180,23 @@ Public Class DownloadTests
             Assert.IsTrue(File.Exists(Path.Combine(mSections, "SECT01.CSV")))
             f.btnDownloadSelectedSections.PerformClick()
             Assert.AreEqual("Downloaded Complete: 0 sections downloaded.", f.lblDownLoadDialogStatus.Text)
+            ' Select All ticks the deleted row again: Download Sections passes over it.
+            f.cbxSelectAll.Checked = False
+            f.cbxSelectAll.Checked = True
+            f.btnDownloadSelectedSections.PerformClick()
+            Assert.AreEqual("Downloaded Complete: 1 sections downloaded.", f.lblDownLoadDialogStatus.Text)
 
             f.tbcDownloadDialog.SelectedTab = f.TabPageControls
             f.nudSectionNumber.Value = 1
             f.btnDelSect.PerformClick()
             Assert.IsTrue(Waited(Function() Not File.Exists(Path.Combine(mSections, "SECT01.CSV"))))
+
+            ' So does Delete Sections, with the deleted row sorted first.
+            f.cbxSelectAll.Checked = False
+            f.cbxSelectAll.Checked = True
+            f.dgvSectionList.Sort(f.dgvSectionList.Columns(0), ComponentModel.ListSortDirection.Descending)
+            f.btnDeleteSelected.PerformClick()
+            Assert.AreEqual("X", f.dgvSectionList.Rows(1).Cells(0).Value)
         End Using
     End Sub
 
@@ -225,6 +238,12 @@ Public Class DownloadTests
             GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
                 f.LinkLabelFileLink, {New LinkLabelLinkClickedEventArgs(f.LinkLabelFileLink.Links(0))})
             Assert.AreEqual(saved, Application.OpenForms.OfType(Of frmSectionView).Single().propFilePath)
+
+            ' A section shorter than 23 lines is saved under the fallback name.
+            File.WriteAllText(Path.Combine(mSections, "SECT02.CSV"), "<csv>" & vbCrLf & "LorbeTro Pro Plus, Section Measurement Report" & vbCrLf & "</csv>" & vbCrLf)
+            mInstrument.StandardInput.WriteLine("2")
+            f.btnManualDownload.PerformClick()
+            Assert.AreEqual(Section(2), File.ReadAllText(Path.Combine(mSaved, "Section3")))
         End Using
     End Sub
 
@@ -280,6 +299,11 @@ Public Class DownloadTests
             Assert.AreEqual("9600", f.ToolStripBaudRateStatusLabel2.Text)
             Assert.AreEqual(Link, f.ToolStripStatusDownloadCOMPortLabel2.Text)
             Assert.IsTrue(f.btnManualDownload.Visible)
+
+            ' With the saved port gone, the Pro takes the first port listed.
+            Global.NordaDex.My.Settings.AQPPortName = "/dev/none"
+            f.cbxLorbeTroModel.SelectedItem = "LorbeTro Pro"
+            Assert.AreEqual(0, f.cbxAQPCOMPort.SelectedIndex)
         End Using
     End Sub
 
