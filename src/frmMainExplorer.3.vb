@@ -361,11 +361,12 @@ NoMore:
                 NewFullPath = TreeView.SelectedNode.FullPath
                 OriginalFolderName = TreeView.SelectedNode.Text
 
-                ' The node at the top of the view cannot be renamed. The rename is refused before
+                ' The root node of the tree cannot be renamed. The rename is refused before
                 ' any folder is touched.
-                If TreeView.SelectedNode.FullPath = TreeView.TopNode.FullPath Then
+                If TreeView.SelectedNode.FullPath = TreeView.Nodes(0).FullPath Then
                     Msg = "The top most Home Folder may not be renamed." & TreeView.SelectedNode.Text
                     MsgBox(Msg)
+                    e.CancelEdit = True
                     Exit Sub
                 End If
 
@@ -377,8 +378,9 @@ NoMore:
 
                 NewFolderName = e.Label.ToString
 
-                ' A name starting with "." is rejected, and CancelEdit puts the old label back.
-                If Microsoft.VisualBasic.Left(NewFolderName, 1) = "." Then
+                ' A blank name or one starting with "." is rejected, and CancelEdit puts the old
+                ' label back.
+                If Microsoft.VisualBasic.Left(NewFolderName, 1) = "." Or NewFolderName = "" Then
                     e.CancelEdit = True
                     MsgBox("The new folder name must not be blank. Folder name change cancelled.", MsgBoxStyle.OkOnly, "Renaming of folder cancelled")
                 ElseIf Not NewFolderName = OriginalFolderName And Not NewFolderName = "" Then
@@ -393,7 +395,7 @@ NoMore:
                 End If
             Catch ex As Exception
                 MsgBox("There is a problem renaming the folder." & vbCrLf & ex.Message)
-                ListViewSections.FocusedItem.Text = OriginalFolderName
+                e.CancelEdit = True
             End Try
 
         End If
@@ -573,6 +575,7 @@ NoMore:
 ' disabling below always run.
 NoMore:
         Dim exd As Exception = Err.GetException
+        If exd IsNot Nothing Then WriteToLog("TreeView_NodeMouseClick: " & exd.Message, False)
 
         Me.Cursor = Cursors.Default
 

@@ -37,6 +37,7 @@ Partial Public Class frmMainExplorer
                                 "DataLink cannot automatically open the LorbeTro Pro Analyzer file with these versions of Excel." & vbCrLf & _
                                 "Please open the LorbeTro Pro Analyzer file in Excel and use the 'Import LorbeTro Pro Output File' button to import and view the LorbeTro file." & vbCrLf & _
                                 "The Analyzer file can be found at this location: " & My.Settings.AnalyzerPath
+                    MsgBox(strStatus, MsgBoxStyle.OkOnly, "Early Excel Version Found")
                     WriteToLog(strStatus, False)
                 Case 2 'a DataLink compatible version of Excel was found
 
@@ -463,7 +464,7 @@ Partial Public Class frmMainExplorer
     End Sub
 
     Private Sub ToolStripViewHomeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripViewHomeButton.Click
-        Me.pstrCurrentRootPath = My.Settings.ImportToFolderPath
+        Me.pstrCurrentRootPath = My.Settings.HomeFolderPath
         Me.TreeView.TopNode.ImageIndex = 5
         Me.TreeView.TopNode.SelectedImageIndex = 5
         Me.PopulateTreeView()

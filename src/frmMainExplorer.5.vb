@@ -29,16 +29,14 @@ Partial Public Class frmMainExplorer
         TreeView.SelectedNode = tvnTreeViewSelectedNode
 
         Try
-            ' The top node and the import folder are both refused here, so neither can be moved
-            ' out from under the tree.
-            If TreeView.SelectedNode.FullPath = TreeView.TopNode.FullPath Or TreeView.SelectedNode.FullPath = My.Settings.ImportToFolderPath Then
+            ' The root node and the import folder are both refused here, so neither can be moved
+            ' out from under the tree. Finally shows and logs the refusal.
+            If TreeView.SelectedNode.FullPath = TreeView.Nodes(0).FullPath Or TreeView.SelectedNode.FullPath = My.Settings.ImportToFolderPath Then
 
                 pstrMsg = "The Home Folder and the top-most folder may not be moved." & TreeView.SelectedNode.Text
-                MsgBox(pstrMsg)
                 Return
             ElseIf TreeView.SelectedNode.Text = Nothing Or IsNothing(TreeView.SelectedNode.FullPath) Then
                 pstrMsg = "Please select a folder before renaming " & TreeView.SelectedNode.Text
-                MsgBox(pstrMsg)
                 Return
             Else
                 pstrSelectedFolderPath = TreeView.SelectedNode.FullPath
@@ -110,6 +108,7 @@ Partial Public Class frmMainExplorer
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Title:="Problem Opening File:")
             tssStatus.Text = "File cannot be opened."
+            Exit Sub
         End Try
 
         pstrOldFileName = ListViewSections.FocusedItem.Text
@@ -209,7 +208,7 @@ Partial Public Class frmMainExplorer
             ' while the two paths are linked.
             If IO.Directory.Exists(pstrHomeFolder) Then
                 pstrCurrentRootPath = pstrHomeFolder
-                My.Settings.ImportToFolderPath = pstrHomeFolder
+                My.Settings.HomeFolderPath = pstrHomeFolder
                 If My.Settings.SettingsImportExportPathLinked Then pstrImportToFolderPath = pstrHomeFolder
                 PopulateTreeView()
 
@@ -274,13 +273,11 @@ Partial Public Class frmMainExplorer
         TreeView.SelectedNode = tvnTreeViewSelectedNode
 
         Try
-            If TreeView.SelectedNode.FullPath = TreeView.TopNode.FullPath Then
+            If TreeView.SelectedNode.FullPath = TreeView.Nodes(0).FullPath Then
                 pstrMsg = "The top most Home Folder may not be renamed." & TreeView.SelectedNode.Text
-                MsgBox(pstrMsg)
                 Return
             ElseIf TreeView.SelectedNode.Text = Nothing Or IsNothing(TreeView.SelectedNode.FullPath) Then
                 pstrMsg = "Please select a folder before renaming " & TreeView.SelectedNode.Text
-                MsgBox(pstrMsg)
                 Return
             Else
                 pstrSelectedFolderPath = TreeView.SelectedNode.FullPath
@@ -319,7 +316,7 @@ Partial Public Class frmMainExplorer
         TreeView.SelectedNode = tvnTreeViewSelectedNode
 
         Try
-            If TreeView.SelectedNode.FullPath = TreeView.TopNode.FullPath Then
+            If TreeView.SelectedNode.FullPath = TreeView.Nodes(0).FullPath Then
                 pstrMsg = "The top most Home Folder may not be deleted." & TreeView.SelectedNode.Text
                 MsgBox(pstrMsg)
                 Return
@@ -455,9 +452,8 @@ Partial Public Class frmMainExplorer
 
         Try
             If rtbMainExplorerPreview.TextLength > 0 And pbDownloaded = True Then
-                MessageBox.Show("Do you wish to save the current downloaded section?", "Save File?", _
-                    MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                If DialogResult = Windows.Forms.DialogResult.Yes Then
+                If MessageBox.Show("Do you wish to save the current downloaded section?", "Save File?", _
+                    MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     pintDocumentNumber = pintDocumentNumber + 1
                     pstrTempFileName = "Section" + pintDocumentNumber.ToString
 
@@ -465,9 +461,8 @@ Partial Public Class frmMainExplorer
                     SaveFileDialog1.InitialDirectory = My.Settings.HomeFolderPath
                     SaveFileDialog1.Filter = "Comma Separated Values File (*.csv)|*.csv|All Files (*.*)|*.*"
 
-                    SaveFileDialog1.ShowDialog()
-                    If Windows.Forms.DialogResult.OK Then
-                        rtbMainExplorerPreview.SaveFile(pstrTempFileName)
+                    If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                        rtbMainExplorerPreview.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
                         Return True
                     Else
                         Return False
@@ -482,9 +477,8 @@ Partial Public Class frmMainExplorer
         End Try
 
         If rtbMainExplorerPreview.TextLength > 0 And pbDownloaded = True Then
-            MessageBox.Show("Do you wish to save the current downloaded section?", "Save File?", _
-                MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If DialogResult = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Do you wish to save the current downloaded section?", "Save File?", _
+                MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 pintDocumentNumber = pintDocumentNumber + 1
                 pstrTempFileName = "Section" + pintDocumentNumber.ToString
 
@@ -492,9 +486,9 @@ Partial Public Class frmMainExplorer
                 SaveFileDialog1.InitialDirectory = My.Settings.HomeFolderPath
                 SaveFileDialog1.Filter = "Comma Separated Values File (*.csv)|*.csv|All Files (*.*)|*.*"
 
-                SaveFileDialog1.ShowDialog()
+                If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return False
 
-                rtbMainExplorerPreview.SaveFile(pstrTempFileName)
+                rtbMainExplorerPreview.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
                 Return True
             End If
         End If
@@ -553,7 +547,7 @@ Partial Public Class frmMainExplorer
                         Exit Do
                     End If
 
-                    pstrDataReceivedIn = pstrDataReceivedIn & pstrFirstBuffer
+                    pstrDataReceivedIn = pstrDataReceivedIn & pstrFirstBuffer & ThePort.NewLine
                     rtbMainExplorerPreview.Text = pstrDataReceivedIn
 
                 Loop

@@ -289,9 +289,9 @@ Partial Public Class frmMainExplorer
         strAppVer = My.Application.Info.Version.ToString
 
         Try
-            ' Only the value on the fourth line is compared with the running application's version
-            ' string.
-            If strAppVer < strDllVersion(1) Then
+            ' Only the value on the fourth line is compared with the running application's version,
+            ' part by part as numbers.
+            If New Version(strAppVer) < New Version(strDllVersion(1)) Then
                 strMsg = "An update is available. The current version of DataLink is: " & strDllVersion(1) & vbCrLf & _
                      "Your DataLink version is: " & strAppVer & vbCrLf & vbCrLf & _
                          "Do you wish to Update?"
@@ -359,7 +359,7 @@ Partial Public Class frmMainExplorer
         Dim key As Microsoft.Win32.RegistryKey = Nothing
         Dim sName As String = String.Empty
         Dim sVer As String = String.Empty
-        Dim strPattern As String = "[8-9]$[1]0$"
+        Dim strPattern As String = "[8-9]$|[1]0$"
         Dim iVerCheck As Integer = 0
 
         Try

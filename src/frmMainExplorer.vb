@@ -124,8 +124,8 @@ Imports System.Deployment.Application
     Public pstrTempFileName As String = "Section"
     Public pbDownloaded As Boolean = False
     Public pstringToPrint As String
-    Public pstrHomeFolderPath As String = My.Settings.ImportToFolderPath
-    Public pstrImportToFolderPath As String = My.Settings.HomeFolderPath
+    Public pstrHomeFolderPath As String = My.Settings.HomeFolderPath
+    Public pstrImportToFolderPath As String = My.Settings.ImportToFolderPath
     ''' <summary>
     ''' Field initializers run in declaration order, so this copies whatever pstrHomeFolderPath
     ''' holds at construction. Moving this line above that field would leave it Nothing, and later

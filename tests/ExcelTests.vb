@@ -87,8 +87,13 @@ Public Class ExcelTests
             Previewed("altered.csv").DownloadToolStripButtonAnalyzer.PerformClick()
             StringAssert.StartsWith("File Cannot Be Opened", d.Seen.Single)
         End Using
-        Microsoft.Win32.Registry.ClassesRoot.DeleteSubKeyTree("Excel.Application")
         Try
+            Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("Excel.Application\CurVer").SetValue("", "Excel.Application.9")
+            Using d As New Dialogs()
+                Previewed("section.csv").DownloadToolStripButtonAnalyzer.PerformClick()
+                StringAssert.StartsWith("Early Excel Version Found", d.Seen.Single)
+            End Using
+            Microsoft.Win32.Registry.ClassesRoot.DeleteSubKeyTree("Excel.Application")
             Using d As New Dialogs()
                 Previewed("section.csv").DownloadToolStripButtonAnalyzer.PerformClick()
                 StringAssert.StartsWith("Excel Not Found", d.Seen.Single)

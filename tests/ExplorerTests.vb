@@ -45,7 +45,9 @@ Public Class ExplorerTests
 
     <Test>
     Public Sub Job1_ClickingAFolderListsItsSections()
+        Global.NordaDex.My.Settings.ImportToFolderPath = mRiver
         RunExplorer(Sub(f)
+                        Assert.AreEqual(mRoot, f.TreeView.Nodes(0).Text)
                         Dim river As TreeNode = f.TreeView.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "River")
                         Raise(f.TreeView, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(river, MouseButtons.Left, 1, 0, 0))
                         Dim item As ListViewItem = f.ListViewSections.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "SECT01.CSV")
@@ -53,6 +55,8 @@ Public Class ExplorerTests
                                         item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Take(6).Select(Function(s) s.Text).ToArray())
                         Assert.AreEqual(2, f.ListViewSections.Items.Count)
                         Assert.AreSame(river, f.tvnTreeViewSelectedNode)
+                        f.ToolStripViewHomeButton.PerformClick()
+                        Assert.AreEqual(mRoot, f.TreeView.Nodes(0).Text)
                     End Sub)
     End Sub
 
@@ -173,6 +177,37 @@ Public Class ExplorerTests
                         Using image As Image = Image.FromFile(Path.Combine(mRoot, "SectionChart.png"))
                             Assert.AreEqual(f.ChartPreview2.Size, image.Size)
                         End Using
+                    End Sub)
+    End Sub
+
+    <Test>
+    Public Sub Job8_RenameFolderByEditingItsLabel()
+        For i As Integer = 1 To 40
+            Directory.CreateDirectory(Path.Combine(mRoot, "S" & i.ToString("00")))
+        Next
+        Directory.CreateDirectory(Path.Combine(mRoot, "Taken"))
+        RunExplorer(Sub(f)
+                        Dim river As TreeNode = f.TreeView.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "River")
+                        ' Types a new label for the node, as a click on the selected node lets the user.
+                        Dim rename = Sub(node As TreeNode, label As String)
+                                         f.TreeView.SelectedNode = node
+                                         node.BeginEdit()
+                                         f.TreeView.Controls.OfType(Of TextBox)().Single().Text = label
+                                         node.EndEdit(False)
+                                     End Sub
+                        Using New Dialogs()
+                            rename(f.TreeView.Nodes(0), "Home")
+                            Assert.AreEqual(mRoot, f.TreeView.Nodes(0).Text)
+                            ' A blank name and a failed rename keep the old label.
+                            rename(river, "")
+                            Assert.AreEqual("River", river.Text)
+                            rename(river, "Taken")
+                            Assert.AreEqual("River", river.Text)
+                            ' The folder at the top of the scrolled tree is renamed.
+                            f.TreeView.TopNode = f.TreeView.Nodes(0).LastNode
+                            rename(f.TreeView.TopNode, "Top")
+                        End Using
+                        Assert.IsTrue(Directory.Exists(Path.Combine(mRoot, "Top")))
                     End Sub)
     End Sub
 
