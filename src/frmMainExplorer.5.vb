@@ -380,6 +380,7 @@ Partial Public Class frmMainExplorer
             pstrWelcomeMsg = "Welcome to the LorbeTro DataLink program. " & _
                     "Please go to the Settings dialog and select your type of LorbeTro and select where you would like to look " & _
                     "for and save LorbeTro files."
+            MsgBox(pstrWelcomeMsg)
         End If
 
         'Set default application settings

@@ -35,6 +35,7 @@ Public Class DownloadTests
             .APPManualDownload = False
             .RemindToUpDateLater = False
             .ImportToFolderPath = mSaved
+            .HomeFolderPath = mSaved
             .WriteXMLDownloadLog = True
         End With
     End Sub

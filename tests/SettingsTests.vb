@@ -63,6 +63,7 @@ Public Class SettingsTests
     Public Sub DefaultsShowsAndOkSavesTheExplorersDefaults()
         Global.NordaDex.My.Settings.LorbeTroModel = "LorbeTro 5000"
         Global.NordaDex.My.Settings.UpdateInterval = "Every Day"
+        Global.NordaDex.My.Settings.FirstTimeStartup = False ' as after the first start, which greets the user
         Global.NordaDex.My.Settings.Save()
         Dim shownModel As String = Nothing
         Try

@@ -17,7 +17,7 @@ Public Class StartTests
             Global.NordaDex.My.MyApplication.Main(New String() {})
         End Using
         Assert.IsTrue(shown)
-        Assert.AreEqual(Global.NordaDex.My.Settings.ImportToFolderPath.TrimEnd("/"c), topNode.TrimEnd("/"c))
+        Assert.AreEqual(Global.NordaDex.My.Settings.HomeFolderPath.TrimEnd("/"c), topNode.TrimEnd("/"c))
         Assert.IsFalse(Global.NordaDex.My.Settings.FirstTimeStartup)
     End Sub
 
