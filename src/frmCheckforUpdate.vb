@@ -204,19 +204,19 @@ Public Class frmCheckforUpdate
             ' Catch below reports it.
             Dim lines As String() = Split(results, vbCrLf) 'separating each new line into an array
             Dim sizes As String() = Split(lines(0), ",") 'further seperating each value into its own array by pulling out the commas.
-            Dim remotefirsts As String() = Split(lines(1), ",")
-            Dim remotefirstaqp As String() = Split(lines(2), ",")
-            Dim remotefirsta5k As String() = Split(lines(3), ",")
+            Dim remoteapp As String() = Split(lines(1), ",")
+            Dim remoteaqp As String() = Split(lines(2), ",")
+            Dim remotea5k As String() = Split(lines(3), ",")
             Dim newdatalink As String() = Split(lines(4), ",")
 
             version = String.Format("Version {0}", My.Application.Info.Version.ToString)
 
             version = My.Application.Info.Version.ToString
 
-            My.Settings.APPLatestBootVersion = remotefirsts(1)
-            My.Settings.APPLatestFirmwareVersion = remotefirsts(2)
-            My.Settings.AQPLatestFirmwareVersion = remotefirstaqp(1)
-            My.Settings.A5KLatestFirmwareVersion = remotefirsta5k(1)
+            My.Settings.APPLatestBootVersion = remoteapp(1)
+            My.Settings.APPLatestFirmwareVersion = remoteapp(2)
+            My.Settings.AQPLatestFirmwareVersion = remoteaqp(1)
+            My.Settings.A5KLatestFirmwareVersion = remotea5k(1)
             My.Settings.DataLinkLatestVersion = newdatalink(1)
 
             html = "APPBoot:" & My.Settings.APPLatestBootVersion _
