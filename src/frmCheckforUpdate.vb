@@ -16,7 +16,7 @@ Public Class frmCheckforUpdate
     End Sub
 
 
-    Private Sub frmCheckforUpdate_Show(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub frmCheckforUpdate_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         Dim vDeployedCurrentVersion As String = Nothing
 
         Me.ProgressBarUpdate.PerformStep() 'Progress 2 of 10
