@@ -153,8 +153,7 @@ Public Class frmCheckforUpdate
                 ' are hidden.
                 Me.TableLayoutPanel2.Visible = False 'hide progress bar; not going to check for future updates.
 
-                Dim strPath As String = System.IO.Path.Combine(My.Settings.UpdateLocation, "datalinkreleasenotes.htm")
-                Me.LinkLabelPublish.Text = strPath
+                Me.LinkLabelPublish.Text = System.IO.Path.Combine(My.Settings.UpdateLocation, "datalinkreleasenotes.htm")
             End If
         Catch ex As Exception
             Msg = "There is a problem updating: " & ex.Message
@@ -243,8 +242,7 @@ Public Class frmCheckforUpdate
     End Sub
 
     Private Sub LinkLabelReleaseNotes_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelReleaseNotes.LinkClicked
-        Dim strPath As String = My.Settings.UpdateLocation & "datalinkreleasenotes.htm"
-        Me.WebBrowserCheckForUpdate.Navigate(strPath)
+        Me.WebBrowserCheckForUpdate.Navigate(My.Settings.UpdateLocation & "datalinkreleasenotes.htm")
         Me.Height = 500
         Me.Width = 700
     End Sub
