@@ -1,10 +1,9 @@
 Public NotInheritable Class frmDataLinkAboutBox
 
-    Private Sub AboutBox1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDataLinkAboutBox_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Set the title of the form.
         Dim applicationTitle As String
-        ' Despite its name, this holds the version string shown on the version label.
-        Dim ReleaseNotesLocation As String = Nothing
+        Dim applicationVersion As String = Nothing
         If My.Application.Info.Title <> "" Then
             applicationTitle = My.Application.Info.Title
         Else
@@ -19,13 +18,13 @@ Public NotInheritable Class frmDataLinkAboutBox
         ' must come before reading it.
         If System.Deployment.Application.ApplicationDeployment.IsNetworkDeployed Then
             ' Display version number for ClickOnce deployment.
-            ReleaseNotesLocation = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString
-            Me.LabelVersion.Text = "DataLink Network Deployed Version: " + ReleaseNotesLocation _
+            applicationVersion = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString
+            Me.LabelVersion.Text = "DataLink Network Deployed Version: " + applicationVersion _
                          + vbNewLine + "DataLink Application Version: " + My.Application.Info.Version.ToString
         Else
             ' Display version number for non-ClickOnce deployment.
-            ReleaseNotesLocation = My.Application.Info.Version.ToString
-                Me.LabelVersion.Text = "DataLink Application Version: " + ReleaseNotesLocation
+            applicationVersion = My.Application.Info.Version.ToString
+                Me.LabelVersion.Text = "DataLink Application Version: " + applicationVersion
         End If
         Me.LabelCopyright.Text = My.Application.Info.Copyright
         Me.LabelCompanyName.Text = My.Application.Info.CompanyName

@@ -256,7 +256,7 @@ Partial Public Class frmMainExplorer
     End Sub
 
 
-    Private Sub DownloadToolStripButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripViewOpenButton.Click, OpenToolStripMenuItem.Click
+    Private Sub ToolStripViewOpenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripViewOpenButton.Click, OpenToolStripMenuItem.Click
         Dim folderImportToPath As String = My.Settings.ImportToFolderPath
 
         Dim objStreamToSaveFile As System.IO.Stream = Nothing

@@ -338,11 +338,11 @@ Partial Public Class frmMainExplorer
     ''' Disposing the reader also closes the response stream.
     ''' </summary>
     Public Function ReadWebPage(ByVal url As String) As String
-        Dim rImage As HttpWebRequest = HttpWebRequest.Create(url)
-        Dim oStream As WebResponse = rImage.GetResponse
+        Dim oRequest As HttpWebRequest = HttpWebRequest.Create(url)
+        Dim oResponse As WebResponse = oRequest.GetResponse
         Dim strLine As String = ""
 
-        Using s As New StreamReader(oStream.GetResponseStream)
+        Using s As New StreamReader(oResponse.GetResponseStream)
             strLine = s.ReadToEnd
         End Using
 

@@ -157,7 +157,7 @@ Partial Public Class frmMainExplorer
     End Sub
 
     Private Sub RenameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameToolStripMenuItem.Click
-        Dim pstrFileToDelete As String = IO.Path.Combine(TreeView.SelectedNode.FullPath, ListViewSections.FocusedItem.Text)
+        Dim pstrFileToRename As String = IO.Path.Combine(TreeView.SelectedNode.FullPath, ListViewSections.FocusedItem.Text)
         Dim pstrMessage As String
         Dim pstrTitle As String
         Dim pstrDefaultText As String = ListViewSections.FocusedItem.Text
@@ -174,7 +174,7 @@ Partial Public Class frmMainExplorer
             If Not pstrReturnedValue = pstrDefaultText And Not pstrReturnedValue = "" Then
                 ' RenameFile takes only the new name, not a path. A name containing a folder part
                 ' raises ArgumentException, which is caught below.
-                My.Computer.FileSystem.RenameFile(pstrFileToDelete, pstrReturnedValue)
+                My.Computer.FileSystem.RenameFile(pstrFileToRename, pstrReturnedValue)
                 ListViewSections.FocusedItem.Text = pstrReturnedValue
                 rtbMainExplorerPreview.Clear()
             End If
