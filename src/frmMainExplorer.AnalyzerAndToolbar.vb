@@ -326,7 +326,7 @@ Partial Public Class frmMainExplorer
             Me.rtbMainExplorerPreview.Font = FontDialog1.Font
             My.Settings.frmMainExplorerRichTextBox1Font = FontDialog1.Font 'saves changes in Settings file for Assembly 
         Catch ex As Exception
-            Dim strStatus As String = "The selected font cannot be used." & Chr(13) & Chr(10) & ex.Message.ToString
+            Dim strStatus As String = "The selected font cannot be used." & Chr(13) & Chr(10) & ex.Message
             MsgBox(strStatus)
         End Try
     End Sub
@@ -339,9 +339,7 @@ Partial Public Class frmMainExplorer
         Me.PopulateTreeViewRoot()
         Me.PopulateTreeView()
 
-        Dim treeViewTopNode As System.Windows.Forms.TreeNode
-        treeViewTopNode = Me.TreeView.TopNode
-        Me.TreeNodeSelect(treeViewTopNode)
+        Me.TreeNodeSelect(Me.TreeView.TopNode)
 
         Me.TreeView.SelectedNode = Me.TreeView.TopNode
 
@@ -569,38 +567,38 @@ Partial Public Class frmMainExplorer
     Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         ' The help file is checked before calling ShowHelp, so a missing file produces a message
         ' instead of a help viewer error.
-        If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace.ToString) Then
+        If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace) Then
             Help.ShowHelp(Me, Me.HelpProviderMainExplorer.HelpNamespace, HelpNavigator.TableOfContents)
 
         Else
 
-            MsgBox("The DataLink Help file is not available. " & Me.HelpProviderMainExplorer.HelpNamespace.ToString)
+            MsgBox("The DataLink Help file is not available. " & Me.HelpProviderMainExplorer.HelpNamespace)
 
         End If
 
     End Sub
 
     Private Sub IndexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndexToolStripMenuItem.Click
-        If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace.ToString) Then
+        If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace) Then
 
             Help.ShowHelp(Me, Me.HelpProviderMainExplorer.HelpNamespace, HelpNavigator.Index)
 
         Else
 
-            MsgBox("The DataLink Help file is not available. " & Me.HelpProviderMainExplorer.HelpNamespace.ToString)
+            MsgBox("The DataLink Help file is not available. " & Me.HelpProviderMainExplorer.HelpNamespace)
 
         End If
 
     End Sub
 
     Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
-        If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace.ToString) Then
+        If File.Exists(Me.HelpProviderMainExplorer.HelpNamespace) Then
 
             Help.ShowHelp(Me, Me.HelpProviderMainExplorer.HelpNamespace, HelpNavigator.Find)
 
         Else
 
-            MsgBox("The Help file is not available. " & Me.HelpProviderMainExplorer.HelpNamespace.ToString)
+            MsgBox("The Help file is not available. " & Me.HelpProviderMainExplorer.HelpNamespace)
 
         End If
 

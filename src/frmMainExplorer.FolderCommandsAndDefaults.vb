@@ -130,7 +130,7 @@ Partial Public Class frmMainExplorer
 
         'If the user clicks the Save button, save the contents of the RichEditBox control.
         If pdlgResult = DialogResult.OK Then
-            pstrExtension = System.IO.Path.GetExtension(SaveFileDialog1.FileName.ToString())
+            pstrExtension = System.IO.Path.GetExtension(SaveFileDialog1.FileName)
 
             ' The extension is upper-cased so ".csv", ".Csv" and ".CSV" all take the same branch.
             ' A name without an extension gets an empty string and falls to Case Else.
@@ -234,10 +234,10 @@ Partial Public Class frmMainExplorer
 
         ' ShowHelp is called only when the help file exists, so a missing file produces a message
         ' instead of a failed help call.
-        If System.IO.File.Exists(Me.HelpProviderMainExplorer.HelpNamespace.ToString) Then
+        If System.IO.File.Exists(Me.HelpProviderMainExplorer.HelpNamespace) Then
             Help.ShowHelp(Me, Me.HelpProviderMainExplorer.HelpNamespace, HelpNavigator.TableOfContents)
         Else
-            MsgBox("The DataLink Help file is not available. " & Me.HelpProviderMainExplorer.HelpNamespace.ToString(), MsgBoxStyle.OkOnly, "Help File Missing")
+            MsgBox("The DataLink Help file is not available. " & Me.HelpProviderMainExplorer.HelpNamespace, MsgBoxStyle.OkOnly, "Help File Missing")
         End If
 
     End Sub
@@ -385,8 +385,8 @@ Partial Public Class frmMainExplorer
 
         'Set default application settings
         pstrAnalyzerPath = My.Application.Info.DirectoryPath & "\LorbeTro_Pro_Analyzer.xls"
-        pstrHomeFolderPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString
-        pstrImportToFolderPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString
+        pstrHomeFolderPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+        pstrImportToFolderPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         pstrPreviousPath = pstrHomeFolderPath
         pstrLorbeTroModel = "LorbeTro Pro Plus"
         My.Settings.LorbeTroModel = pstrLorbeTroModel

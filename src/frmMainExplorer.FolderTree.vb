@@ -75,7 +75,7 @@ Partial Public Class frmMainExplorer
 
         Dim Root As TreeNode = Nothing
 
-        Dim currentUserDirectory As New System.IO.DirectoryInfo(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString)
+        Dim currentUserDirectory As New System.IO.DirectoryInfo(My.Computer.FileSystem.SpecialDirectories.MyDocuments)
 
         Dim dirInfoRoot As New System.IO.DirectoryInfo(pstrCurrentRootPath)
         Dim strMsg As String = "No Message"
@@ -132,7 +132,7 @@ Partial Public Class frmMainExplorer
             Else
                 'This is the main current user's folder My Documents
                 Root = New TreeNode(currentUserDirectory.Name)
-                Root.Text = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString
+                Root.Text = My.Computer.FileSystem.SpecialDirectories.MyDocuments
                 strMsg = "Populating Tree with default user path" & Root.Text
                 tssStatus.Text = strMsg
 
@@ -195,7 +195,7 @@ Partial Public Class frmMainExplorer
 
         Dim Root As TreeNode = Nothing
 
-        Dim currentUserDirectory As New System.IO.DirectoryInfo(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString)
+        Dim currentUserDirectory As New System.IO.DirectoryInfo(My.Computer.FileSystem.SpecialDirectories.MyDocuments)
         Dim drives As System.IO.DriveInfo()
         Dim drive As System.IO.DriveInfo
         Dim dirInfoRoot As New System.IO.DirectoryInfo(pstrCurrentRootPath)
@@ -376,7 +376,7 @@ NoMore:
                     Exit Sub
                 End If
 
-                NewFolderName = e.Label.ToString
+                NewFolderName = e.Label
 
                 ' A blank name or one starting with "." is rejected, and CancelEdit puts the old
                 ' label back.

@@ -65,8 +65,7 @@ Partial Public Class frmMainExplorer
 
             ' Needs the tree filled above; an empty tree makes TopNode Nothing, and the error is
             ' only written to the log, never shown.
-            Dim TopNode As TreeNode = TreeView.TopNode
-            TreeNodeSelect(TopNode)
+            TreeNodeSelect(TreeView.TopNode)
             ' Both indexes are set so the top node shows the same image whether selected or not.
             TreeView.TopNode.SelectedImageIndex = 5
             TreeView.TopNode.ImageIndex = 5
@@ -120,7 +119,7 @@ Partial Public Class frmMainExplorer
         ' last check on day 0, the limit is day 7 and the prompt appears from day 8 on. At Startup
         ' uses -1, so a check made today still counts as overdue and the prompt shows at every
         ' start.
-        If Today > CDate(DateAdd(DateInterval.Day, UpdateFrequency, My.Settings.UpdateLastDate)) Then
+        If Today > DateAdd(DateInterval.Day, UpdateFrequency, My.Settings.UpdateLastDate) Then
 
             ' Zero days can only pass the test above with the At Startup interval, so it gets its
             ' own wording.
