@@ -428,7 +428,7 @@ Partial Public Class frmMainExplorer
         intWidth = 700
         intLocationX = 10
         intLocationY = 10
-        pLocationPoint = New Point(10, 10)
+        pLocationPoint = New Point(intLocationX, intLocationY)
 
         'Set the default screen and dialog locations and sizes.
 

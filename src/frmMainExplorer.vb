@@ -143,7 +143,7 @@ Imports System.Deployment.Application
     ''' it should not be read as proof that a drag is in progress.
     ''' </summary>
     Public ptvnTreeViewDragDropOriginNode As TreeNode
-    Public Msg As String 'Incoming serial port data as message string
+    Public Msg As String 'Message text for the log and message boxes
     Public pbDownloadThisSession As Boolean = False
 
     Public pintMaxVerticalQ As Integer = 5
