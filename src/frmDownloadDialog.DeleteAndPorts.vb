@@ -408,13 +408,13 @@ Partial Public Class frmDownloadDialog
         Return
     End Sub 'BackgroundWorkerScanPortsForProPlus_DoWork
 
-    Private Sub BackgroundWorkerAPPSearch_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerScanPortsForProPlus.ProgressChanged
+    Private Sub BackgroundWorkerScanPortsForProPlus_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerScanPortsForProPlus.ProgressChanged
         ' Update the user interface.
         lblDownLoadDialogStatus.Text = "Progress " & Now
 
         pgbToolStripDownload.Increment(1)
         Return
-    End Sub 'BackgroundWorkerAPPSearch_ProgressChanged
+    End Sub 'BackgroundWorkerScanPortsForProPlus_ProgressChanged
 
     Private Sub BackgroundWorkerAPPSearch_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerScanPortsForProPlus.RunWorkerCompleted, BackgroundWorkerAPPSearch.RunWorkerCompleted
         ' Runs when the thread has completed, 
@@ -556,7 +556,7 @@ Partial Public Class frmDownloadDialog
         pstrPortName = CType(cbxAQPCOMPort.SelectedItem.ToString(), String)
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvSectionList.CellContentClick
+    Private Sub dgvSectionList_CellContentClickOpenLink(sender As Object, e As DataGridViewCellEventArgs) Handles dgvSectionList.CellContentClick
         ' If this is the cell to click
         If IsANonHeaderLinkCell(e) Then
             ' Link cells open the file named in the cell. Button cells do nothing here.
@@ -625,7 +625,7 @@ Partial Public Class frmDownloadDialog
         Return Nothing
     End Function
 
-    Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelpIcon.Click
+    Private Sub btnHelpIcon_Click(sender As Object, e As EventArgs) Handles btnHelpIcon.Click
         ' Checking that the file exists first means a missing help file gives a clear message
         ' instead of a failed help window.
         If System.IO.File.Exists(DownloadHelpProvider1.HelpNamespace.ToString()) Then

@@ -215,10 +215,10 @@ Partial Public Class frmDownloadDialog
     End Sub
 
     ''' <summary>
-    ''' This handles Selecting, despite the name, so it runs on every attempt to change tabs. Models
-    ''' other than the Pro Plus are held on tab index 1.
+    ''' This runs on every attempt to change tabs. Models other than the Pro Plus are held on tab
+    ''' index 1.
     ''' </summary>
-    Private Sub tbcDownloadDialog_TabIndexChanged(sender As Object, e As System.EventArgs) Handles tbcDownloadDialog.Selecting
+    Private Sub tbcDownloadDialog_Selecting(sender As Object, e As System.EventArgs) Handles tbcDownloadDialog.Selecting
         If My.Settings.LorbeTroModel <> "LorbeTro Pro Plus" Then
             Me.tbcDownloadDialog.SelectedIndex = 1
         End If
@@ -661,7 +661,7 @@ Partial Public Class frmDownloadDialog
     Private Sub cbxUseSIDAsSubFolder_CheckedChanged(sender As Object, e As EventArgs) Handles cbxUseSIDAsSubFolder.CheckedChanged
         CreateSampleFilename()
     End Sub
-    Private Sub chkAID_CheckedChanged(sender As Object, e As EventArgs) Handles ckbxLorbeTroID.CheckedChanged
+    Private Sub ckbxLorbeTroID_CheckedChanged(sender As Object, e As EventArgs) Handles ckbxLorbeTroID.CheckedChanged
         CreateSampleFilename()
     End Sub
     Private Sub cbxDateTime_CheckedChanged(sender As Object, e As EventArgs) Handles cbxDateTime.CheckedChanged
