@@ -514,12 +514,12 @@ Partial Public Class frmDownloadDialog
     Private Sub ToolStripDropDownButtonBaudRate_Click(sender As Object, e As EventArgs)
         Dim btn As ToolStripDropDownButton = DirectCast(sender, ToolStripDropDownButton)
         Dim menu As ToolStripItem = btn
-        Dim strCOMPort As String = My.Settings.BaudRate.ToString
+        Dim strBaudRate As String = My.Settings.BaudRate.ToString
         Dim bintBaud As Int32 = My.Settings.BaudRate
-        strCOMPort = menu.Text
+        strBaudRate = menu.Text
         ' The menu text must be a plain integer, such as 9600, or Convert.ToInt32 throws.
-        My.Settings.BaudRate = Convert.ToInt32(strCOMPort)
-        MsgBox(strCOMPort)
+        My.Settings.BaudRate = Convert.ToInt32(strBaudRate)
+        MsgBox(strBaudRate)
         ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName.ToString
         ToolStripBaudRateStatusLabel2.Text = My.Settings.BaudRate.ToString
     End Sub

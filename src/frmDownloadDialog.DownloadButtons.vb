@@ -17,7 +17,7 @@ Partial Public Class frmDownloadDialog
         Dim bSuccess As Boolean = False
         Dim intTimeout As Integer = 20
         Dim Parent As TreeNode = Nothing
-        Dim user As String = Nothing
+        Dim strFilePath As String = Nothing
         Dim strDownloadText As String = Nothing
 
         ' The prompt has to come before the Data View is cleared below, or unsaved text from the
@@ -85,21 +85,21 @@ Partial Public Class frmDownloadDialog
                     WriteToXMLDownloadLog2("LorbeTro5000", "StartElement", True)
                     ' The first argument to SaveDownloadedFile is True for the Pro and Pro Plus
                     ' branches and False for the 5000 and generic branches.
-                    SaveDownloadedFile(False, Nothing, Nothing, user)
+                    SaveDownloadedFile(False, Nothing, Nothing, strFilePath)
                     WriteToTXTDownloadLog("</LorbeTro5000>", False)
                     WriteToXMLDownloadLog2("LorbeTro5000", "EndElement", True)
 
                 ElseIf strDownloadText.Contains("LorbeTro Pro Plus") = True Then
                     WriteToTXTDownloadLog("<LorbeTroProPlus>", False)
                     WriteToXMLDownloadLog2("LorbeTroProPlus", "StartElement", True)
-                    SaveDownloadedFile(True, tbxSaveToFolder.Text, Nothing, user)
+                    SaveDownloadedFile(True, tbxSaveToFolder.Text, Nothing, strFilePath)
                     WriteToTXTDownloadLog("</LorbeTroProPlus>", False)
                     WriteToXMLDownloadLog2("LorbeTroProPlus", "EndElement", True)
 
                 ElseIf strDownloadText.Contains("LorbeTro Pro") = True Then
                     WriteToTXTDownloadLog("<LorbeTroPro>", False)
                     WriteToXMLDownloadLog2("LorbeTroPro", "StartElement", True)
-                    SaveDownloadedFile(True, tbxSaveToFolder.Text, Nothing, user)
+                    SaveDownloadedFile(True, tbxSaveToFolder.Text, Nothing, strFilePath)
                     WriteToTXTDownloadLog("</LorbeTroPro>", False)
                     WriteToXMLDownloadLog2("LorbeTroPro", "EndElement", True)
 
@@ -127,7 +127,7 @@ Partial Public Class frmDownloadDialog
                 Me.btnSave.Enabled = False
                 Me.lblDownLoadDialogStatus.Text = "Download Complete. Download saved to: "
                 Me.LinkLabelFileLink.Visible = True
-                Me.LinkLabelFileLink.Text = user
+                Me.LinkLabelFileLink.Text = strFilePath
             Else
                 Me.btnSave.Visible = True
                 Me.btnSave.Enabled = True
@@ -246,11 +246,11 @@ Partial Public Class frmDownloadDialog
         Dim bGotPortLock As Boolean = False
         Dim strDownloadText As String = Nothing
         strDownloadSelectStatus = "Download Status: " & vbCrLf
-        Dim strFullPath, strShortPath As String
-        Dim strUser, tempString As String
+        Dim strFullPath, strSaveStatus As String
+        Dim strFilePath, tempString As String
         strFullPath = Nothing
-        strShortPath = Nothing
-        Dim tempResultsOKFiles As String = Nothing
+        strSaveStatus = Nothing
+        Dim strProblemStatus As String = Nothing
         ' Save-all and skip-all choices last for one batch only.
         pbSaveAll = False
         pbSkipAll = False
@@ -348,34 +348,34 @@ Partial Public Class frmDownloadDialog
                         Msg = "Saving Section: " & intSectionNumber.ToString
                         tssDownloadDialogStatus.Text = Msg
                         pbIsDownloadSaved = True
-                        bSaveSuccessful = SaveDownloadedFile(True, strFullPath, strShortPath, strUser)
+                        bSaveSuccessful = SaveDownloadedFile(True, strFullPath, strSaveStatus, strFilePath)
 
 
                         If bSaveSuccessful = True Then
-                            Msg = "Successfully Saved Section Number" & intSectionNumber.ToString & " : " & strShortPath
+                            Msg = "Successfully Saved Section Number" & intSectionNumber.ToString & " : " & strSaveStatus
                             strDownloadSelectStatus = strDownloadSelectStatus & Msg & vbCrLf
                             ' Light green marks a saved row. Unchecking it keeps a second run from
                             ' downloading it again.
                             Me.dgvSectionList.Rows(iRow).Cells(0).Style.BackColor = Drawing.Color.LightGreen
                             dgvSectionList.Rows(iRow).Cells(6).Value = False
-                            dgvSectionList.Rows(iRow).Cells(7).Value = strUser
+                            dgvSectionList.Rows(iRow).Cells(7).Value = strFilePath
                             Me.dgvSectionList.Refresh()
                             intDownloadedCount = intDownloadedCount + 1
                             ' The explorer is refreshed only when the saved location matches the
                             ' text in its status bar.
-                            If strUser = frmMainExplorer.tssStatus.Text Then
+                            If strFilePath = frmMainExplorer.tssStatus.Text Then
                                 frmMainExplorer.ToolStripViewButtonRefresh.PerformClick()
                             End If
                         Else
                             ' Gray marks a row that was downloaded but not saved. Dark gray below
                             ' marks a row that was not downloaded.
                             Me.dgvSectionList.Rows(iRow).Cells(0).Style.BackColor = Color.Gray
-                            strDownloadSelectStatus = strDownloadSelectStatus & "Unable to Save Section Number " & intSectionNumber.ToString & " : " & strShortPath & vbCrLf
+                            strDownloadSelectStatus = strDownloadSelectStatus & "Unable to Save Section Number " & intSectionNumber.ToString & " : " & strSaveStatus & vbCrLf
                             Msg = strDownloadSelectStatus
                             ' This holds the whole status so far, successes included. Any value at
                             ' all means at least one row failed, which triggers the problem box
                             ' after the loop.
-                            tempResultsOKFiles = strDownloadSelectStatus
+                            strProblemStatus = strDownloadSelectStatus
                             MainModule.WriteToLog(Msg, False)
                             dgvSectionList.Rows(iRow).Cells(7).Value = "Not Saved"
                         End If
@@ -385,7 +385,7 @@ Partial Public Class frmDownloadDialog
                         dgvSectionList.Rows(iRow).Cells(7).Value = "Not Downloaded"
                         Msg = strDownloadSelectStatus
                         MainModule.WriteToLog(Msg, False)
-                        tempResultsOKFiles = strDownloadSelectStatus
+                        strProblemStatus = strDownloadSelectStatus
                     End If
 
                 Else
@@ -420,8 +420,8 @@ Partial Public Class frmDownloadDialog
 
             ' Comparing a string to Nothing treats Nothing as an empty string, so an empty value
             ' also means no problems.
-            If tempResultsOKFiles <> Nothing Then
-                Msg = "There were problems downloading or saving some sections: " & vbCrLf & tempResultsOKFiles
+            If strProblemStatus <> Nothing Then
+                Msg = "There were problems downloading or saving some sections: " & vbCrLf & strProblemStatus
                 MsgBox(Msg, MsgBoxStyle.OkOnly, "Download Problems")
             End If
 

@@ -30,7 +30,7 @@ Partial Public Class frmDownloadDialog
         Dim strSVR, strSVR2 As String
         ' This holds the value returned to the caller. It starts as "FAILURE" so an early error
         ' still returns that.
-        Dim InfoTemperatureValue As String = "FAILURE"
+        Dim strVersionReport As String = "FAILURE"
         Dim strCOMport As String
         '
         ' Initialize status flags to either FAILURE OR
@@ -74,7 +74,7 @@ Partial Public Class frmDownloadDialog
 
             ToolStripStatusDownloadCOMPortLabel2.Text = strCOMport
             ToolStripStatusDownloadCOMPortLabel2.ForeColor = Color.Black
-            InfoTemperatureValue = LookForProPlusOnCOMPort(strCOMport, Me.pcmdSendVersionReport, bFound)
+            strVersionReport = LookForProPlusOnCOMPort(strCOMport, Me.pcmdSendVersionReport, bFound)
             If bFound = True Then
                 pbIsProPlus = True
                 ToolStripStatusDownloadCOMPortLabel2.ForeColor = Color.Green
@@ -86,7 +86,7 @@ Partial Public Class frmDownloadDialog
                 ' A device found on the default port is saved as the default port for the next
                 ' run.
                 My.Settings.PortName = Me.pstrPortName
-                Me.pcolAPPVersionReportString.Add(InfoTemperatureValue)
+                Me.pcolAPPVersionReportString.Add(strVersionReport)
                 Me.pcolAPPCOMPort.Add(strCOMport)
             Else
                 strMsg = "NOT found on default port " & strCOMport & ". Looking on more ports ..."
@@ -127,10 +127,10 @@ Partial Public Class frmDownloadDialog
                         tssDownloadDialogStatus.Text = strMsg
                         ' bAPPFound is overwritten for every port probed. The overall result is
                         ' set after the loop from pbIsProPlus.
-                        InfoTemperatureValue = LookForProPlusOnCOMPort(port, Me.pcmdSendVersionReport, bAPPFound)
+                        strVersionReport = LookForProPlusOnCOMPort(port, Me.pcmdSendVersionReport, bAPPFound)
                         If bAPPFound = False Then
                             ToolStripStatusDownloadCOMPortLabel2.ForeColor = Color.Red
-                            strMsg = "LorbeTro Pro Plus NOT found on " & port & " / Version Report: " & InfoTemperatureValue
+                            strMsg = "LorbeTro Pro Plus NOT found on " & port & " / Version Report: " & strVersionReport
                             MainModule.WriteToLog(strMsg, False)
                             WaitDoEvents(DateAndTime.Timer, 0.5)
                         Else
@@ -139,7 +139,7 @@ Partial Public Class frmDownloadDialog
                             strAPPFoundCOMPort = port
                             strMsg = "LorbeTro Pro Plus WAS found on " & port
                             MainModule.WriteToLog(strMsg, False)
-                            Me.pcolAPPVersionReportString.Add(InfoTemperatureValue)
+                            Me.pcolAPPVersionReportString.Add(strVersionReport)
                             Me.pcolAPPCOMPort.Add(strAPPFoundCOMPort)
                         End If
                     End If
@@ -175,14 +175,14 @@ Partial Public Class frmDownloadDialog
                     cbxLorbeTroID.Enabled = False
                 End If
                 'Choose the first LorbeTro Pro Plus of the list, i.e. index = 1
-                InfoTemperatureValue = pcolAPPVersionReportString.Item(1).ToString
+                strVersionReport = pcolAPPVersionReportString.Item(1).ToString
                 strAPPFoundCOMPort = pcolAPPCOMPort.Item(1).ToString
                 Me.pstrPortName = pcolAPPCOMPort.Item(1).ToString
                 My.Settings.PortName = pcolAPPCOMPort.Item(1).ToString
-                strSplitSVR = ParseVersionReport(InfoTemperatureValue)
+                strSplitSVR = ParseVersionReport(strVersionReport)
                 My.Settings.PortName = pcolAPPCOMPort.Item(1).ToString
                 ToolStripStatusDownloadCOMPortLabel2.ForeColor = Color.Green
-                strMsg = "My.Settings.PortName and pstrPortname set to " & strAPPFoundCOMPort & " / Version Report: " & InfoTemperatureValue
+                strMsg = "My.Settings.PortName and pstrPortname set to " & strAPPFoundCOMPort & " / Version Report: " & strVersionReport
                 MainModule.WriteToLog(strMsg, False)
                 bAPPFound = True
                 Me.lblSerialNumber.Text = strSplitSVR(4).ToString
@@ -191,7 +191,7 @@ Partial Public Class frmDownloadDialog
                 ' above.
                 cbxLorbeTroID.SelectedIndex = 0
             Else
-                InfoTemperatureValue = "FAILURE"
+                strVersionReport = "FAILURE"
                 ToolStripStatusDownloadCOMPortLabel2.ForeColor = Color.Red
                 bAPPFound = False
             End If
@@ -206,7 +206,7 @@ Partial Public Class frmDownloadDialog
             MainModule.WriteToLog(strMsg, False)
             strMsg = "There was a problem searching for an LorbeTro Pro Plus"
         End Try
-        ScanPortsforProPlus = InfoTemperatureValue
+        ScanPortsforProPlus = strVersionReport
     End Function
 
     ''' <summary>

@@ -178,7 +178,7 @@ Partial Public Class frmDownloadDialog
         Dim bGotList As Boolean = False
 
         Dim strVersionReport As String = Nothing
-        Dim SectionArray As Array = Nothing
+        Dim VersionReportArray As Array = Nothing
 
         Me.Cursor = Cursors.AppStarting
 
@@ -200,14 +200,14 @@ Partial Public Class frmDownloadDialog
 
             If bGotList Then
 
-                SectionArray = ParseVersionReport(strVersionReport)
+                VersionReportArray = ParseVersionReport(strVersionReport)
                 ' Needs a version report with at least six comma-separated fields. Fewer raises an
                 ' exception that nothing here catches. Strings.Left returns the whole ID if it is
                 ' shorter than 15 characters.
-                lblSerialNumber.Text = SectionArray(4).ToString
+                lblSerialNumber.Text = VersionReportArray(4).ToString
                 ' The list is a DropDownList, so the ID is shown by making it the one item.
                 cbxLorbeTroID.Items.Clear()
-                cbxLorbeTroID.SelectedIndex = cbxLorbeTroID.Items.Add(Trim(Strings.Left(SectionArray(5).ToString, 15)))
+                cbxLorbeTroID.SelectedIndex = cbxLorbeTroID.Items.Add(Trim(Strings.Left(VersionReportArray(5).ToString, 15)))
 
             Else
 
@@ -278,7 +278,7 @@ Partial Public Class frmDownloadDialog
 
         Dim stringReceivedData As String = Nothing
 
-        Dim TotalReceivedSeconds As Integer
+        Dim TotalFields As Integer
         Dim SectionNumber As Integer
         Dim TotalSections As Integer
 
@@ -405,12 +405,12 @@ Partial Public Class frmDownloadDialog
                     ' front below.
                     SectionArray = Split(ReceiveSection.Value.ToString + ",True", ",")
 
-                    TotalReceivedSeconds = SectionArray.Length
+                    TotalFields = SectionArray.Length
 
                     ' Rebuilds the row with each field trimmed, e.g. "4, Mill Creek ,12" becomes
                     ' "4,Mill Creek,12,True". A comma inside a field still splits it into separate
                     ' cells.
-                    For i = 0 To TotalReceivedSeconds - 1
+                    For i = 0 To TotalFields - 1
 
                         If i = 0 Then
                             SectionValue = Trim(SectionArray(i).ToString)
@@ -510,7 +510,7 @@ Partial Public Class frmDownloadDialog
     End Function
     Public Function ParseVersionReport(strVersionReport As String) As Array
 
-        Dim SectionArray As Array = Nothing
+        Dim VersionReportArray As Array = Nothing
 
         Dim e As XElement = Nothing
 
@@ -522,14 +522,14 @@ Partial Public Class frmDownloadDialog
             strVersionReport = Replace(strVersionReport, "<vr>", "")
             strVersionReport = Replace(strVersionReport, "</vr>", "")
 
-            SectionArray = Split(strVersionReport, ",")
+            VersionReportArray = Split(strVersionReport, ",")
 
         Catch ex As Exception
             Msg = "ParseVersionReport: " & strVersionReport & " / " & ex.Message
             WriteToLog(Msg, False)
         End Try
 
-        Return SectionArray
+        Return VersionReportArray
 
     End Function
     ''' <summary>
@@ -629,33 +629,33 @@ Partial Public Class frmDownloadDialog
     ''' </summary>
     Public Function CompareProPlusVersion(strAPPVersionReport As String) As Boolean
 
-        Dim SectionArray As Array = Nothing
+        Dim VersionReportArray As Array = Nothing
         Dim strBootVersion As String
         Dim strFirmwareVersion As String
-        Dim bVersionMisMatch As Boolean
+        Dim bDoNotShowAgain As Boolean
         Dim iVersionCount As Integer = 0
         Dim strBootMsg As String = Nothing
         Dim strFirmwareMsg As String = Nothing
-        Dim fLO As New frmMessageDialog
+        Dim dlgVersionWarning As New frmMessageDialog
         Dim fSTR2 As String
         Dim fMSG As String
         Dim fSTR1 As String
         Dim fBTN1 As String
         Dim fBTN2 As String
 
-        bVersionMisMatch = False
+        bDoNotShowAgain = False
 
         ' Once the user opts out, RemindToUpDateLater stays False and no version check runs again.
         If My.Settings.RemindToUpDateLater = True Then
 
             Try
 
-                SectionArray = ParseVersionReport(strAPPVersionReport)
+                VersionReportArray = ParseVersionReport(strAPPVersionReport)
 
                 ' Field 1 of the version report is the boot version and field 2 the firmware
                 ' version. A report with fewer than three fields lands in the Catch.
-                strBootVersion = SectionArray(1)
-                strFirmwareVersion = SectionArray(2)
+                strBootVersion = VersionReportArray(1)
+                strFirmwareVersion = VersionReportArray(2)
 
                 Msg = "Version Report: " & strAPPVersionReport & "Boot/Firmware: " & strBootVersion & "/" & strFirmwareVersion
                 WriteToLog(Msg, False)
@@ -697,21 +697,21 @@ Partial Public Class frmDownloadDialog
                     fBTN1 = "OK"
                     fBTN2 = "Cancel"
 
-                    fLO.propMessageText = fMSG
-                    fLO.propDialogText = fSTR1
-                    fLO.propCheckBoxText = fSTR2
-                    fLO.propOKButtonText = fBTN1
-                    fLO.propCancelButtonText = fBTN2
+                    dlgVersionWarning.propMessageText = fMSG
+                    dlgVersionWarning.propDialogText = fSTR1
+                    dlgVersionWarning.propCheckBoxText = fSTR2
+                    dlgVersionWarning.propOKButtonText = fBTN1
+                    dlgVersionWarning.propCancelButtonText = fBTN2
 
-                    fLO.ShowDialog()
+                    dlgVersionWarning.ShowDialog()
 
                     ' The checkbox is read before the result is checked, but Cancel or closing the
                     ' dialog exits the Try before the setting is saved. The opt-out only sticks
                     ' when OK is clicked.
-                    bVersionMisMatch = fLO.propChecked
+                    bDoNotShowAgain = dlgVersionWarning.propChecked
 
 
-                    Select Case fLO.DialogResult
+                    Select Case dlgVersionWarning.DialogResult
 
                         Case Windows.Forms.DialogResult.OK
 
@@ -725,7 +725,7 @@ Partial Public Class frmDownloadDialog
 
                     End Select
 
-                    If bVersionMisMatch = True Then
+                    If bDoNotShowAgain = True Then
 
                         My.Settings.RemindToUpDateLater = False
 
@@ -743,7 +743,7 @@ Partial Public Class frmDownloadDialog
 
         End If
 
-        fLO.Dispose()
+        dlgVersionWarning.Dispose()
         ' Returns True on every path, whether or not a mismatch was found or the dialog was shown.
         Return True
 
