@@ -472,7 +472,7 @@ Partial Public Class frmDownloadDialog
         ' saved rate, which stays unchanged.
         My.Settings.PortName = cbxCOMPorts.SelectedItem.ToString
         btnCloseCOMPort.Text = "Close " & My.Settings.PortName
-        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName.ToString
+        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName
         ToolStripBaudRateStatusLabel2.Text = My.Settings.BaudRate.ToString
 
     End Sub
@@ -507,7 +507,7 @@ Partial Public Class frmDownloadDialog
         strCOMPort = btn.Text
         My.Settings.PortName = strCOMPort
         MsgBox(strCOMPort)
-        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName.ToString
+        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName
         ToolStripBaudRateStatusLabel2.Text = My.Settings.BaudRate.ToString
     End Sub
 
@@ -520,7 +520,7 @@ Partial Public Class frmDownloadDialog
         ' The menu text must be a plain integer, such as 9600, or Convert.ToInt32 throws.
         My.Settings.BaudRate = Convert.ToInt32(strBaudRate)
         MsgBox(strBaudRate)
-        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName.ToString
+        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName
         ToolStripBaudRateStatusLabel2.Text = My.Settings.BaudRate.ToString
     End Sub
 
@@ -551,9 +551,9 @@ Partial Public Class frmDownloadDialog
     Private Sub cbxAQPCOMPort_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxAQPCOMPort.SelectedIndexChanged
         ' The same port is written to all three places so the AQP setting, the general setting and
         ' the current port agree.
-        My.Settings.AQPPortName = CType(cbxAQPCOMPort.SelectedItem.ToString(), String)
-        My.Settings.PortName = CType(cbxAQPCOMPort.SelectedItem.ToString(), String)
-        pstrPortName = CType(cbxAQPCOMPort.SelectedItem.ToString(), String)
+        My.Settings.AQPPortName = cbxAQPCOMPort.SelectedItem.ToString()
+        My.Settings.PortName = cbxAQPCOMPort.SelectedItem.ToString()
+        pstrPortName = cbxAQPCOMPort.SelectedItem.ToString()
     End Sub
 
     Private Sub dgvSectionList_CellContentClickOpenLink(sender As Object, e As DataGridViewCellEventArgs) Handles dgvSectionList.CellContentClick
@@ -628,11 +628,10 @@ Partial Public Class frmDownloadDialog
     Private Sub btnHelpIcon_Click(sender As Object, e As EventArgs) Handles btnHelpIcon.Click
         ' Checking that the file exists first means a missing help file gives a clear message
         ' instead of a failed help window.
-        If System.IO.File.Exists(DownloadHelpProvider1.HelpNamespace.ToString()) Then
-            Dim hn As HelpNavigator = HelpNavigator.Topic
-            Help.ShowHelp(Me, DownloadHelpProvider1.HelpNamespace, hn, "Downloading Section Measurements")
+        If System.IO.File.Exists(DownloadHelpProvider1.HelpNamespace) Then
+            Help.ShowHelp(Me, DownloadHelpProvider1.HelpNamespace, HelpNavigator.Topic, "Downloading Section Measurements")
         Else
-            MsgBox("The DataLink Help file is not available. " & DownloadHelpProvider1.HelpNamespace.ToString, vbExclamation, "Help File Missing")
+            MsgBox("The DataLink Help file is not available. " & DownloadHelpProvider1.HelpNamespace, vbExclamation, "Help File Missing")
         End If
     End Sub
 
@@ -640,12 +639,10 @@ Partial Public Class frmDownloadDialog
     Public Sub WriteToTXTDownloadLog(ByVal strWriteLine As String, Optional ByVal bWriteToLogFileOveride As Boolean = False)
         ' Writes only when the WriteXMLDownloadLog setting is on, whatever the override flag says.
         If My.Settings.WriteXMLDownloadLog Then
-            Dim pstrTXTDownloadLogPath As String = Me.pTXTDataLinkDownloadLogPath
-            Dim str As String = strWriteLine & vbNewLine
             Try
                 ' The True argument appends, creating the file if it does not exist. A failure is
                 ' logged to the main log and not rethrown.
-                My.Computer.FileSystem.WriteAllText(pstrTXTDownloadLogPath, str, True)
+                My.Computer.FileSystem.WriteAllText(Me.pTXTDataLinkDownloadLogPath, strWriteLine & vbNewLine, True)
             Catch ex As Exception
                 WriteToLog("WriteToXMLDownloadLog:" & ex.Message, False)
             End Try

@@ -17,7 +17,7 @@ Partial Public Class frmDownloadDialog
                 Me.Cursor = Cursors.WaitCursor
 
                 Try
-                    mFilePath = CType(LinkLabelFileLink.Text, String)
+                    mFilePath = LinkLabelFileLink.Text
 
                     ' Only the last three letters are tested, ignoring case, so "run.csv" and
                     ' "RUN.CSV" both open the section viewer. The status texts never end in CSV.
@@ -59,7 +59,7 @@ Partial Public Class frmDownloadDialog
         tbxSaveToFolder.Text = My.Settings.ImportToFolderPath
         Call ModelTypeSetup()
 
-        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName.ToString
+        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName
         ToolStripBaudRateStatusLabel2.Text = My.Settings.BaudRate.ToString
         CreateSampleFilename()
     End Sub

@@ -482,7 +482,7 @@ Partial Public Class frmDownloadDialog
                             ' Convert strArray to a structure so it can be sent as a byRef parameters
                             '
                             strMsgDlgBoxText = "A file with the name: " & Me.pstrTempFileName & ControlChars.CrLf &
-                                            "already exists in the folder: " & Me.tbxSaveToFolder.Text.ToString & _
+                                            "already exists in the folder: " & Me.tbxSaveToFolder.Text & _
                                             ControlChars.CrLf & ControlChars.CrLf & "Do you wish to replace it?"
                             strMsgTitleText = "File Already Exists"
                             strMsgChkBoxText = "Do the same for all existing files"

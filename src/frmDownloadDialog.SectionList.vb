@@ -164,7 +164,7 @@ Partial Public Class frmDownloadDialog
         tbxSaveToFolder.Text = My.Settings.ImportToFolderPath
         Call ModelTypeSetup()
 
-        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName.ToString
+        ToolStripStatusDownloadCOMPortLabel2.Text = My.Settings.PortName
         ToolStripBaudRateStatusLabel2.Text = My.Settings.BaudRate.ToString
 
     End Sub
@@ -289,7 +289,6 @@ Partial Public Class frmDownloadDialog
         Dim ReceivedRowString As String
 
         Dim ReceiveSection As Object = Nothing
-        Dim SectionValue As Object = Nothing
 
         Dim i As Integer
 
@@ -413,11 +412,9 @@ Partial Public Class frmDownloadDialog
                     For i = 0 To TotalFields - 1
 
                         If i = 0 Then
-                            SectionValue = Trim(SectionArray(i).ToString)
-                            ReceivedRowString = SectionValue.ToString
+                            ReceivedRowString = Trim(SectionArray(i).ToString)
                         Else
-                            SectionValue = ReceivedRowString & "," & Trim(SectionArray(i).ToString)
-                            ReceivedRowString = SectionValue.ToString
+                            ReceivedRowString = ReceivedRowString & "," & Trim(SectionArray(i).ToString)
                         End If
 
                     Next i
@@ -427,7 +424,7 @@ Partial Public Class frmDownloadDialog
                     ' made a Boolean: Mono's grid draws a tick only for True, not for the text.
                     dgvSectionList.Rows(dgvSectionList.Rows.Add(Split(ReceivedRowString, ","))).Cells(6).Value = True
 
-                    ReturnString = "Adding Section List Row:" & ReceivedRowString.ToString
+                    ReturnString = "Adding Section List Row:" & ReceivedRowString
 
                     WriteToLog(ReturnString, False)
 
@@ -637,11 +634,6 @@ Partial Public Class frmDownloadDialog
         Dim strBootMsg As String = Nothing
         Dim strFirmwareMsg As String = Nothing
         Dim dlgVersionWarning As New frmMessageDialog
-        Dim fSTR2 As String
-        Dim fMSG As String
-        Dim fSTR1 As String
-        Dim fBTN1 As String
-        Dim fBTN2 As String
 
         bDoNotShowAgain = False
 
@@ -691,17 +683,11 @@ Partial Public Class frmDownloadDialog
 
                 If iVersionCount > 0 Then
 
-                    fMSG = Msg
-                    fSTR1 = "Your LorbeTro needs to be Updated"
-                    fSTR2 = "Do not show this warning again"
-                    fBTN1 = "OK"
-                    fBTN2 = "Cancel"
-
-                    dlgVersionWarning.propMessageText = fMSG
-                    dlgVersionWarning.propDialogText = fSTR1
-                    dlgVersionWarning.propCheckBoxText = fSTR2
-                    dlgVersionWarning.propOKButtonText = fBTN1
-                    dlgVersionWarning.propCancelButtonText = fBTN2
+                    dlgVersionWarning.propMessageText = Msg
+                    dlgVersionWarning.propDialogText = "Your LorbeTro needs to be Updated"
+                    dlgVersionWarning.propCheckBoxText = "Do not show this warning again"
+                    dlgVersionWarning.propOKButtonText = "OK"
+                    dlgVersionWarning.propCancelButtonText = "Cancel"
 
                     dlgVersionWarning.ShowDialog()
 
