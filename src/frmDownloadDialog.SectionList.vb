@@ -516,7 +516,7 @@ Partial Public Class frmDownloadDialog
             ' Removes the vr tags wherever they occur, then splits on commas: "<vr>a,b,c</vr>"
             ' gives {"a","b","c"}. The field count is not checked. Returns Nothing only if an
             ' exception was caught.
-            strVersionReport = Replace(strVersionReport, "<vr>", "")
+            strVersionReport = Replace(strVersionReport, pcmdVersionReport, "")
             strVersionReport = Replace(strVersionReport, "</vr>", "")
 
             VersionReportArray = Split(strVersionReport, ",")

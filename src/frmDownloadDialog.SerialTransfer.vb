@@ -19,16 +19,14 @@ Partial Public Class frmDownloadDialog
         'Timeout settings for the first line and for subsequent lines after the first.
         'The initial timeout is the one used when the user selects the WaveX command and needs some time to react. They also have time to select a CSV range.
         Dim intInitialTimeout As Integer = intInitialWaitSeconds * 1000 'Convert seconds to milliseconds
-        'Long string of CSV data can potentially be 350 lines long.
-        Dim intSubsequentTimeout As Integer = 300
         Dim intDelayTime As Integer = 1
         ' Start Status message and last line counter.
         tssDownloadDialogStatus.Text = "Waiting to receive data ... "
         pintLineCount = 0
         'Display spinning updating icon in Status Bar.
         pbxDownloadDialogWaitAnime.Visible = True
-        ' Initialize progress bar.
-        pgbToolStripDownload.Maximum = intSubsequentTimeout
+        ' Initialize progress bar. Long CSV data can potentially be 350 lines long.
+        pgbToolStripDownload.Maximum = pintMaxLines
         Me.Cursor = Cursors.WaitCursor
         Try
             ' The port object is disposed when this block is left, including when a read throws.
