@@ -125,7 +125,7 @@ Partial Friend Class frmMainUpdate
                     lstEndRecords.Add(strLine)
                 End If
             Next
-            alDataRecords.Sort(New myHexAddressClass())
+            alDataRecords.Sort(New HexAddressComparer())
             lstHexLines.AddRange(alDataRecords.Cast(Of String))
             lstHexLines.AddRange(lstEndRecords)
             File.WriteAllLines(strOutFile, lstHexLines)

@@ -8,7 +8,7 @@ Imports System.Collections
 
 ' Summary:
 '     A class to compare two addresses in a hex file.
-Public Class myHexAddressClass
+Public Class HexAddressComparer
     Implements IComparer
 
     ''' <summary>
@@ -18,11 +18,9 @@ Public Class myHexAddressClass
     Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
     
         'Return the result of the CaseInsensitiveComparer class.
-        Dim arter As New CaseInsensitiveComparer()
+        Dim comparer As New CaseInsensitiveComparer()
         ' A Nothing item or text shorter than eight characters throws here.
-        Dim result As Integer = arter.Compare(x.ToString().Substring(4, 4), y.ToString().Substring(4, 4))
-        
-        Return result
+        Return comparer.Compare(x.ToString().Substring(4, 4), y.ToString().Substring(4, 4))
     End Function
 
 End Class
