@@ -69,13 +69,13 @@ Partial Friend Class frmMainUpdate
         ' This port always runs at 9600 baud, regardless of the baud-rate box or
         ' My.Settings.BaudRate. It is closed when the Using block ends, including when an
         ' exception leaves the block.
-        Using SerialPortUpdate = My.Computer.Ports.OpenSerialPort(pstrPortName)
-            SerialPortUpdate.BaudRate = 9600
-            SerialPortUpdate.Handshake = Handshake.None
-            SerialPortUpdate.DtrEnable = True
-            SerialPortUpdate.RtsEnable = True
-            SerialPortUpdate.WriteTimeout = 1000
-            SerialPortUpdate.ReadTimeout = 5000 'Longer time for reading first line because of instrument delay
+        Using SerialPortEmulator = My.Computer.Ports.OpenSerialPort(pstrPortName)
+            SerialPortEmulator.BaudRate = 9600
+            SerialPortEmulator.Handshake = Handshake.None
+            SerialPortEmulator.DtrEnable = True
+            SerialPortEmulator.RtsEnable = True
+            SerialPortEmulator.WriteTimeout = 1000
+            SerialPortEmulator.ReadTimeout = 5000 'Longer time for reading first line because of instrument delay
             Msg = "Begin Receive of Update."
             WriteToCommLog(Msg)
             ' Set before the loop so that a Stop from an earlier run does not end this one at
@@ -83,7 +83,7 @@ Partial Friend Class frmMainUpdate
             _continue = True
             ' The update command is sent again here on the port opened for the receive, after the
             ' earlier send through WriteToComPort.
-            SerialPortUpdate.WriteLine(cmdSendUpdate)
+            SerialPortEmulator.WriteLine(cmdSendUpdate)
 
             'Read Hex Lines Until EOF is sent back from the Data Port 
             Dim intReadTimeouts As Integer = 0 'Break after 3 read timeouts
@@ -100,7 +100,7 @@ Partial Friend Class frmMainUpdate
                     intBOFFound = intBOFFound + 1
                     'Read Incoming Line 
                     Try
-                        strDataRead = SerialPortUpdate.ReadLine
+                        strDataRead = SerialPortEmulator.ReadLine
                     Catch ex As TimeoutException
                         Msg = "ReadLine Timeout at Line " & intBOFFound.ToString & " on " & pstrPortName & " / " & vbCrLf & ex.Message
                         ' Only a TimeoutException counts toward the three-timeout limit; other
@@ -131,7 +131,7 @@ Partial Friend Class frmMainUpdate
                         Try
                             ' The XOff reply is the text line "<no>" plus the port's newline, not
                             ' the single XOFF control byte.
-                            SerialPortUpdate.WriteLine(strPromptProceed)
+                            SerialPortEmulator.WriteLine(strPromptProceed)
                             Msg = "Emulator: XOff Sent for Line " & intBOFFound.ToString
                             WriteToCommLog(Msg)
                         Catch ex As TimeoutException
@@ -152,7 +152,7 @@ Partial Friend Class frmMainUpdate
                     If cbxEmulatorXOn.Checked = True Then
                         'Data was received, send XON
                         Try
-                            SerialPortUpdate.WriteLine(strSendLine)
+                            SerialPortEmulator.WriteLine(strSendLine)
                             Msg = "Emulator: XOn Sent for Line " & intBOFFound.ToString
                             WriteToCommLog(Msg)
                         Catch ex As TimeoutException
@@ -192,7 +192,7 @@ Partial Friend Class frmMainUpdate
                     WriteToCommLog("Delay changed to " & dblDelay.ToString)
                 End If
             End While
-            SerialPortUpdate.WriteLine(cmdUpdateSuccess)
+            SerialPortEmulator.WriteLine(cmdUpdateSuccess)
 
             'Pause to let the devices regroup
             Wait = Microsoft.VisualBasic.DateAndTime.Timer + (nudEmulatorDelay.Value / 1000)
@@ -202,7 +202,7 @@ Partial Friend Class frmMainUpdate
                     WriteToCommLog("Delay changed to " & dblDelay.ToString)
                 End If
             End While
-            SerialPortUpdate.WriteLine(cmdVersionReport)
+            SerialPortEmulator.WriteLine(cmdVersionReport)
 
 
         End Using
@@ -269,7 +269,7 @@ Partial Friend Class frmMainUpdate
     End Sub
 
 #Region "Debugging"
-    Private Sub cbxLogEventsDebug_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxDebugLogEvents.CheckedChanged
+    Private Sub cbxDebugLogEvents_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxDebugLogEvents.CheckedChanged
         If cbxDebugLogEvents.Checked Then
             cbxWriteToScreenLog.Checked = True
         Else
