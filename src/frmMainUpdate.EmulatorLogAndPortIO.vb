@@ -224,11 +224,10 @@ Partial Friend Class frmMainUpdate
     Private Sub btnEmulatorSendXOnByte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Byte 17 is the ASCII DC1 (XON) control character.
         Dim XOnByte() As Byte = {17} '17 = SendBIN command to Motor in Hex
-        Dim bytDataWrite() As Byte = XOnByte
         Dim strWriteMsg As String = Nothing
 
         'Send BIN Variable
-        strWriteMsg = WriteByteToComPort(bytDataWrite)
+        strWriteMsg = WriteByteToComPort(XOnByte)
         ' Only a result starting with SUCCESS raises a message box; failures go only to the comm
         ' log.
         If Strings.Left(strWriteMsg, 7) = "SUCCESS" Then
@@ -474,7 +473,7 @@ Partial Friend Class frmMainUpdate
                 SerialPortInstrumento.DtrEnable = True
                 SerialPortInstrumento.RtsEnable = True
                 SerialPortInstrumento.WriteTimeout = 500
-                SerialPortInstrumento.Write(bytDataWrite, intOffset, 1)
+                SerialPortInstrumento.Write(bytDataWrite, intOffset, intCount)
             End Using
             strWriteMsg = "SUCCESS: Write to " & pstrPortName & ":'" & byteData(0).ToString & "'"
         Catch ex As Exception
