@@ -100,11 +100,11 @@ Partial Class frmMainUpdate
             pgbProPlusProgressBar.Maximum = pgbProPlusProgressBar.Maximum + 10
             WriteToCommLog("Progress Bar over maximum. Expanded to " & pgbProPlusProgressBar.Maximum.ToString, False, True)
         End If
-        ' mCountA is read as it stands at the moment of the report. This handler runs on the UI
-        ' thread, so the controls are updated here rather than in DoWork.
-        pgbProPlusProgressBar.Value = mCountA
+        ' mPercentComplete is read as it stands at the moment of the report. This handler runs on the
+        ' UI thread, so the controls are updated here rather than in DoWork.
+        pgbProPlusProgressBar.Value = mPercentComplete
 
-        Msg = "Updating, " & mCountA.ToString & "% complete. " & pstrTimeRemaining & " remaining. "
+        Msg = "Updating, " & mPercentComplete.ToString & "% complete. " & pstrTimeRemaining & " remaining. "
         lblProPlusStatus.Text = Msg
 
         Msg = DeclarePortSelect.pstrMessage & vbCrLf & Msg

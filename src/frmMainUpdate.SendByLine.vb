@@ -408,7 +408,7 @@ Partial Friend Class frmMainUpdate
                             fSeconds = (DateAndTime.Timer - ProgressTimerAnchor) / LineCount * (CountA - LineCount)
                             ' Report progress as a percentage of the total task.
                             If Percent > PercentA Then
-                                mCountA = Percent
+                                mPercentComplete = Percent
                                 ' Above two minutes the estimate is split into minutes and
                                 ' seconds, so 180 s gives "3 minutes 0 seconds". 120 s or less is
                                 ' shown as whole seconds.

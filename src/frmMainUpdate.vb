@@ -108,7 +108,7 @@ Partial Friend Class frmMainUpdate
     ''' In VB.NET both names get the trailing type, so LoFile and HiFile are both Integer.
     ''' </summary>
     Dim LoFile, HiFile As Integer
-    Dim mCountA As Integer          ' Message counter variable
+    Dim mPercentComplete As Integer ' Percent of the update sent, for the progress report
     ''' <summary>
     ''' Integer fields start at zero for each new instance of the form.
     ''' </summary>
