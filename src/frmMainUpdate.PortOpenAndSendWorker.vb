@@ -171,10 +171,10 @@ Partial Class frmMainUpdate
                     bLoadHighComplete = True
 
 
-                    Dim strDateTimeOriginal$
+                    Dim strFirmwareVersion$
                     ' The label shows the version that was sent, so the user can compare it with
                     ' the About screen on the device.
-                    strDateTimeOriginal$ = "    FIRMWARE VERSION" & vbCr & _
+                    strFirmwareVersion$ = "    FIRMWARE VERSION" & vbCr & _
                             " F/W: " & pstrVersionToInstall
                     Msg = "Please confirm that your updated version is correct." & vbCr & vbCr & _
                             "The LorbeTro Pro Plus should now be at the Main Menu." & vbCr & _
@@ -185,7 +185,7 @@ Partial Class frmMainUpdate
 
                     Title = "Firmware Updated! Please Confirm."
 
-                    lblConfirmUpdateMessageDate.Text = strDateTimeOriginal$
+                    lblConfirmUpdateMessageDate.Text = strFirmwareVersion$
                     lblConfirmUpdateInstructions.Text = Msg
 
                     lblFinishInstructions.Text = "Congratulations, the Update is complete." & vbCrLf & "Please confirm that your update was completed correctly before using your LorbeTro in the field."

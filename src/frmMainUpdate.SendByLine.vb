@@ -37,7 +37,7 @@ Partial Friend Class frmMainUpdate
         Dim WriteDelayMod As Double
         Dim strParseString As String
         Dim intSTimeout As Integer
-        Dim intonOnTimeOut As Integer
+        Dim intXOnTimeOut As Integer
         Dim SrcLine As String
         Dim CountA As Double
         Dim Percent As Integer
@@ -55,7 +55,7 @@ Partial Friend Class frmMainUpdate
         ' The <no> timeout is copied once here, while the <go> wait reads pintXOnTimeOut on every
         ' attempt.
         intSTimeout = pintXOffTimeOut
-        intonOnTimeOut = pintXOnTimeOut
+        intXOnTimeOut = pintXOnTimeOut
 
         CountA = 0
         LineCount = 0
