@@ -31,12 +31,12 @@ Module DeclarePortSelect
     Public pbWriteToScreen As Boolean = False
     Public pstrSendByLineStatus As String = "Unknown"
     Public pbUpdateSuccess As Boolean = False
-    Public pintWaitUSSeconds As Integer = 5 * 1
-    Public pintFirstLineDelay As Integer = 0 * 1
-    Public pintProPlusSendbyLineWriteDelay As Integer = 50 * 1
-    Public pintXOffTimeOut As Integer = 1000 * 1
-    Public pintXOnTimeOut As Integer = 1000 * 1
-    Public pintBaudRate As Integer = 19200 * 1
+    Public pintWaitUSSeconds As Integer = 5
+    Public pintFirstLineDelay As Integer = 0
+    Public pintProPlusSendbyLineWriteDelay As Integer = 50
+    Public pintXOffTimeOut As Integer = 1000
+    Public pintXOnTimeOut As Integer = 1000
+    Public pintBaudRate As Integer = 19200
     Public pstrOldVersionReport As String
     Public pstrNewVersionReport As String
     Public cmdSendVersionReport As String = "<svr>"

@@ -34,7 +34,7 @@ Partial Friend Class frmMainUpdate
         WriteToCommLog(vbCrLf & vbCrLf & "--------------------------------------" & vbCrLf & "Starting Updater: " _
             & System.DateTime.Now.ToString, True, True)
 
-        lblHelpVersion.Text = My.Application.Info.ProductName.ToString & " ver. " & My.Application.Info.Version.ToString
+        lblHelpVersion.Text = My.Application.Info.ProductName & " ver. " & My.Application.Info.Version.ToString
 
         If My.Computer.FileSystem.FileExists(strIniFileName) = True Then
 
