@@ -100,11 +100,11 @@ Partial Class frmMainUpdate
             pgbProPlusProgressBar.Maximum = pgbProPlusProgressBar.Maximum + 10
             WriteToCommLog("Progress Bar over maximum. Expanded to " & pgbProPlusProgressBar.Maximum.ToString, False, True)
         End If
-        ' mCountA is read as it stands at the moment of the report. This handler runs on the UI
-        ' thread, so the controls are updated here rather than in DoWork.
-        pgbProPlusProgressBar.Value = mCountA
+        ' mPercentComplete is read as it stands at the moment of the report. This handler runs on the
+        ' UI thread, so the controls are updated here rather than in DoWork.
+        pgbProPlusProgressBar.Value = mPercentComplete
 
-        Msg = "Updating, " & mCountA.ToString & "% complete. " & pstrTimeRemaining & " remaining. "
+        Msg = "Updating, " & mPercentComplete.ToString & "% complete. " & pstrTimeRemaining & " remaining. "
         lblProPlusStatus.Text = Msg
 
         Msg = DeclarePortSelect.pstrMessage & vbCrLf & Msg
@@ -171,10 +171,10 @@ Partial Class frmMainUpdate
                     bLoadHighComplete = True
 
 
-                    Dim strDateTimeOriginal$
+                    Dim strFirmwareVersion$
                     ' The label shows the version that was sent, so the user can compare it with
                     ' the About screen on the device.
-                    strDateTimeOriginal$ = "    FIRMWARE VERSION" & vbCr & _
+                    strFirmwareVersion$ = "    FIRMWARE VERSION" & vbCr & _
                             " F/W: " & pstrVersionToInstall
                     Msg = "Please confirm that your updated version is correct." & vbCr & vbCr & _
                             "The LorbeTro Pro Plus should now be at the Main Menu." & vbCr & _
@@ -185,7 +185,7 @@ Partial Class frmMainUpdate
 
                     Title = "Firmware Updated! Please Confirm."
 
-                    lblConfirmUpdateMessageDate.Text = strDateTimeOriginal$
+                    lblConfirmUpdateMessageDate.Text = strFirmwareVersion$
                     lblConfirmUpdateInstructions.Text = Msg
 
                     lblFinishInstructions.Text = "Congratulations, the Update is complete." & vbCrLf & "Please confirm that your update was completed correctly before using your LorbeTro in the field."
