@@ -252,6 +252,7 @@ Partial Friend Class frmMainUpdate
 #Region "Pro Plus"
     Private Sub btnProPlusSendUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProPlusSendUpdate.Click
         If SendbyLineBackgroundWorker2.IsBusy Then Exit Sub
+        SetUpdateFiles(If(optProPlusCurrentVersion.Checked, 3, If(optProPlusPreviousVersion.Checked, 4, 5)))
         pintXOffTimeOut = nudProPlusXOffTimeout.Value
         pintXOnTimeOut = nudProPlusXonTimeout.Value
         pintFirstLineDelay = nudFirstLineDelay.Value
@@ -309,11 +310,13 @@ Partial Friend Class frmMainUpdate
 
 #Region "Pro: Load Low and Load High"
     Private Sub btnLoadLow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadLow.Click
+        SetUpdateFiles(If(optProCurrentVersion.Checked, 1, 2))
         SendAll(pgbLoadLowProgressBar, LoPath)
         btnLoadLow.Enabled = False
     End Sub
 
     Private Sub btnLoadHigh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadHigh.Click
+        SetUpdateFiles(If(optProCurrentVersion.Checked, 1, 2))
         SendAll(pgbLoadHighProgressBar, HiPath)
         btnLoadHigh.Enabled = False
     End Sub

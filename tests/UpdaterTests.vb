@@ -162,18 +162,20 @@ Public Class UpdaterTests
             f.TabControl1.SelectedTab = f.TabPageDebug
             f.cbxDebugDetailedLogging.Checked = True
             Control.CheckForIllegalCrossThreadCalls = True
+            ' A Pro version chosen on the Load Low page before leaves the Pro Plus page's own choice to be sent.
+            f.TabControl1.SelectedTab = f.TabPageLoadLow
+            f.optProPreviousVersion.PerformClick()
             f.TabControl1.SelectedTab = f.TabPageConnect
             f.btnSetupNext.PerformClick()
             f.btnDiagnosticScreenNext.PerformClick()
             f.btnCOMPortSettingsNext.PerformClick()
-            f.optProPlusCurrentVersion.PerformClick()
             Press(p, "su", True)
             f.btnProPlusSendUpdate.PerformClick()
             Assert.IsTrue(WaitFor(Function() f.TabControl1.SelectedTab Is f.TabPageConfirmUpdate))
             StringAssert.Contains(cmdUpdateSuccess, f.tbxRealTime.Text)
             StringAssert.StartsWith("Please confirm", f.lblConfirmUpdateInstructions.Text)
             StringAssert.Contains("F/W: 2.0.0", f.lblConfirmUpdateMessageDate.Text)
-            CollectionAssert.AreEqual(Lines(LoPath), Lines(Path.Combine(folder, "update.hex")))
+            CollectionAssert.AreEqual(Lines(Path.Combine(TestContext.CurrentContext.TestDirectory, "APP_200.hex")), Lines(Path.Combine(folder, "update.hex")))
             f.btnConfirmUpdateNext.PerformClick()
             Assert.AreSame(f.TabPageFinish, f.TabControl1.SelectedTab)
 
